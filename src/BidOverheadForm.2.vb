@@ -1,0 +1,4 @@
+Partial Public Class BidOverheadForm
+    Inherits System.Windows.Forms.Form
+
+End Class

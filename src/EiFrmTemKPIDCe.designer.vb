@@ -1,0 +1,564 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EiFrmTemKPIDCe
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle9 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle16 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle17 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EiFrmTemKPIDCe))
+        Me.Label89 = New System.Windows.Forms.Label
+        Me.DGV_Results = New System.Windows.Forms.DataGridView
+        Me.tsf_per = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.per_status = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.per_yearqtr = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_initcbstartofperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cbchangeinperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cbwhenbidding = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_valueworkcbwillsupport = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_initworkloadpriortobidding = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_valueworkwonduringbidding = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_forwardworkloadafterbidding = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_capitalbaseutilisation = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_averagecapitalbaseeachperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_benchmark = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_multofbenchmark = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_kpiweighting = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Bindingsource_Ad = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Menu_Main = New System.Windows.Forms.MenuStrip
+        Me.Mnu_Further_Information = New System.Windows.Forms.ToolStripMenuItem
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.Pan_Ai = New System.Windows.Forms.Panel
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.lbl_usage = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.Label16 = New System.Windows.Forms.Label
+        CType(Me.DGV_Results, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Bindingsource_Ad, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Menu_Main.SuspendLayout()
+        Me.Pan_Ai.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label89
+        '
+        Me.Label89.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label89.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label89.ForeColor = System.Drawing.Color.White
+        Me.Label89.Location = New System.Drawing.Point(196, 4)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(240, 15)
+        Me.Label89.TabIndex = 126
+        Me.Label89.Text = "Jobs progressed"
+        Me.Label89.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'DGV_Results
+        '
+        Me.DGV_Results.AllowUserToAddRows = False
+        Me.DGV_Results.AllowUserToDeleteRows = False
+        Me.DGV_Results.AllowUserToResizeColumns = False
+        Me.DGV_Results.AllowUserToResizeRows = False
+        Me.DGV_Results.AutoGenerateColumns = False
+        Me.DGV_Results.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(210, Byte), Integer))
+        Me.DGV_Results.BorderStyle = System.Windows.Forms.BorderStyle.None
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DGV_Results.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.DGV_Results.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DGV_Results.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tsf_per, Me.per_status, Me.per_yearqtr, Me.ad_initcbstartofperiod, Me.ad_cbchangeinperiod, Me.ad_cbwhenbidding, Me.ad_valueworkcbwillsupport, Me.ad_initworkloadpriortobidding, Me.ad_valueworkwonduringbidding, Me.ad_forwardworkloadafterbidding, Me.ad_capitalbaseutilisation, Me.ad_averagecapitalbaseeachperiod, Me.ad_benchmark, Me.ad_multofbenchmark, Me.ad_kpiweighting})
+        Me.DGV_Results.DataSource = Me.Bindingsource_Ad
+        DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle7.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle7.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle7.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle7.SelectionForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle7.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DGV_Results.DefaultCellStyle = DataGridViewCellStyle7
+        Me.DGV_Results.GridColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(210, Byte), Integer))
+        Me.DGV_Results.Location = New System.Drawing.Point(5, 72)
+        Me.DGV_Results.MultiSelect = False
+        Me.DGV_Results.Name = "DGV_Results"
+        Me.DGV_Results.ReadOnly = True
+        Me.DGV_Results.RowHeadersVisible = False
+        Me.DGV_Results.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.DGV_Results.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.DGV_Results.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DGV_Results.Size = New System.Drawing.Size(972, 432)
+        Me.DGV_Results.TabIndex = 125
+        '
+        'tsf_per
+        '
+        Me.tsf_per.DataPropertyName = "tsf_per"
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.tsf_per.DefaultCellStyle = DataGridViewCellStyle2
+        Me.tsf_per.HeaderText = "Per"
+        Me.tsf_per.Name = "tsf_per"
+        Me.tsf_per.ReadOnly = True
+        Me.tsf_per.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.tsf_per.Width = 30
+        '
+        'per_status
+        '
+        Me.per_status.DataPropertyName = "per_status"
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.per_status.DefaultCellStyle = DataGridViewCellStyle3
+        Me.per_status.HeaderText = "Status"
+        Me.per_status.Name = "per_status"
+        Me.per_status.ReadOnly = True
+        Me.per_status.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.per_status.Width = 80
+        '
+        'per_yearqtr
+        '
+        Me.per_yearqtr.DataPropertyName = "per_yearqtr"
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.per_yearqtr.DefaultCellStyle = DataGridViewCellStyle4
+        Me.per_yearqtr.HeaderText = "Year/qtr"
+        Me.per_yearqtr.Name = "per_yearqtr"
+        Me.per_yearqtr.ReadOnly = True
+        Me.per_yearqtr.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.per_yearqtr.Width = 70
+        '
+        'ad_initcbstartofperiod
+        '
+        Me.ad_initcbstartofperiod.DataPropertyName = "ad_initcbstartofperiod"
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_initcbstartofperiod.DefaultCellStyle = DataGridViewCellStyle5
+        Me.ad_initcbstartofperiod.HeaderText = "Initial value at the start of the period"
+        Me.ad_initcbstartofperiod.Name = "ad_initcbstartofperiod"
+        Me.ad_initcbstartofperiod.ReadOnly = True
+        Me.ad_initcbstartofperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_initcbstartofperiod.Width = 70
+        '
+        'ad_cbchangeinperiod
+        '
+        Me.ad_cbchangeinperiod.DataPropertyName = "ad_cbchangeinperiod"
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cbchangeinperiod.DefaultCellStyle = DataGridViewCellStyle6
+        Me.ad_cbchangeinperiod.HeaderText = "Changes in the period"
+        Me.ad_cbchangeinperiod.Name = "ad_cbchangeinperiod"
+        Me.ad_cbchangeinperiod.ReadOnly = True
+        Me.ad_cbchangeinperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cbchangeinperiod.Width = 65
+        '
+        'ad_cbwhenbidding
+        '
+        Me.ad_cbwhenbidding.DataPropertyName = "ad_cbwhenbidding"
+        DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cbwhenbidding.DefaultCellStyle = DataGridViewCellStyle10
+        Me.ad_cbwhenbidding.HeaderText = "Capital base value when bidding"
+        Me.ad_cbwhenbidding.Name = "ad_cbwhenbidding"
+        Me.ad_cbwhenbidding.ReadOnly = True
+        Me.ad_cbwhenbidding.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cbwhenbidding.Width = 70
+        '
+        'ad_valueworkcbwillsupport
+        '
+        Me.ad_valueworkcbwillsupport.DataPropertyName = "ad_valueworkcbwillsupport"
+        DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_valueworkcbwillsupport.DefaultCellStyle = DataGridViewCellStyle9
+        Me.ad_valueworkcbwillsupport.HeaderText = "Value of workload the capital base will support"
+        Me.ad_valueworkcbwillsupport.Name = "ad_valueworkcbwillsupport"
+        Me.ad_valueworkcbwillsupport.ReadOnly = True
+        Me.ad_valueworkcbwillsupport.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_valueworkcbwillsupport.Width = 75
+        '
+        'ad_initworkloadpriortobidding
+        '
+        Me.ad_initworkloadpriortobidding.DataPropertyName = "ad_initworkloadpriortobidding"
+        DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_initworkloadpriortobidding.DefaultCellStyle = DataGridViewCellStyle8
+        Me.ad_initworkloadpriortobidding.HeaderText = "Initial workload prior to bidding"
+        Me.ad_initworkloadpriortobidding.Name = "ad_initworkloadpriortobidding"
+        Me.ad_initworkloadpriortobidding.ReadOnly = True
+        Me.ad_initworkloadpriortobidding.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_initworkloadpriortobidding.Width = 75
+        '
+        'ad_valueworkwonduringbidding
+        '
+        Me.ad_valueworkwonduringbidding.DataPropertyName = "ad_valueworkwonduringbidding"
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_valueworkwonduringbidding.DefaultCellStyle = DataGridViewCellStyle11
+        Me.ad_valueworkwonduringbidding.HeaderText = "Value of work won during bidding"
+        Me.ad_valueworkwonduringbidding.Name = "ad_valueworkwonduringbidding"
+        Me.ad_valueworkwonduringbidding.ReadOnly = True
+        Me.ad_valueworkwonduringbidding.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_valueworkwonduringbidding.Width = 75
+        '
+        'ad_forwardworkloadafterbidding
+        '
+        Me.ad_forwardworkloadafterbidding.DataPropertyName = "ad_forwardworkloadafterbidding"
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_forwardworkloadafterbidding.DefaultCellStyle = DataGridViewCellStyle12
+        Me.ad_forwardworkloadafterbidding.HeaderText = "Forward workload after bidding"
+        Me.ad_forwardworkloadafterbidding.Name = "ad_forwardworkloadafterbidding"
+        Me.ad_forwardworkloadafterbidding.ReadOnly = True
+        Me.ad_forwardworkloadafterbidding.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_forwardworkloadafterbidding.Width = 75
+        '
+        'ad_capitalbaseutilisation
+        '
+        Me.ad_capitalbaseutilisation.DataPropertyName = "ad_capitalbaseutilisation"
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_capitalbaseutilisation.DefaultCellStyle = DataGridViewCellStyle13
+        Me.ad_capitalbaseutilisation.HeaderText = "Capital base utilis (CBU)"
+        Me.ad_capitalbaseutilisation.Name = "ad_capitalbaseutilisation"
+        Me.ad_capitalbaseutilisation.ReadOnly = True
+        Me.ad_capitalbaseutilisation.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_capitalbaseutilisation.Width = 60
+        '
+        'ad_averagecapitalbaseeachperiod
+        '
+        Me.ad_averagecapitalbaseeachperiod.DataPropertyName = "ad_averagecapitalbaseeachperiod"
+        DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_averagecapitalbaseeachperiod.DefaultCellStyle = DataGridViewCellStyle14
+        Me.ad_averagecapitalbaseeachperiod.HeaderText = "Average CBU each period"
+        Me.ad_averagecapitalbaseeachperiod.Name = "ad_averagecapitalbaseeachperiod"
+        Me.ad_averagecapitalbaseeachperiod.ReadOnly = True
+        Me.ad_averagecapitalbaseeachperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_averagecapitalbaseeachperiod.Width = 60
+        '
+        'ad_benchmark
+        '
+        Me.ad_benchmark.DataPropertyName = "ad_benchmark"
+        DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.ad_benchmark.DefaultCellStyle = DataGridViewCellStyle15
+        Me.ad_benchmark.HeaderText = "Bench mark"
+        Me.ad_benchmark.Name = "ad_benchmark"
+        Me.ad_benchmark.ReadOnly = True
+        Me.ad_benchmark.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_benchmark.Width = 45
+        '
+        'ad_multofbenchmark
+        '
+        Me.ad_multofbenchmark.DataPropertyName = "ad_multofbenchmark"
+        DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_multofbenchmark.DefaultCellStyle = DataGridViewCellStyle16
+        Me.ad_multofbenchmark.HeaderText = "Multiple of the b/mark"
+        Me.ad_multofbenchmark.Name = "ad_multofbenchmark"
+        Me.ad_multofbenchmark.ReadOnly = True
+        Me.ad_multofbenchmark.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_multofbenchmark.Width = 55
+        '
+        'ad_kpiweighting
+        '
+        Me.ad_kpiweighting.DataPropertyName = "ad_kpiweighting"
+        DataGridViewCellStyle17.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_kpiweighting.DefaultCellStyle = DataGridViewCellStyle17
+        Me.ad_kpiweighting.HeaderText = "KPI"
+        Me.ad_kpiweighting.Name = "ad_kpiweighting"
+        Me.ad_kpiweighting.ReadOnly = True
+        Me.ad_kpiweighting.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_kpiweighting.Width = 45
+        '
+        'Bindingsource_Ad
+        '
+        Me.Bindingsource_Ad.AllowNew = False
+        Me.Bindingsource_Ad.Sort = ""
+        '
+        'Menu_Main
+        '
+        Me.Menu_Main.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Menu_Main.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Further_Information})
+        Me.Menu_Main.Location = New System.Drawing.Point(0, 0)
+        Me.Menu_Main.Name = "Menu_Main"
+        Me.Menu_Main.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
+        Me.Menu_Main.Size = New System.Drawing.Size(991, 24)
+        Me.Menu_Main.TabIndex = 127
+        Me.Menu_Main.Text = "MenuStrip1"
+        '
+        'Mnu_Further_Information
+        '
+        Me.Mnu_Further_Information.Name = "Mnu_Further_Information"
+        Me.Mnu_Further_Information.Size = New System.Drawing.Size(129, 20)
+        Me.Mnu_Further_Information.Text = "Further information"
+        '
+        'Label10
+        '
+        Me.Label10.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label10.Location = New System.Drawing.Point(5, 26)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(871, 20)
+        Me.Label10.TabIndex = 128
+        Me.Label10.Text = "Capital employed measures how much of the company’s capital base is being utilise" & _
+            "d."
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Pan_Ai
+        '
+        Me.Pan_Ai.Controls.Add(Me.Label8)
+        Me.Pan_Ai.Controls.Add(Me.Label9)
+        Me.Pan_Ai.Controls.Add(Me.Label6)
+        Me.Pan_Ai.Controls.Add(Me.Label7)
+        Me.Pan_Ai.Controls.Add(Me.Label4)
+        Me.Pan_Ai.Controls.Add(Me.Label5)
+        Me.Pan_Ai.Controls.Add(Me.lbl_usage)
+        Me.Pan_Ai.Controls.Add(Me.Label3)
+        Me.Pan_Ai.Controls.Add(Me.Label2)
+        Me.Pan_Ai.Controls.Add(Me.Label11)
+        Me.Pan_Ai.Controls.Add(Me.Label1)
+        Me.Pan_Ai.Location = New System.Drawing.Point(6, 511)
+        Me.Pan_Ai.Name = "Pan_Ai"
+        Me.Pan_Ai.Size = New System.Drawing.Size(978, 157)
+        Me.Pan_Ai.TabIndex = 129
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label8.ForeColor = System.Drawing.Color.Black
+        Me.Label8.Location = New System.Drawing.Point(3, 71)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(12, 15)
+        Me.Label8.TabIndex = 78
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.ForeColor = System.Drawing.Color.Black
+        Me.Label9.Location = New System.Drawing.Point(21, 71)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(700, 13)
+        Me.Label9.TabIndex = 77
+        Me.Label9.Text = "The multiple of the benchmark is the capital base utilisation expressed as a mult" & _
+            "iple of the position at the end of period 4"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label6.ForeColor = System.Drawing.Color.Black
+        Me.Label6.Location = New System.Drawing.Point(3, 54)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(12, 15)
+        Me.Label6.TabIndex = 76
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.ForeColor = System.Drawing.Color.Black
+        Me.Label7.Location = New System.Drawing.Point(21, 54)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(753, 13)
+        Me.Label7.TabIndex = 75
+        Me.Label7.Text = "The average CBU at the end of the history (period 4) is used as the benchmark for" & _
+            " calculating the kpi values for period 5 onwards"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label4.ForeColor = System.Drawing.Color.Black
+        Me.Label4.Location = New System.Drawing.Point(3, 37)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(12, 15)
+        Me.Label4.TabIndex = 74
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.ForeColor = System.Drawing.Color.Black
+        Me.Label5.Location = New System.Drawing.Point(21, 37)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(762, 13)
+        Me.Label5.TabIndex = 73
+        Me.Label5.Text = "The capital base utilisation (CBU) = forward workload after bidding as a % of the" & _
+            " value of the workload the capital base will support"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lbl_usage
+        '
+        Me.lbl_usage.ForeColor = System.Drawing.Color.Black
+        Me.lbl_usage.Location = New System.Drawing.Point(3, 115)
+        Me.lbl_usage.Name = "lbl_usage"
+        Me.lbl_usage.Size = New System.Drawing.Size(968, 36)
+        Me.lbl_usage.TabIndex = 72
+        Me.lbl_usage.Text = "How to use."
+        Me.lbl_usage.UseMnemonic = False
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.Location = New System.Drawing.Point(3, 96)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(300, 15)
+        Me.Label3.TabIndex = 71
+        Me.Label3.Text = "IMPROVING CAPITAL EMPLOYED"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label2.ForeColor = System.Drawing.Color.Black
+        Me.Label2.Location = New System.Drawing.Point(3, 20)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(12, 15)
+        Me.Label2.TabIndex = 70
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.ForeColor = System.Drawing.Color.Black
+        Me.Label11.Location = New System.Drawing.Point(21, 20)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(609, 13)
+        Me.Label11.TabIndex = 69
+        Me.Label11.Text = "The forward workload after bidding = initial workload prior to bidding + value of" & _
+            " work won during bidding"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.Location = New System.Drawing.Point(3, 1)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(173, 15)
+        Me.Label1.TabIndex = 66
+        Me.Label1.Text = "TERMINOLOGY"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label12.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.ForeColor = System.Drawing.Color.White
+        Me.Label12.Location = New System.Drawing.Point(468, 55)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(344, 15)
+        Me.Label12.TabIndex = 132
+        Me.Label12.Text = "Bidding affects"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label16.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.ForeColor = System.Drawing.Color.White
+        Me.Label16.Location = New System.Drawing.Point(186, 55)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(280, 15)
+        Me.Label16.TabIndex = 131
+        Me.Label16.Text = "Capital base changes prior to bidding"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'EiFrmTemKPIDCe
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(991, 673)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Pan_Ai)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Menu_Main)
+        Me.Controls.Add(Me.Label89)
+        Me.Controls.Add(Me.DGV_Results)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.Black
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Location = New System.Drawing.Point(5, 5)
+        Me.Name = "EiFrmTemKPIDCe"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "How the Capital Employed KPI has been calculated"
+        CType(Me.DGV_Results, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Bindingsource_Ad, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Menu_Main.ResumeLayout(False)
+        Me.Menu_Main.PerformLayout()
+        Me.Pan_Ai.ResumeLayout(False)
+        Me.Pan_Ai.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Bindingsource_Ad As System.Windows.Forms.BindingSource
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents DGV_Results As System.Windows.Forms.DataGridView
+    Friend WithEvents Menu_Main As System.Windows.Forms.MenuStrip
+    Friend WithEvents Mnu_Further_Information As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Pan_Ai As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lbl_usage As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents tsf_per As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents per_status As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents per_yearqtr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_initcbstartofperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cbchangeinperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cbwhenbidding As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_valueworkcbwillsupport As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_initworkloadpriortobidding As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_valueworkwonduringbidding As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_forwardworkloadafterbidding As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_capitalbaseutilisation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_averagecapitalbaseeachperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_benchmark As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_multofbenchmark As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_kpiweighting As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

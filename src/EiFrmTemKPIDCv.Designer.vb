@@ -1,0 +1,393 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EiFrmTemKPIDCv
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle9 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EiFrmTemKPIDCv))
+        Me.AiPanel = New System.Windows.Forms.Panel
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.lbl_usage = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label89 = New System.Windows.Forms.Label
+        Me.DGV_Results = New System.Windows.Forms.DataGridView
+        Me.PeriodColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.per_status = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PeriodYearQuarterColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cvstartofperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cvperchangeinperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cvendofperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_benchmark = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_multofbenchmark = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_kpiweighting = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Bindingsource_Ad = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Menu_Main = New System.Windows.Forms.MenuStrip
+        Me.Mnu_Further_Information = New System.Windows.Forms.ToolStripMenuItem
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.AiPanel.SuspendLayout()
+        CType(Me.DGV_Results, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Bindingsource_Ad, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Menu_Main.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'AiPanel
+        '
+        Me.AiPanel.Controls.Add(Me.Label6)
+        Me.AiPanel.Controls.Add(Me.Label7)
+        Me.AiPanel.Controls.Add(Me.Label4)
+        Me.AiPanel.Controls.Add(Me.Label5)
+        Me.AiPanel.Controls.Add(Me.lbl_usage)
+        Me.AiPanel.Controls.Add(Me.Label3)
+        Me.AiPanel.Controls.Add(Me.Label1)
+        Me.AiPanel.Location = New System.Drawing.Point(5, 519)
+        Me.AiPanel.Name = "AiPanel"
+        Me.AiPanel.Size = New System.Drawing.Size(978, 146)
+        Me.AiPanel.TabIndex = 68
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label6.ForeColor = System.Drawing.Color.Black
+        Me.Label6.Location = New System.Drawing.Point(3, 39)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(12, 15)
+        Me.Label6.TabIndex = 76
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.ForeColor = System.Drawing.Color.Black
+        Me.Label7.Location = New System.Drawing.Point(21, 39)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(737, 13)
+        Me.Label7.TabIndex = 75
+        Me.Label7.Text = "The multiple of the benchmark is the company value at the end of the period as a "& _
+            "multiple of the position at the end of period 4"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label4.ForeColor = System.Drawing.Color.Black
+        Me.Label4.Location = New System.Drawing.Point(3, 22)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(12, 15)
+        Me.Label4.TabIndex = 74
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.ForeColor = System.Drawing.Color.Black
+        Me.Label5.Location = New System.Drawing.Point(21, 22)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(721, 13)
+        Me.Label5.TabIndex = 73
+        Me.Label5.Text = "The position at the end of the history (period 4) is used as the benchmark for ca"& _
+            "lculating the kpi values for period 5 onwards"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lbl_usage
+        '
+        Me.lbl_usage.ForeColor = System.Drawing.Color.Black
+        Me.lbl_usage.Location = New System.Drawing.Point(3, 84)
+        Me.lbl_usage.Name = "lbl_usage"
+        Me.lbl_usage.Size = New System.Drawing.Size(968, 43)
+        Me.lbl_usage.TabIndex = 72
+        Me.lbl_usage.Text = "How to use."
+        Me.lbl_usage.UseMnemonic = False
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.Location = New System.Drawing.Point(3, 66)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(300, 15)
+        Me.Label3.TabIndex = 71
+        Me.Label3.Text = "IMPROVING COMPANY VALUE"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.Location = New System.Drawing.Point(3, 1)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(173, 15)
+        Me.Label1.TabIndex = 66
+        Me.Label1.Text = "TERMINOLOGY"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label89
+        '
+        Me.Label89.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label89.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label89.ForeColor = System.Drawing.Color.White
+        Me.Label89.Location = New System.Drawing.Point(196, 4)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(240, 15)
+        Me.Label89.TabIndex = 126
+        Me.Label89.Text = "Jobs progressed"
+        Me.Label89.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'DGV_Results
+        '
+        Me.DGV_Results.AllowUserToAddRows = False
+        Me.DGV_Results.AllowUserToDeleteRows = False
+        Me.DGV_Results.AllowUserToResizeColumns = False
+        Me.DGV_Results.AllowUserToResizeRows = False
+        Me.DGV_Results.AutoGenerateColumns = False
+        Me.DGV_Results.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(210, Byte), Integer))
+        Me.DGV_Results.BorderStyle = System.Windows.Forms.BorderStyle.None
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DGV_Results.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.DGV_Results.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DGV_Results.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.PeriodColumn, Me.per_status, Me.PeriodYearQuarterColumn, Me.ad_cvstartofperiod, Me.ad_cvperchangeinperiod, Me.ad_cvendofperiod, Me.ad_benchmark, Me.ad_multofbenchmark, Me.ad_kpiweighting})
+        Me.DGV_Results.DataSource = Me.Bindingsource_Ad
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DGV_Results.DefaultCellStyle = DataGridViewCellStyle2
+        Me.DGV_Results.GridColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(210, Byte), Integer))
+        Me.DGV_Results.Location = New System.Drawing.Point(5, 54)
+        Me.DGV_Results.MultiSelect = False
+        Me.DGV_Results.Name = "DGV_Results"
+        Me.DGV_Results.ReadOnly = True
+        Me.DGV_Results.RowHeadersVisible = False
+        Me.DGV_Results.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.DGV_Results.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.DGV_Results.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DGV_Results.Size = New System.Drawing.Size(569, 459)
+        Me.DGV_Results.TabIndex = 125
+        '
+        'PeriodColumn
+        '
+        Me.PeriodColumn.DataPropertyName = "tsf_per"
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.PeriodColumn.DefaultCellStyle = DataGridViewCellStyle3
+        Me.PeriodColumn.HeaderText = "Per"
+        Me.PeriodColumn.Name = "PeriodColumn"
+        Me.PeriodColumn.ReadOnly = True
+        Me.PeriodColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.PeriodColumn.Width = 30
+        '
+        'per_status
+        '
+        Me.per_status.DataPropertyName = "per_status"
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.per_status.DefaultCellStyle = DataGridViewCellStyle4
+        Me.per_status.HeaderText = "Status"
+        Me.per_status.Name = "per_status"
+        Me.per_status.ReadOnly = True
+        Me.per_status.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.per_status.Width = 80
+        '
+        'PeriodYearQuarterColumn
+        '
+        Me.PeriodYearQuarterColumn.DataPropertyName = "per_yearqtr"
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.PeriodYearQuarterColumn.DefaultCellStyle = DataGridViewCellStyle5
+        Me.PeriodYearQuarterColumn.HeaderText = "Year/qtr"
+        Me.PeriodYearQuarterColumn.Name = "PeriodYearQuarterColumn"
+        Me.PeriodYearQuarterColumn.ReadOnly = True
+        Me.PeriodYearQuarterColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.PeriodYearQuarterColumn.Width = 70
+        '
+        'ad_cvstartofperiod
+        '
+        Me.ad_cvstartofperiod.DataPropertyName = "ad_cvstartofperiod"
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cvstartofperiod.DefaultCellStyle = DataGridViewCellStyle6
+        Me.ad_cvstartofperiod.HeaderText = "Company value start of period"
+        Me.ad_cvstartofperiod.Name = "ad_cvstartofperiod"
+        Me.ad_cvstartofperiod.ReadOnly = True
+        Me.ad_cvstartofperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cvstartofperiod.Width = 75
+        '
+        'ad_cvperchangeinperiod
+        '
+        Me.ad_cvperchangeinperiod.DataPropertyName = "ad_cvperchangeinperiod"
+        DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cvperchangeinperiod.DefaultCellStyle = DataGridViewCellStyle7
+        Me.ad_cvperchangeinperiod.HeaderText = "% change during the period"
+        Me.ad_cvperchangeinperiod.Name = "ad_cvperchangeinperiod"
+        Me.ad_cvperchangeinperiod.ReadOnly = True
+        Me.ad_cvperchangeinperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cvperchangeinperiod.Width = 75
+        '
+        'ad_cvendofperiod
+        '
+        Me.ad_cvendofperiod.DataPropertyName = "ad_cvendofperiod"
+        DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cvendofperiod.DefaultCellStyle = DataGridViewCellStyle8
+        Me.ad_cvendofperiod.HeaderText = "Company value end of period"
+        Me.ad_cvendofperiod.Name = "ad_cvendofperiod"
+        Me.ad_cvendofperiod.ReadOnly = True
+        Me.ad_cvendofperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cvendofperiod.Width = 75
+        '
+        'ad_benchmark
+        '
+        Me.ad_benchmark.DataPropertyName = "ad_benchmark"
+        DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.ad_benchmark.DefaultCellStyle = DataGridViewCellStyle9
+        Me.ad_benchmark.HeaderText = "Bench mark"
+        Me.ad_benchmark.Name = "ad_benchmark"
+        Me.ad_benchmark.ReadOnly = True
+        Me.ad_benchmark.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_benchmark.Width = 45
+        '
+        'ad_multofbenchmark
+        '
+        Me.ad_multofbenchmark.DataPropertyName = "ad_multofbenchmark"
+        DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_multofbenchmark.DefaultCellStyle = DataGridViewCellStyle10
+        Me.ad_multofbenchmark.HeaderText = "Multiple of the b/mark"
+        Me.ad_multofbenchmark.Name = "ad_multofbenchmark"
+        Me.ad_multofbenchmark.ReadOnly = True
+        Me.ad_multofbenchmark.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_multofbenchmark.Width = 55
+        '
+        'ad_kpiweighting
+        '
+        Me.ad_kpiweighting.DataPropertyName = "ad_kpiweighting"
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_kpiweighting.DefaultCellStyle = DataGridViewCellStyle11
+        Me.ad_kpiweighting.HeaderText = "KPI"
+        Me.ad_kpiweighting.Name = "ad_kpiweighting"
+        Me.ad_kpiweighting.ReadOnly = True
+        Me.ad_kpiweighting.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_kpiweighting.Width = 45
+        '
+        'Bindingsource_Ad
+        '
+        Me.Bindingsource_Ad.AllowNew = False
+        Me.Bindingsource_Ad.Sort = ""
+        '
+        'Menu_Main
+        '
+        Me.Menu_Main.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Menu_Main.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Further_Information})
+        Me.Menu_Main.Location = New System.Drawing.Point(0, 0)
+        Me.Menu_Main.Name = "Menu_Main"
+        Me.Menu_Main.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
+        Me.Menu_Main.Size = New System.Drawing.Size(991, 24)
+        Me.Menu_Main.TabIndex = 127
+        Me.Menu_Main.Text = "MenuStrip1"
+        '
+        'Mnu_Further_Information
+        '
+        Me.Mnu_Further_Information.Name = "Mnu_Further_Information"
+        Me.Mnu_Further_Information.Size = New System.Drawing.Size(129, 20)
+        Me.Mnu_Further_Information.Text = "Further information"
+        '
+        'Label10
+        '
+        Me.Label10.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label10.Location = New System.Drawing.Point(5, 25)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(871, 20)
+        Me.Label10.TabIndex = 128
+        Me.Label10.Text = "Company value is a measure of the asset, and overall value of the company."
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'EiFrmTemKPIDCv
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(991, 673)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Menu_Main)
+        Me.Controls.Add(Me.Label89)
+        Me.Controls.Add(Me.DGV_Results)
+        Me.Controls.Add(Me.AiPanel)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.Black
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Location = New System.Drawing.Point(5, 5)
+        Me.Name = "EiFrmTemKPIDCv"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "How the Company Value KPI has been calculated"
+        Me.AiPanel.ResumeLayout(False)
+        Me.AiPanel.PerformLayout()
+        CType(Me.DGV_Results, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Bindingsource_Ad, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Menu_Main.ResumeLayout(False)
+        Me.Menu_Main.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents AiPanel As System.Windows.Forms.Panel
+    Friend WithEvents lbl_usage As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Bindingsource_Ad As System.Windows.Forms.BindingSource
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents DGV_Results As System.Windows.Forms.DataGridView
+    Friend WithEvents Menu_Main As System.Windows.Forms.MenuStrip
+    Friend WithEvents Mnu_Further_Information As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents PeriodColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents per_status As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PeriodYearQuarterColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cvstartofperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cvperchangeinperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cvendofperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_benchmark As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_multofbenchmark As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_kpiweighting As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

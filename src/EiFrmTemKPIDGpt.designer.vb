@@ -1,0 +1,508 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EiFrmTemKPIDGpt
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle9 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EiFrmTemKPIDGpt))
+        Me.Pan_Ai = New System.Windows.Forms.Panel
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.lbl_usage = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label89 = New System.Windows.Forms.Label
+        Me.DGV_Results = New System.Windows.Forms.DataGridView
+        Me.tsf_per = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.per_status = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.per_yearqtr = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_gpinperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_turnoverinperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_gpperturnoverinperiod = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cumulgp = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cumulturnover = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cumulgpperturnover = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_cumulgpturnoverratio = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_benchmark = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_multofbenchmark = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ad_kpiweighting = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Bindingsource_Ad = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Menu_Main = New System.Windows.Forms.MenuStrip
+        Me.Mnu_Further_Information = New System.Windows.Forms.ToolStripMenuItem
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Pan_Ai.SuspendLayout()
+        CType(Me.DGV_Results, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Bindingsource_Ad, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Menu_Main.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Pan_Ai
+        '
+        Me.Pan_Ai.Controls.Add(Me.Label6)
+        Me.Pan_Ai.Controls.Add(Me.Label7)
+        Me.Pan_Ai.Controls.Add(Me.Label4)
+        Me.Pan_Ai.Controls.Add(Me.Label5)
+        Me.Pan_Ai.Controls.Add(Me.lbl_usage)
+        Me.Pan_Ai.Controls.Add(Me.Label3)
+        Me.Pan_Ai.Controls.Add(Me.Label2)
+        Me.Pan_Ai.Controls.Add(Me.Label11)
+        Me.Pan_Ai.Controls.Add(Me.Label1)
+        Me.Pan_Ai.Location = New System.Drawing.Point(5, 510)
+        Me.Pan_Ai.Name = "Pan_Ai"
+        Me.Pan_Ai.Size = New System.Drawing.Size(978, 157)
+        Me.Pan_Ai.TabIndex = 68
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label6.ForeColor = System.Drawing.Color.Black
+        Me.Label6.Location = New System.Drawing.Point(3, 54)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(12, 15)
+        Me.Label6.TabIndex = 76
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.ForeColor = System.Drawing.Color.Black
+        Me.Label7.Location = New System.Drawing.Point(21, 54)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(674, 13)
+        Me.Label7.TabIndex = 75
+        Me.Label7.Text = "The multiple of the benchmark is the gross profit to turnover ratio as a multiple" & _
+            " of the position at the end of period 4"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label4.ForeColor = System.Drawing.Color.Black
+        Me.Label4.Location = New System.Drawing.Point(3, 37)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(12, 15)
+        Me.Label4.TabIndex = 74
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.ForeColor = System.Drawing.Color.Black
+        Me.Label5.Location = New System.Drawing.Point(21, 37)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(721, 13)
+        Me.Label5.TabIndex = 73
+        Me.Label5.Text = "The position at the end of the history (period 4) is used as the benchmark for ca" & _
+            "lculating the kpi values for period 5 onwards"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lbl_usage
+        '
+        Me.lbl_usage.ForeColor = System.Drawing.Color.Black
+        Me.lbl_usage.Location = New System.Drawing.Point(3, 99)
+        Me.lbl_usage.Name = "lbl_usage"
+        Me.lbl_usage.Size = New System.Drawing.Size(968, 52)
+        Me.lbl_usage.TabIndex = 72
+        Me.lbl_usage.Text = "How to use."
+        Me.lbl_usage.UseMnemonic = False
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.Location = New System.Drawing.Point(3, 81)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(250, 15)
+        Me.Label3.TabIndex = 71
+        Me.Label3.Text = "IMPROVING JOB PROFITABILITY"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.Label2.ForeColor = System.Drawing.Color.Black
+        Me.Label2.Location = New System.Drawing.Point(3, 20)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(12, 15)
+        Me.Label2.TabIndex = 70
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.ForeColor = System.Drawing.Color.Black
+        Me.Label11.Location = New System.Drawing.Point(21, 20)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(546, 13)
+        Me.Label11.TabIndex = 69
+        Me.Label11.Text = "Gross profit to turnover ratio = (cumulative gross profit to date / cumulative tu" & _
+            "rnover to date)"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.Location = New System.Drawing.Point(3, 1)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(173, 15)
+        Me.Label1.TabIndex = 66
+        Me.Label1.Text = "TERMINOLOGY"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label89
+        '
+        Me.Label89.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label89.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label89.ForeColor = System.Drawing.Color.White
+        Me.Label89.Location = New System.Drawing.Point(196, 4)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(240, 15)
+        Me.Label89.TabIndex = 126
+        Me.Label89.Text = "Jobs progressed"
+        Me.Label89.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'DGV_Results
+        '
+        Me.DGV_Results.AllowUserToAddRows = False
+        Me.DGV_Results.AllowUserToDeleteRows = False
+        Me.DGV_Results.AllowUserToResizeColumns = False
+        Me.DGV_Results.AllowUserToResizeRows = False
+        Me.DGV_Results.AutoGenerateColumns = False
+        Me.DGV_Results.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(210, Byte), Integer))
+        Me.DGV_Results.BorderStyle = System.Windows.Forms.BorderStyle.None
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DGV_Results.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.DGV_Results.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DGV_Results.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tsf_per, Me.per_status, Me.per_yearqtr, Me.ad_gpinperiod, Me.ad_turnoverinperiod, Me.ad_gpperturnoverinperiod, Me.ad_cumulgp, Me.ad_cumulturnover, Me.ad_cumulgpperturnover, Me.ad_cumulgpturnoverratio, Me.ad_benchmark, Me.ad_multofbenchmark, Me.ad_kpiweighting})
+        Me.DGV_Results.DataSource = Me.Bindingsource_Ad
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DGV_Results.DefaultCellStyle = DataGridViewCellStyle2
+        Me.DGV_Results.GridColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(210, Byte), Integer))
+        Me.DGV_Results.Location = New System.Drawing.Point(5, 67)
+        Me.DGV_Results.MultiSelect = False
+        Me.DGV_Results.Name = "DGV_Results"
+        Me.DGV_Results.ReadOnly = True
+        Me.DGV_Results.RowHeadersVisible = False
+        Me.DGV_Results.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.DGV_Results.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.DGV_Results.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DGV_Results.Size = New System.Drawing.Size(871, 433)
+        Me.DGV_Results.TabIndex = 125
+        '
+        'tsf_per
+        '
+        Me.tsf_per.DataPropertyName = "tsf_per"
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.tsf_per.DefaultCellStyle = DataGridViewCellStyle4
+        Me.tsf_per.HeaderText = "Per"
+        Me.tsf_per.Name = "tsf_per"
+        Me.tsf_per.ReadOnly = True
+        Me.tsf_per.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.tsf_per.Width = 30
+        '
+        'per_status
+        '
+        Me.per_status.DataPropertyName = "per_status"
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.per_status.DefaultCellStyle = DataGridViewCellStyle5
+        Me.per_status.HeaderText = "Status"
+        Me.per_status.Name = "per_status"
+        Me.per_status.ReadOnly = True
+        Me.per_status.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.per_status.Width = 80
+        '
+        'per_yearqtr
+        '
+        Me.per_yearqtr.DataPropertyName = "per_yearqtr"
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.per_yearqtr.DefaultCellStyle = DataGridViewCellStyle6
+        Me.per_yearqtr.HeaderText = "Year/qtr"
+        Me.per_yearqtr.Name = "per_yearqtr"
+        Me.per_yearqtr.ReadOnly = True
+        Me.per_yearqtr.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.per_yearqtr.Width = 70
+        '
+        'ad_gpinperiod
+        '
+        Me.ad_gpinperiod.DataPropertyName = "ad_gpinperiod"
+        DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_gpinperiod.DefaultCellStyle = DataGridViewCellStyle7
+        Me.ad_gpinperiod.HeaderText = "Gross profit in period"
+        Me.ad_gpinperiod.Name = "ad_gpinperiod"
+        Me.ad_gpinperiod.ReadOnly = True
+        Me.ad_gpinperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_gpinperiod.Width = 75
+        '
+        'ad_turnoverinperiod
+        '
+        Me.ad_turnoverinperiod.DataPropertyName = "ad_turnoverinperiod"
+        DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_turnoverinperiod.DefaultCellStyle = DataGridViewCellStyle8
+        Me.ad_turnoverinperiod.HeaderText = "Turnover in the period"
+        Me.ad_turnoverinperiod.Name = "ad_turnoverinperiod"
+        Me.ad_turnoverinperiod.ReadOnly = True
+        Me.ad_turnoverinperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_turnoverinperiod.Width = 75
+        '
+        'ad_gpperturnoverinperiod
+        '
+        Me.ad_gpperturnoverinperiod.DataPropertyName = "ad_gpperturnoverinperiod"
+        DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_gpperturnoverinperiod.DefaultCellStyle = DataGridViewCellStyle9
+        Me.ad_gpperturnoverinperiod.HeaderText = "Gross profit % of turnover"
+        Me.ad_gpperturnoverinperiod.Name = "ad_gpperturnoverinperiod"
+        Me.ad_gpperturnoverinperiod.ReadOnly = True
+        Me.ad_gpperturnoverinperiod.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_gpperturnoverinperiod.Width = 75
+        '
+        'ad_cumulgp
+        '
+        Me.ad_cumulgp.DataPropertyName = "ad_cumulgp"
+        DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cumulgp.DefaultCellStyle = DataGridViewCellStyle10
+        Me.ad_cumulgp.HeaderText = "Cumulative gross profit"
+        Me.ad_cumulgp.Name = "ad_cumulgp"
+        Me.ad_cumulgp.ReadOnly = True
+        Me.ad_cumulgp.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cumulgp.Width = 75
+        '
+        'ad_cumulturnover
+        '
+        Me.ad_cumulturnover.DataPropertyName = "ad_cumulturnover"
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cumulturnover.DefaultCellStyle = DataGridViewCellStyle11
+        Me.ad_cumulturnover.HeaderText = "Cumulative turnover to date"
+        Me.ad_cumulturnover.Name = "ad_cumulturnover"
+        Me.ad_cumulturnover.ReadOnly = True
+        Me.ad_cumulturnover.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cumulturnover.Width = 75
+        '
+        'ad_cumulgpperturnover
+        '
+        Me.ad_cumulgpperturnover.DataPropertyName = "ad_cumulgpperturnover"
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cumulgpperturnover.DefaultCellStyle = DataGridViewCellStyle3
+        Me.ad_cumulgpperturnover.HeaderText = "Gross profit % of turnover"
+        Me.ad_cumulgpperturnover.Name = "ad_cumulgpperturnover"
+        Me.ad_cumulgpperturnover.ReadOnly = True
+        Me.ad_cumulgpperturnover.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cumulgpperturnover.Width = 75
+        '
+        'ad_cumulgpturnoverratio
+        '
+        Me.ad_cumulgpturnoverratio.DataPropertyName = "ad_cumulgpturnoverratio"
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_cumulgpturnoverratio.DefaultCellStyle = DataGridViewCellStyle12
+        Me.ad_cumulgpturnoverratio.HeaderText = "Gross profit to turnover ratio"
+        Me.ad_cumulgpturnoverratio.Name = "ad_cumulgpturnoverratio"
+        Me.ad_cumulgpturnoverratio.ReadOnly = True
+        Me.ad_cumulgpturnoverratio.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_cumulgpturnoverratio.Width = 75
+        '
+        'ad_benchmark
+        '
+        Me.ad_benchmark.DataPropertyName = "ad_benchmark"
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.ad_benchmark.DefaultCellStyle = DataGridViewCellStyle13
+        Me.ad_benchmark.HeaderText = "Bench mark"
+        Me.ad_benchmark.Name = "ad_benchmark"
+        Me.ad_benchmark.ReadOnly = True
+        Me.ad_benchmark.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_benchmark.Width = 45
+        '
+        'ad_multofbenchmark
+        '
+        Me.ad_multofbenchmark.DataPropertyName = "ad_multofbenchmark"
+        DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_multofbenchmark.DefaultCellStyle = DataGridViewCellStyle14
+        Me.ad_multofbenchmark.HeaderText = "Multiple of the b/mark"
+        Me.ad_multofbenchmark.Name = "ad_multofbenchmark"
+        Me.ad_multofbenchmark.ReadOnly = True
+        Me.ad_multofbenchmark.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_multofbenchmark.Width = 55
+        '
+        'ad_kpiweighting
+        '
+        Me.ad_kpiweighting.DataPropertyName = "ad_kpiweighting"
+        DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.ad_kpiweighting.DefaultCellStyle = DataGridViewCellStyle15
+        Me.ad_kpiweighting.HeaderText = "KPI"
+        Me.ad_kpiweighting.Name = "ad_kpiweighting"
+        Me.ad_kpiweighting.ReadOnly = True
+        Me.ad_kpiweighting.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ad_kpiweighting.Width = 45
+        '
+        'Bindingsource_Ad
+        '
+        Me.Bindingsource_Ad.AllowNew = False
+        Me.Bindingsource_Ad.Sort = ""
+        '
+        'Menu_Main
+        '
+        Me.Menu_Main.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Menu_Main.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Further_Information})
+        Me.Menu_Main.Location = New System.Drawing.Point(0, 0)
+        Me.Menu_Main.Name = "Menu_Main"
+        Me.Menu_Main.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
+        Me.Menu_Main.Size = New System.Drawing.Size(991, 24)
+        Me.Menu_Main.TabIndex = 127
+        Me.Menu_Main.Text = "MenuStrip1"
+        '
+        'Mnu_Further_Information
+        '
+        Me.Mnu_Further_Information.Name = "Mnu_Further_Information"
+        Me.Mnu_Further_Information.Size = New System.Drawing.Size(129, 20)
+        Me.Mnu_Further_Information.Text = "Further information"
+        '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label16.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.ForeColor = System.Drawing.Color.White
+        Me.Label16.Location = New System.Drawing.Point(186, 50)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(224, 15)
+        Me.Label16.TabIndex = 129
+        Me.Label16.Text = "In the period"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label10
+        '
+        Me.Label10.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label10.Location = New System.Drawing.Point(5, 24)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(871, 20)
+        Me.Label10.TabIndex = 128
+        Me.Label10.Text = "The ratio of gross profit to turnover across all jobs progressed; a measure of ho" & _
+            "w profitable the company’s jobs have been."
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.FromArgb(CType(CType(103, Byte), Integer), CType(CType(143, Byte), Integer), CType(CType(209, Byte), Integer))
+        Me.Label8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.ForeColor = System.Drawing.Color.White
+        Me.Label8.Location = New System.Drawing.Point(411, 50)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(300, 15)
+        Me.Label8.TabIndex = 130
+        Me.Label8.Text = "To date"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'EiFrmTemKPIDGpt
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(991, 673)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Menu_Main)
+        Me.Controls.Add(Me.Label89)
+        Me.Controls.Add(Me.DGV_Results)
+        Me.Controls.Add(Me.Pan_Ai)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.Black
+        Me.Icon = CType(ComponentResourceManager.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Location = New System.Drawing.Point(5, 5)
+        Me.Name = "EiFrmTemKPIDGpt"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "How the Gross Profit to Turnover KPI has been calculated"
+        Me.Pan_Ai.ResumeLayout(False)
+        Me.Pan_Ai.PerformLayout()
+        CType(Me.DGV_Results, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Bindingsource_Ad, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Menu_Main.ResumeLayout(False)
+        Me.Menu_Main.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Pan_Ai As System.Windows.Forms.Panel
+    Friend WithEvents lbl_usage As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Bindingsource_Ad As System.Windows.Forms.BindingSource
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents DGV_Results As System.Windows.Forms.DataGridView
+    Friend WithEvents Menu_Main As System.Windows.Forms.MenuStrip
+    Friend WithEvents Mnu_Further_Information As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents tsf_per As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents per_status As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents per_yearqtr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_gpinperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_turnoverinperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_gpperturnoverinperiod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cumulgp As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cumulturnover As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cumulgpperturnover As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_cumulgpturnoverratio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_benchmark As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_multofbenchmark As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ad_kpiweighting As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,828 @@
+Imports System.Data.OleDb
+Imports System.IO
+''' <summary>
+''' Tools window with three modes: reset decisions, export entered decisions to .txt, and export
+''' information to .csv. Only the panel for the current mode is shown.
+''' </summary>
+Public Class EiFrmTemTools
+    '   mode    mode_string                 selected from mnu_... control
+    '   1       RESET_DECISIONS		        mnu_Making_Decisions
+    '	2       EXPORT_DECISIONS	        mnu_Making_Decisions
+    '	3       EXPORT_INFORMATION	        mnu_Making_Decisions
+    '  
+    Private m_mode As Integer
+    ''' <summary>
+    ''' Load reads the mode string set before the form opens. Any other string leaves m_mode at 0
+    ''' and every panel hidden, because all three panels start invisible.
+    ''' </summary>
+    Private Sub EiFrmTemTools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Select Case EiModSubsPm.g_mode_string(1, 1)
+            Case "RESET_DECISIONS"                  '  mode 1                      
+                m_mode = 1
+                Me.Text = "Reset Decisions"
+                Pan_Reset_Decisions.Visible = True
+            Case "EXPORT_DECISIONS"                 '  mode 2
+                m_mode = 2
+                Me.Text = "Export Decisions"
+                ' This label shows the prefix that the export handler later rebuilds from the same
+                ' globals, so what is shown matches the file written. With folder C:\sim, compid
+                ' X1 and filename t3p5_decisions_entered, the file is
+                ' C:\sim\X1_t3p5_decisions_entered.txt.
+                lbl_ed_path.Text = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_"
+                ' Default name with no blanks, so it passes the filename check, e.g. team 3,
+                ' period 5 gives t3p5_decisions_entered.
+                txt_ed_filename.Text = "t" & EiModSubsPm.g_tem_num & "p" & EiModSubsPm.TeamCpc & "_decisions_entered"
+                Pan_Export_Decisions.Visible = True
+            Case "EXPORT_INFORMATION"               '  mode 3
+                m_mode = 3
+                Me.Text = "Export Information"
+                lbl_ei_path.Text = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_"
+                Pan_Export_Information.Visible = True
+        End Select
+
+    End Sub
+    ''' <summary>
+    ''' This runs on every Me.Close in the handlers as well as on a user close, so the Making
+    ''' Decisions menu item is always re-enabled and g_dec_per is always cleared.
+    ''' </summary>
+    Private Sub EiFrmTemTools_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        EiModSubsPm.g_dec_per = 0
+        EiFrmTemMnu.Mnu_Making_Decisions.Enabled = True
+    End Sub
+    Private Sub Btn_Reset_Decisions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Reset_Decisions.Click
+        ' Elements 0 to 5. Element 0 is unused so that 1 to 5 follow the order of the
+        ' Reset_Decisions arguments: financial, overhead, procurement, project managers, labour.
+        Dim reset_decision(5) As Boolean
+        Dim decision_string As String
+
+        If Chk_Rd_Fin.Checked = False And
+           Chk_Rd_Ovh.Checked = False And
+           Chk_Rd_Pro.Checked = False And
+           Chk_Rd_Jobpm.Checked = False And
+           Chk_Rd_Joblab.Checked = False Then
+            ' With nothing ticked the form stays open so the user can tick a box and try again.
+            decision_string = "You have not indicated which decisions you wish to reset"
+            MsgBox(decision_string, vbInformation, "Resetting Decisions")
+        Else
+            decision_string = "Are you sure you want to reset the decisions for period " & EiModSubsPm.TeamCpc
+            ' vbDefaultButton2 makes No the default, so pressing Enter does not reset anything.
+            If MsgBox(decision_string, vbQuestion + vbYesNo + vbDefaultButton2, "Confirmation") = vbYes Then
+                If Chk_Rd_Fin.Checked = True Then
+                    reset_decision(1) = True
+                End If
+                If Chk_Rd_Ovh.Checked = True Then
+                    reset_decision(2) = True
+                End If
+                If Chk_Rd_Pro.Checked = True Then
+                    reset_decision(3) = True
+                End If
+                If Chk_Rd_Jobpm.Checked = True Then
+                    reset_decision(4) = True
+                End If
+                If Chk_Rd_Joblab.Checked = True Then
+                    reset_decision(5) = True
+                End If
+                EiModSubsShared.Reset_Decisions(EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc,
+                       reset_decision(1), reset_decision(2), reset_decision(3), reset_decision(4), reset_decision(5))
+                MsgBox("Reset complete", vbInformation, "Resetting Decisions")
+            End If
+            ' The form closes whether the user answered Yes or No.
+            Me.Close()
+        End If
+
+    End Sub
+
+    Private Sub Btn_Export_Decisions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Export_Decisions.Click
+        Dim outvalue As Single
+        Dim instring As String
+        Dim ps As DataSet = New DataSet()
+        Dim ocb_dr As OleDbDataAdapter
+        Dim tdg_dr As OleDbDataAdapter
+        Dim tdi_dr As OleDbDataAdapter
+        Dim tdip_dr As OleDbDataAdapter
+        Dim tdo_dr As OleDbDataAdapter
+        Dim tdoh_dr As OleDbDataAdapter
+        Dim tds_dr As OleDbDataAdapter
+        Dim tdp_dr As OleDbDataAdapter
+        Dim tdr_dr As OleDbDataAdapter
+        Dim ftile As StreamWriter
+        Dim tdg_row As DataRow
+        Dim tdi_row As DataRow
+        Dim tdoh_row As DataRow
+        Dim tds_row As DataRow
+        Dim tdp_row As DataRow
+        Dim teams_decisions_procurement_bid As Boolean
+        Dim risk_row As DataRow
+        Dim arisk As DataRow
+        Dim risks_required() As DataRow
+        Dim risks_apply() As DataRow
+        Dim tdip_row As DataRow
+        Dim tdo_row As DataRow
+        Dim ftilestring As String
+
+        If txt_ed_filename.Text = "" Then
+            instring = "You must enter an export filename"
+            MsgBox(instring, vbCritical, "Exporting Decisions")
+        ElseIf InStr(txt_ed_filename.Text, " ", 0) Then
+            instring = "The export filename cannot contain any blanks"
+            MsgBox(instring, vbCritical, "Exporting Decisions")
+        Else
+
+            ' Every table the sections need is loaded into one DataSet up front, each named after
+            ' its source. Each section only formats rows that are already loaded.
+            Try
+                instring = "Select * from jobs_on_offer_risks"
+                ocb_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                ocb_dr.Fill(ps, "jobs_on_offer_risks")
+                ' general
+                instring = "Select * from teams_decisions_general " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdg_per = " & EiModSubsPm.TeamCpc
+                tdg_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdg_dr.Fill(ps, "teams_decisions_general")
+                ' Both the financial and the labour sections read from this first general row. The
+                ' query must return a row for this team and period.
+                tdg_row = ps.Tables("teams_decisions_general").Rows(0)
+                ' investments
+                instring = "select * from teams_decisions_investments " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdi_per = " & EiModSubsPm.TeamCpc & " order by tdi_name"
+                tdi_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdi_dr.Fill(ps, "teams_decisions_investments")
+                ' overheads 
+                instring = "select * from teams_decisions_overheads " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdoh_per = " & EiModSubsPm.TeamCpc & " order by tdoh_ohno"
+                tdoh_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdoh_dr.Fill(ps, "teams_decisions_overheads")
+                ' Sectors
+                instring = "Select * from teams_decisions_sectors " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tds_per = " & EiModSubsPm.TeamCpc & " order by tds_sect"
+                tds_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tds_dr.Fill(ps, "teams_decisions_sectors")
+                ' procurement
+                instring = "Select * from teams_decisions_procurement " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdp_per = " & EiModSubsPm.TeamCpc & " order by joo_jobnum"
+                tdp_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdp_dr.Fill(ps, "teams_decisions_procurement")
+                ' risks
+                instring = "Select * from teams_decisions_risks " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdr_per = " & EiModSubsPm.TeamCpc
+                tdr_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdr_dr.Fill(ps, "teams_decisions_risks")
+                ' pms
+                instring = "select * from teams_decisions_idle_project_manager_pool " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdip_per = " & EiModSubsPm.TeamCpc & " and not tdip_start"
+                tdip_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdip_dr.Fill(ps, "teams_decisions_idle_project_manager_pool")
+                ' ongoing jobs
+                instring = "select * from teams_decisions_ongoing_jobs " & "where tem_num = " & EiModSubsPm.g_tem_num & " " & "and tdo_per = " & EiModSubsPm.TeamCpc & " order by joo_jobnum"
+                tdo_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                tdo_dr.Fill(ps, "teams_decisions_ongoing_jobs")
+            Catch ex As Exception
+                instring = "Failed filling of the datastore in EiFrmTemTools/Btn_Export_Decisions_Click due to :-" &
+                            EiModSubsPm.g_crlf_twice & ex.Message
+                MsgBox(instring)
+                Me.Close()
+            End Try
+
+            ' Same folder and prefix as lbl_ed_path. Any existing file of that name is deleted, so
+            ' the export never adds to an earlier file.
+            ftilestring = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_" & txt_ed_filename.Text & ".txt"
+            If File.Exists(ftilestring) Then
+                File.Delete(ftilestring)
+            End If
+            ftile = New StreamWriter(ftilestring)
+
+            ' The team and period header is always written. If no box is ticked, the file holds
+            ' only this header.
+            ftile.Write("Team: " & EiModSubsPm.g_tem_num)
+            ftile.WriteLine()
+            ftile.Write("Decisions entered for period: " & EiModSubsPm.TeamCpc)
+            ftile.WriteLine()
+            ftile.WriteLine()
+            ftile.WriteLine()
+
+            If Chk_Ed_Fin.Checked = True Then
+                ftile.Write("FINANCIAL DECISIONS")
+                ftile.WriteLine()
+                ftile.WriteLine()
+                ' "###,##0" gives thousands separators and no decimals, e.g. 1234567.6 becomes
+                ' 1,234,568.
+                ftile.Write("Dividend paid to shareholders: " & Format(tdg_row("tdg_divpaid"), "###,##0"))
+                ftile.WriteLine()
+                ftile.WriteLine()
+                ftile.Write("Increase capital base by: " & Format(tdg_row("tdg_inccapbse"), "###,##0"))
+                ftile.WriteLine()
+                ftile.Write("Reduce capital base by: " & Format(tdg_row("tdg_redcapbse"), "###,##0"))
+                ftile.WriteLine()
+                ftile.WriteLine()
+                For Each tdi_row In ps.Tables("teams_decisions_investments").Rows
+                    ' Required value = initial + increase - reduce, e.g. 100,000 + 20,000 - 5,000
+                    ' = 115,000.
+                    outvalue = tdi_row("tdi_initialvalue") + tdi_row("tdi_incinvest") - tdi_row("tdi_redinvest")
+                    ' An investment is left out only when both the initial and the required value
+                    ' are zero. Initial 0 with increase 10,000 and reduce 10,000 is skipped.
+                    ' Initial 0 with increase 5,000 is written.
+                    If Not (tdi_row("tdi_initialvalue") = 0 And outvalue = 0) Then
+                        ftile.Write("Investment in: " & tdi_row("tdi_name"))
+                        ftile.WriteLine()
+                        ftile.Write("Initial value: " & Format(tdi_row("tdi_initialvalue"), "###,##0"))
+                        ftile.WriteLine()
+                        ftile.Write("Increase by: " & Format(tdi_row("tdi_incinvest"), "###,##0"))
+                        ftile.WriteLine()
+                        ftile.Write("Reduce by: " & Format(tdi_row("tdi_redinvest"), "###,##0"))
+                        ftile.WriteLine()
+                        ftile.Write("Required value: " & Format(outvalue, "###,##0"))
+                        ftile.WriteLine()
+                        ftile.WriteLine()
+                    End If
+                Next
+                ftile.WriteLine()
+            End If
+
+            If Chk_Ed_Ovh.Checked Then
+                ftile.Write("OVERHEAD DECISIONS")
+                ftile.WriteLine()
+                ftile.WriteLine()
+                For Each tdoh_row In ps.Tables("teams_decisions_overheads").Rows
+                    ftile.Write(tdoh_row("tdoh_desc") & " Department")
+                    ftile.WriteLine()
+                    ftile.Write("Company staff: " & tdoh_row("tdoh_reqcompnumstaff"))
+                    ftile.WriteLine()
+                    ftile.Write("Agency staff: " & tdoh_row("tdoh_reqagennumstaff"))
+                    ftile.WriteLine()
+                    ftile.WriteLine()
+                Next
+                For Each tds_row In ps.Tables("teams_decisions_sectors").Rows
+                    ftile.Write("Marketing sector requirement: " & tds_row("tds_desc"))
+                    ftile.WriteLine()
+                    ' Whole percent, e.g. 35 becomes "35 %".
+                    ftile.Write("Effort directed: " & Format(tds_row("tds_reqmaohsplit"), "##0") & " %")
+                    ftile.WriteLine()
+                    ftile.Write("Country preference: " & tds_row("tds_reqcountrypreference"))
+                    ftile.WriteLine()
+                    ftile.Write("Job size preference: " & tds_row("tds_reqjobsizepreference"))
+                    ftile.WriteLine()
+                    ftile.WriteLine()
+                Next
+                ftile.WriteLine()
+            End If
+
+            If Chk_Ed_Pro.Checked Then
+
+                ' bid section started
+
+                ftile.Write("PROCUREMENT DECISIONS")
+                ftile.WriteLine()
+                ftile.WriteLine()
+                teams_decisions_procurement_bid = True
+
+                ' if there are no tdp records then no action is required
+
+                If ps.Tables("teams_decisions_procurement").Rows.Count = 0 Then
+                    teams_decisions_procurement_bid = False
+                    ftile.Write("No procurement decisions required")
+                Else
+
+                    ' the loop will process each job in turn if more than 1 job is on offer...
+
+                    For Each tdp_row In ps.Tables("teams_decisions_procurement").Rows
+
+                        ftile.Write("Job: " & tdp_row("joo_jobnum"))
+                        ftile.WriteLine()
+
+                        ' no bid submitted on this job:details provided
+
+                        If Not tdp_row("tdp_submitted") Then
+                            ftile.Write("Bid: No")
+                            ftile.WriteLine()
+
+                            ' bid is submitted on this job: get the data
+
+                        Else
+                            ftile.Write("Bid: Yes")
+                            ftile.WriteLine()
+
+                            ' if DB job then we need to output the required design consultant before the oncost - so place outside
+                            ' of the risks loop
+
+                            If tdp_row("joo_type") = "DB" Then
+                                ftile.Write("Design consultant allocated: " & tdp_row("tdp_reqcodname"))
+                                ftile.WriteLine()
+                            End If
+
+                            ftile.Write(" Oncost: " & Format(tdp_row("tdp_oncost"), "###,##0"))
+                            ftile.WriteLine()
+                            ftile.Write("  Oncost breakdown")
+                            ftile.WriteLine()
+                            ftile.Write("   Project manager costs: " & Format(tdp_row("tdp_oncostprjman"), "###,##0"))
+                            ftile.WriteLine()
+                            ftile.Write("   Risk contingency: ")
+                            ftile.WriteLine()
+
+                            ' Job numbers are numeric, so they go into the Select filter without
+                            ' quotes. Risks are listed in joor_num order.
+                            instring = "joo_jobnum = " & tdp_row("joo_jobnum")
+                            risks_required = ps.Tables("teams_decisions_risks").Select(instring, "joor_num asc")
+                            For Each arisk In risks_required
+                                instring = "joo_jobnum = " & arisk("joo_jobnum") & " and " &
+                                        "joor_num = " & arisk("joor_num")
+                                risks_apply = ps.Tables("teams_decisions_risks").Select(instring, "joor_num")
+                                risk_row = risks_apply(0)
+                                ftile.Write("    For " & "'" & Format(risk_row("joor_desc"), "") & "'" & ": " & Format(arisk("tdr_contingency"), "###,##0"))
+                                ftile.WriteLine()
+                            Next
+
+                            ' One decimal place, e.g. 12.5 becomes "12.5 %".
+                            ftile.Write(" Markup: " & Format(tdp_row("tdp_markup"), "###,##0.0") & " %")
+                            ftile.WriteLine()
+                            ftile.Write(" Bid submitted: " & Format(tdp_row("tdp_bid"), "###,##0"))
+                            ftile.WriteLine()
+
+                        End If
+                        ftile.WriteLine()
+
+                        ' end of loop through tdp rows
+
+                    Next
+
+                End If
+
+                ftile.WriteLine()
+
+            End If
+
+            If Chk_Ed_Jobpm.Checked Then
+
+                ftile.Write("JOB PROGRESSION DECISIONS (PROJECT MANAGERS)")
+                ftile.WriteLine()
+                ftile.WriteLine()
+
+                ' idle project manager pool entries, then ongoing jobs
+
+                ftile.Write("Idle Project Manager Pool Requirements")
+                ftile.WriteLine()
+                For Each tdip_row In ps.Tables("teams_decisions_idle_project_manager_pool").Rows
+                    ftile.Write("Project manager: " & tdip_row("tdip_prdname"))
+                    ftile.WriteLine()
+                Next
+                ftile.WriteLine()
+                ftile.Write("Job Requirements")
+                ftile.WriteLine()
+                ftile.WriteLine()
+
+                ' ongoing records sorted by joo_jobnum
+
+                For Each tdo_row In ps.Tables("teams_decisions_ongoing_jobs").Rows
+                    ftile.Write("Job: " & tdo_row("joo_jobnum"))
+                    ftile.WriteLine()
+                    ftile.Write("Project manager: " & tdo_row("tdo_reqprdname"))
+                    ftile.WriteLine()
+                    ftile.Write("Bonus: " & tdo_row("tdo_prjmanbonus") & " %")
+                    ftile.WriteLine()
+                    ftile.WriteLine()
+                Next
+                ftile.WriteLine()
+
+            End If
+
+            If Chk_Ed_Joblab.Checked Then
+
+                ftile.Write("JOB PROGRESSION DECISIONS (LABOUR)")
+                ftile.WriteLine()
+                ftile.WriteLine()
+                ' general
+                ftile.Write("Idle Labour Pool")
+                ftile.WriteLine()
+                ' Taken from the same general row used by the financial section.
+                ftile.Write("Number of men to layoff at the start of the period: " & tdg_row("tdg_ilpayoff"))
+                ftile.WriteLine()
+                ftile.WriteLine()
+                ftile.Write("Job Requirements")
+                ftile.WriteLine()
+
+                For Each tdo_row In ps.Tables("teams_decisions_ongoing_jobs").Rows
+
+                    ftile.Write("Job: " & tdo_row("joo_jobnum"))
+                    ftile.WriteLine()
+                    ftile.Write(" [OWN] labour transfers from the ILP: " & tdo_row("tdo_ownlabti"))
+                    ftile.WriteLine()
+                    ftile.Write(" [OWN] New recruits: " & tdo_row("tdo_ownlabnew"))
+                    ftile.WriteLine()
+                    ftile.Write(" [OWN] labour transfers to the ILP: " & tdo_row("tdo_ownlabto"))
+                    ftile.WriteLine()
+                    ftile.Write(" [OWN] labour paid off: " & tdo_row("tdo_ownlabpay"))
+                    ftile.WriteLine()
+                    ftile.Write(" [SUB] Subcontract labour taken on: " & tdo_row("tdo_sublabadd"))
+                    ftile.WriteLine()
+                    ftile.Write(" [SUB] Subcontract labour paid off: " & tdo_row("tdo_sublabrel"))
+                    ftile.WriteLine()
+                    ftile.WriteLine()
+
+                Next
+
+                ftile.WriteLine()
+            End If
+            ' The file is closed before the message, so it is complete when the user opens it.
+            ftile.Close()
+            instring = "The selected decisions have been exported to :-" & EiModSubsPm.g_crlf_single &
+                               ftilestring &
+                               EiModSubsPm.g_crlf_twice &
+                               "VERY IMPORTANT" &
+                               EiModSubsPm.g_crlf_single &
+                               "The exported text file should NOT be used for submitting decisions to the competition controller." &
+                               EiModSubsPm.g_crlf_twice &
+                               "To submit decisions for processing you need to send your complete company database to the Competition Controller."
+            MsgBox(instring, vbInformation, "Exporting Decisions")
+            Me.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each case must match an item string in Cmb_Ei exactly. DropDownList means only those six
+    ''' items can be chosen.
+    ''' </summary>
+    Private Sub Cmb_Ei_SelectedIndexChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Ei.SelectedIndexChanged
+        Dim default_filename As String
+        Select Case Cmb_Ei.Text
+            Case "Client details"
+                default_filename = "client_details"
+            Case "Rival company details"
+                default_filename = "rival_company_details"
+            Case "Rival company bidding history"
+                default_filename = "rival_company_bidding_history"
+            Case "Project manager details"
+                default_filename = "project_manager_details"
+            Case "Consultant details"
+                default_filename = "consultants_details"
+            Case "Job details (procurement stage)"
+                default_filename = "jobs_being_procured"
+        End Select
+        ' Example: Client details in period 5 gives client_details_beginning_period_5.
+        txt_ei_filename.Text = default_filename & "_beginning_period_" & EiModSubsPm.TeamCpc
+        ' The export-to panel and button stay hidden until a type is chosen, so the export click
+        ' always has a selection.
+        Pan_Ei_Export_To.Visible = True
+        Btn_Export_Information.Visible = True
+    End Sub
+
+    Private Sub Btn_Export_Information_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Export_Information.Click
+        Dim instring As String
+        Dim ps As DataSet = New DataSet
+        Dim temp_data1 As New DataSet
+        Dim clidet_dr As OleDbDataAdapter
+        Dim sp_dr As OleDbDataAdapter
+        Dim pmd_dr As OleDbDataAdapter
+        Dim jobdet_dr As OleDbDataAdapter
+        Dim joop_dr As OleDbDataAdapter
+        Dim risk_dr As OleDbDataAdapter
+        Dim cb_dr As OleDbDataAdapter
+        Dim ftile As StreamWriter
+        Dim selected_string As String
+        Dim ftilestring As String
+        Dim find1 As String
+        Dim clienthistory_row As DataRow
+        Dim clients_row As DataRow
+        Dim clients_selected() As DataRow
+        Dim clients_selected1() As DataRow
+        Dim projects_row As DataRow
+        Dim projects_selected() As DataRow
+        Dim cod_profile_str As String
+        Dim cli_procrelimportant As String
+        Dim company_details_row As DataRow
+        Dim cobids_row As DataRow
+        Dim constants_row As DataRow
+        Dim teams_decisions_procurement_row As DataRow
+        Dim jobs_on_offer_period_details_selected() As DataRow
+        Dim jobs_on_offer_risks_selected() As DataRow
+        Dim jobs_on_offer_risks_row As DataRow
+        Dim jobs_on_offer_period_details_row As DataRow
+        Dim bim As String
+        If txt_ei_filename.Text = "" Then
+            instring = "You must enter an export filename"
+            MsgBox(instring, vbCritical, "Exporting Information")
+        ElseIf InStr(txt_ei_filename.Text, " ", 0) Then
+            instring = "The export filename cannot contain any blanks"
+            MsgBox(instring, vbCritical, "Exporting Information")
+        Else
+            ' The shared tables are loaded whatever type is chosen. Rival and bidding data are
+            ' loaded later, inside their own cases.
+            Try
+                instring = "Select * from clients"
+                clidet_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                clidet_dr.Fill(ps, "clients")
+                instring = "select cod_name, " &
+                       "       cou_id, " &
+                       "       cod_profile " &
+                       "from consultants_details " &
+                       "order by cod_name"
+                pmd_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                pmd_dr.Fill(ps, "consultants_details")
+                ' The table is named teams_decisions_procurement but holds the job_on_offer
+                ' columns plus cou_name. These are the jobs that have a procurement record for
+                ' this team and period, ordered by job number.
+                instring = "select joo.*, " &
+                            "       cou.cou_name " &
+                            "from teams_decisions_procurement as tdp," &
+                            "jobs_on_offer as joo," &
+                            "countrys as cou " &
+                            "where tdp.tem_num = " & EiModSubsPm.g_tem_num & " " &
+                            "and tdp.tdp_per = " & EiModSubsPm.TeamCpc & " " &
+                            "and joo.joo_jobnum = tdp.joo_jobnum " &
+                            "and cou.cou_id = joo.cou_id " &
+                            "order by tdp.joo_jobnum"
+                jobdet_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                jobdet_dr.Fill(ps, "teams_decisions_procurement")
+                instring = "select * from jobs_on_offer_period_details " &
+                            "order by joop_per"
+                joop_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                joop_dr.Fill(ps, "jobs_on_offer_period_details")
+                instring = "select * from jobs_on_offer_risks " &
+                            "order by joor_num"
+                risk_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                risk_dr.Fill(ps, "jobs_on_offer_risks")
+            Catch ex As Exception
+                MsgBox("failed filling of datastore in EiFrmTemTools/Btn_Export_Information_Click")
+            End Try
+            ' Same prefix as lbl_ei_path with a .csv extension. Any existing file of that name is
+            ' replaced.
+            ftilestring = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_" & txt_ei_filename.Text & ".csv"
+            If File.Exists(ftilestring) Then
+                File.Delete(ftilestring)
+            End If
+            ftile = New StreamWriter(ftilestring)
+            selected_string = Cmb_Ei.Text
+            Select Case selected_string
+                Case "Client details"
+                    ' The loop below reads the clienthistory table that Extract_Client_History
+                    ' places in temp_data1.
+                    Extract_Client_History(temp_data1, EiModSubsPm.g_tem_num, "ALL", EiModSubsPm.g_client_relationship_factor, EiModSubsPm.g_client_relationship_desc)
+                    instring = "Client Name," &
+                                "Base Country," &
+                                "Profile," &
+                                "Client Relationship Important During Procurement," &
+                                "Period Client Relationship Important," &
+                                "Desc Client Relationship Required," &
+                                "Retention %," &
+                                "Penalty % for late completion," &
+                                "Bonus % for early completion," &
+                                "Current Client Relationship"
+                    ftile.Write(instring)
+                    ftile.WriteLine()
+                    ' ad_summary is used as a boolean filter expression, so only client history
+                    ' rows where it is true are exported. Results are sorted by cli_name.
+                    instring = "ad_summary"
+                    clients_selected = temp_data1.Tables("clienthistory").Select(instring, "cli_name asc")
+                    For Each clienthistory_row In clients_selected ' these selection results are in cli_name order
+                        ' Single quotes in the name are doubled so the Select expression stays
+                        ' valid, e.g. St Mary's becomes 'St Mary''s'. Appending "" turns a DBNull
+                        ' name into an empty string.
+                        instring = "cli_name = " & "'" & Replace(clienthistory_row("cli_name") & "", "'", "''") & "'"
+                        clients_selected1 = ps.Tables("clients").Select(instring)
+                        ' The first matching clients row supplies the procurement and contract
+                        ' terms. A clienthistory name must have a matching row in clients.
+                        clients_row = clients_selected1(0)
+
+                        ' Double quotes in the profile are turned into single quotes. The profile
+                        ' is wrapped in double quotes as one CSV field, so an inner double quote
+                        ' would end the field early. Text fields are quoted and numeric fields are
+                        ' written bare.
+                        cod_profile_str = Replace(clients_row("cli_profile"), Chr(34), "'")
+                        cli_procrelimportant = "No"
+                        If clients_row("cli_procrelimportant") Then cli_procrelimportant = "Yes"
+                        instring = Chr(34) & clienthistory_row("cli_name") & Chr(34) & "," & Chr(34) & clienthistory_row("cou_id_cli") & Chr(34) & "," &
+                               Chr(34) & cod_profile_str & Chr(34) & "," &
+                               Chr(34) & cli_procrelimportant & Chr(34) & "," & Chr(34) & clients_row("cli_procrelper") & Chr(34) & "," &
+                               Chr(34) & clients_row("cli_procreldesc") & Chr(34) & "," & "" & clients_row("cli_jobret") & "," & "" & clients_row("cli_jobpen") & "," & "" & clients_row("cli_jobbonus") & "," & Chr(34) & clienthistory_row("cli_reldesc") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                    Next
+
+                Case "Rival company details"
+                    ' The query below filters on cd_selected, so Determine_Rival_Companies must
+                    ' run first to mark the rivals for this team and period. Swapping the two
+                    ' steps would export whatever selection was left from an earlier call.
+                    Determine_Rival_Companies(EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc)
+                    instring = "select cd_name, " &
+                            "       cou_id, " &
+                            "       cd_profile " &
+                            "from company_details " &
+                            "where cd_selected " &
+                            "order by cd_name"
+                    cb_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                    cb_dr.Fill(ps, "company_details")
+
+                    instring = "Rival Name," &
+                               "Base Country," &
+                                "Profile,"
+                    ftile.Write(instring)
+                    ftile.WriteLine()
+                    For Each company_details_row In ps.Tables("company_details").Rows
+                        cod_profile_str = Replace(company_details_row("cd_profile"), Chr(34), "'")
+                        instring = Chr(34) & company_details_row("cd_name") & Chr(34) & "," &
+                                    Chr(34) & company_details_row("cou_id") & Chr(34) & "," &
+                                    Chr(34) & cod_profile_str & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                    Next
+
+                Case "Rival company bidding history"
+                    ' As in the rival details case, cd_selected must be set for this team and
+                    ' period before the bidding history query reads it.
+                    Determine_Rival_Companies(EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc)
+                    ' Bids are limited to periods up to g_tem_last_per and to rivals with
+                    ' cd_selected set. They are sorted by rival, then period, then job, so each
+                    ' rival's history is contiguous.
+                    instring = "select cd.cd_name, " &
+                               "       cd.cou_id, " &
+                               "       cou.cou_name, " &
+                               "       joob.joob_per, " &
+                               "       joob.joo_jobnum, " &
+                               "       joo.joo_sizedesc, " &
+                               "       joo.joo_sectdesc, " &
+                               "       joo.cli_name, " &
+                               "       joob.joob_markup, " &
+                               "       joob.joob_bid " &
+                           "from jobs_on_offer_company_bids as joob, " &
+                               "company_details as cd, " &
+                               "jobs_on_offer as joo, " &
+                               "countrys as cou " &
+                               "where joob.joob_per <= " & EiModSubsPm.g_tem_last_per & " " &
+                               "and cd.cd_num = joob.cd_num " &
+                               "and cd.cd_selected " &
+                               "and joo.joo_jobnum = joob.joo_jobnum " &
+                               "and cou.cou_id = joo.cou_id " &
+                               "order by cd.cd_name, joob.joob_per, joob.joo_jobnum"
+
+                    sp_dr = New OleDbDataAdapter(instring, EiModSubsPm.Connection)
+                    sp_dr.Fill(ps, "jobs_on_offer_company_bids")
+                    instring = "Rival Name," &
+                                "Base Country," &
+                                "Bidding Period," &
+                                "Job Country," &
+                                "Job Number," &
+                               "Job Size," &
+                                "Job Sector," &
+                                "Client," &
+                                "Bid Mark Up," &
+                                "Bid Submitted,"
+                    ftile.Write(instring)
+                    ftile.WriteLine()
+                    For Each cobids_row In ps.Tables("jobs_on_offer_company_bids").Rows
+                        instring = Chr(34) & cobids_row("cd_name") & Chr(34) & "," &
+                                   Chr(34) & cobids_row("cou_id") & Chr(34) & "," & "" & cobids_row("joob_per") & "," &
+                                   Chr(34) & cobids_row("cou_name") & Chr(34) & "," & "" & cobids_row("joo_jobnum") & "," &
+                                   Chr(34) & cobids_row("joo_sizedesc") & Chr(34) & "," &
+                                   Chr(34) & cobids_row("joo_sectdesc") & Chr(34) & "," &
+                                   Chr(34) & cobids_row("cli_name") & Chr(34) & "," & "" & cobids_row("joob_markup") & "," & "" & cobids_row("joob_bid") & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                    Next
+
+                Case "Project manager details"
+                    instring = "Name," &
+                               "Base Country," &
+                               "Age," &
+                               "Qualifications," &
+                               "Salary," &
+                               "Profile"
+                    ftile.Write(instring)
+                    ftile.WriteLine()
+                    Determine_Project_Manager_Availability(temp_data1, EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc, EiModSubsPm.g_list)
+                    ' Project managers whose prd_status_id is "UACLO" are left out. The rest are
+                    ' sorted by prd_name. Extract reads the selprj table that
+                    ' Determine_Project_Manager_Availability places in temp_data1.
+                    instring = "prd_status_id <> '" & "UACLO" & "'"
+                    projects_selected = temp_data1.Tables("selprj").Select(instring, "prd_name")
+                    For Each projects_row In projects_selected
+                        cod_profile_str = Replace(projects_row("prd_profile"), Chr(34), "'")
+                        instring = Chr(34) & projects_row("prd_name") & Chr(34) & "," &
+                                    Chr(34) & projects_row("cou_id") & Chr(34) & "," &
+                                    projects_row("prd_age") & "," &
+                                    Chr(34) & projects_row("prd_qualifications") & Chr(34) & "," &
+                                    Chr(34) & projects_row("prd_salary") & Chr(34) & "," &
+                                    Chr(34) & cod_profile_str & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                    Next
+
+                Case "Consultant details"
+                    instring = "Name," &
+                              "Base Country," &
+                              "Profile"
+                    ftile.Write(instring)
+                    ftile.WriteLine()
+                    For Each constants_row In ps.Tables("consultants_details").Rows
+                        cod_profile_str = Replace(constants_row("cod_profile"), Chr(34), "'")
+                        instring = Chr(34) & constants_row("cod_name") & Chr(34) & "," &
+                                    Chr(34) & constants_row("cou_id") & Chr(34) & "," &
+                                    Chr(34) & cod_profile_str & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                    Next
+                Case "Job details (procurement stage)"
+                    For Each teams_decisions_procurement_row In ps.Tables("teams_decisions_procurement").Rows
+
+                        ' The same filter picks this job's period details, in period order, and
+                        ' its risks, in risk number order.
+                        find1 = "joo_jobnum = " & teams_decisions_procurement_row("joo_jobnum")
+                        jobs_on_offer_period_details_selected = ps.Tables("jobs_on_offer_period_details").Select(find1, "joop_per asc")
+                        jobs_on_offer_risks_selected = ps.Tables("jobs_on_offer_risks").Select(find1, "joor_num asc")
+
+                        ' One block per job. The job number row starts in column 1. Every other
+                        ' row begins with three empty fields, so labels and values line up from
+                        ' column 4 down the block.
+                        instring = Chr(34) & "Job" & Chr(34) & "," &
+                               teams_decisions_procurement_row("joo_jobnum") & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Country" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("cou_name") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Location" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_loc") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Type" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_type") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        ' BIM Model is written as Yes or No from the joo_bimmodelused flag.
+                        bim = "No"
+                        If teams_decisions_procurement_row("joo_bimmodelused") Then bim = "Yes"
+                        instring = ",,," & Chr(34) & "BIM Model" & Chr(34) & "," & Chr(34) & bim & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Approximate value" & Chr(34) & "," & Chr(34) & Format(teams_decisions_procurement_row("joo_approxval"), "###,##0") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Size" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_sizedesc") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Duration" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_dur") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Desc" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_desc") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Sector" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_sectdesc") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        instring = ",,," & Chr(34) & "Client" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("cli_name") & Chr(34) & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        ftile.WriteLine()
+                        instring = ",,," & "ESTIMATED COSTS / PLANNED LABOUR SCHEDULE" & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        ftile.WriteLine()
+                        ' Only DB jobs get the estimated design cost line, shown as a percentage
+                        ' of build cost.
+                        If teams_decisions_procurement_row("joo_type") = "DB" Then
+                            instring = ",,," & Chr(34) & "Estimated design cost (% of build cost)" & Chr(34) & "," & "" & teams_decisions_procurement_row("joo_estdesfee") & " %" & ","
+                            ftile.Write(instring)
+                            ftile.WriteLine()
+                            ftile.WriteLine()
+                        End If
+                        instring = ",,," & "Job period" & "," & "Estimated Build Cost" & ","
+                        instring = instring & "Estimated Site Cost, " & "Planned Labour" & ","
+                        instring = instring & "Cumulative % Complete" & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        For Each jobs_on_offer_period_details_row In jobs_on_offer_period_details_selected
+                            instring = ",,," & jobs_on_offer_period_details_row("joop_per") & "," & "" &
+                                       jobs_on_offer_period_details_row("joop_estbldcost") & "," & "" &
+                                       jobs_on_offer_period_details_row("joop_estsitecost") & "," & "" &
+                                       jobs_on_offer_period_details_row("joop_estlabman") & "," & "" &
+                                       jobs_on_offer_period_details_row("joop_planpercomp") & ","
+                            ftile.Write(instring)
+                            ftile.WriteLine()
+                        Next
+                        ' Four empty fields, not three, so that each total sits under its own
+                        ' column. The job period heading is in column 4, so the build cost total
+                        ' falls under Estimated Build Cost in column 5, then site cost, then
+                        ' planned labour. The cumulative % column is left empty.
+                        instring = ",,,," & "" & teams_decisions_procurement_row("joo_estbldcost") & "," & "" & teams_decisions_procurement_row("joo_estsitecost") & "," & "" & teams_decisions_procurement_row("joo_estlabman") & "," & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        ftile.WriteLine()
+                        instring = ",,," & "RISK REGISTER" & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        ftile.WriteLine()
+                        instring = ",,," & "Risk Description" & "," & "Likelihood Occurs" & "," & "Impact cost" & ", " &
+                                   "Reduction In Cost If BIM Used" & "," & "Expected labour reduction (%)" & ","
+                        ftile.Write(instring)
+                        ftile.WriteLine()
+                        For Each jobs_on_offer_risks_row In jobs_on_offer_risks_selected
+                            bim = "No"
+                            If jobs_on_offer_risks_row("joor_bimredcost") Then bim = "Yes"
+                            instring = ",,," & Chr(34) & jobs_on_offer_risks_row("joor_desc") & Chr(34) & "," & Chr(34) & jobs_on_offer_risks_row("joor_likelihooddesc") & Chr(34) & "," & "" & jobs_on_offer_risks_row("joor_impactcost") & "," & "" & bim & "," & "" & jobs_on_offer_risks_row("joor_jobdelay") & ","
+                            ftile.Write(instring)
+                            ftile.WriteLine()
+                        Next
+                        ftile.WriteLine()
+                        ftile.WriteLine()
+                    Next
+
+            End Select
+            ' Closed before the message so the CSV is complete when it is reported.
+            ftile.Close()
+            instring = "The selected information has been exported to :-" & EiModSubsPm.g_crlf_single &
+                                ftilestring &
+                                EiModSubsPm.g_crlf_twice
+            MsgBox(instring, vbInformation, "Exporting Information")
+            Me.Close()
+        End If        ' file to be exported to has been provided
+    End Sub
+End Class
