@@ -1,4 +1,4 @@
-Partial Public Class BidOverheadForm
+Partial Public Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
 End Class

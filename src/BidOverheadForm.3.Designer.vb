@@ -1,4 +1,4 @@
-Partial Class BidOverheadForm
+Partial Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -1,6 +1,6 @@
 Imports System.Math
 
-Partial Public Class BidOverheadForm
+Partial Public Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

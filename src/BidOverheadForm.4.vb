@@ -1,4 +1,4 @@
-Partial Class BidOverheadForm
+Partial Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
     Private Sub Mnu_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mnu_Help.Click

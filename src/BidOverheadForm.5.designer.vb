@@ -1,4 +1,4 @@
-Partial Class BidOverheadForm
+Partial Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -6,7 +6,7 @@ Partial Class BidOverheadForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BidOverheadForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EiFrmTemAnaMp))
         '
         'lblhist_avgturnover
         '

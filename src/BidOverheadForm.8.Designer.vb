@@ -1,4 +1,4 @@
-Partial Class BidOverheadForm
+Partial Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents lbleyo_perjwdb As System.Windows.Forms.Label

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class BidOverheadForm
+Partial Public Class EiFrmTemAnaMp
     Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer

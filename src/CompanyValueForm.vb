@@ -1,4 +1,4 @@
-Public Class CompanyValueForm
+Public Class EiFrmTemDDCv
    Private Sub CompanyValueForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
       Dim datarow As DataRow

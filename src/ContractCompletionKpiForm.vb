@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Public Class ContractCompletionKpiForm
+Public Class EiFrmTemKPIDCc
 
     Private Sub ContractCompletionKpiForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

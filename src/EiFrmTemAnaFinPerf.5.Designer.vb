@@ -20,10 +20,10 @@ Partial Class EiFrmTemAnaFinPerf
     Friend WithEvents lbl_choice_shr As System.Windows.Forms.Label
     Friend WithEvents lbl_choice_op As System.Windows.Forms.Label
     Friend WithEvents lbl_choice_inv As System.Windows.Forms.Label
-    Friend WithEvents _panelOperating As System.Windows.Forms.Panel
-    Friend WithEvents _panelShareholders As System.Windows.Forms.Panel
+    Friend WithEvents Pan_Op As System.Windows.Forms.Panel
+    Friend WithEvents Pan_Shr As System.Windows.Forms.Panel
     Friend WithEvents Pan_Inv As System.Windows.Forms.Panel
-    Friend WithEvents _panelOperatingAllocation As System.Windows.Forms.Panel
+    Friend WithEvents Pan_Op_Al As System.Windows.Forms.Panel
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label

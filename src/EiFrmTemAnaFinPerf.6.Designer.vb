@@ -11,7 +11,7 @@ Partial Class EiFrmTemAnaFinPerf
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents Label60 As System.Windows.Forms.Label
-    Friend WithEvents _gridOperatingAllocation As System.Windows.Forms.DataGridView
+    Friend WithEvents DGV_Op_Al As System.Windows.Forms.DataGridView
     Friend WithEvents tsf_per_op_al As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents per_status_op_al As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents per_yearqtr_op_al As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -28,7 +28,7 @@ Partial Class EiFrmTemAnaFinPerf
     Friend WithEvents tsf_initcompvalue As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ad_perchgcompvalue As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents tsf_compvalue_op_al As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _listOperating As System.Windows.Forms.ListBox
+    Friend WithEvents LB_Op As System.Windows.Forms.ListBox
     Friend WithEvents Pan_Op_Sum As System.Windows.Forms.Panel
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

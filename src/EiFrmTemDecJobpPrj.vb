@@ -85,7 +85,7 @@ Public Class EiFrmTemDecJobpPrj
             verb = "Completed"
             ' This is the same condition that sets edit mode in Change_Period. It labels the
             ' editable period "Active".
-            If (period = TeamCpc) And Not (g_compstat = enumCompstat.GOING And g_tem_eycomp) Then
+            If (period = TeamCpc) And Not (g_compstat = 2 And g_tem_eycomp) Then
                 verb = "Active"
             End If
             cpcstring = "Period " & CStr(period) & " in the " & text & " (" & verb & ")"
@@ -214,7 +214,7 @@ Public Class EiFrmTemDecJobpPrj
             ' verb below and the menu text in the Load handler, so all three must stay in step.
             m_dec_mode_edit = False
             'determine whether we are in making/reviewing decision mode
-            If (g_dec_per = TeamCpc) And Not (g_compstat = enumCompstat.GOING And g_tem_eycomp) = True Then
+            If (g_dec_per = TeamCpc) And Not (g_compstat = 2 And g_tem_eycomp) = True Then
                 m_dec_mode_edit = True
             End If
 
@@ -225,7 +225,7 @@ Public Class EiFrmTemDecJobpPrj
             Dim perstatus As String = ""
             Call Text_To_Int_Conversion(perstatus, g_dec_per, 1, "PERIOD_STATUS_LONG")
             Dim verb As String = "REVIEWING"
-            If (g_dec_per = TeamCpc) And Not (g_compstat = enumCompstat.GOING And g_tem_eycomp) = True Then
+            If (g_dec_per = TeamCpc) And Not (g_compstat = 2 And g_tem_eycomp) = True Then
                 'can make decisions for period g_dec_per
                 verb = "MAKING"
             End If

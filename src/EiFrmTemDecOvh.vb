@@ -62,7 +62,7 @@ Public Class EiFrmTemDecOvh
             tem_periodx = ""
             Text_To_Int_Conversion(tem_periodx, m_tem_period, 1, "PERIOD_STATUS_LONG")
             cpcx = "Completed"
-            If m_tem_period = TeamCpc And (g_compstat <> e_compstat.terminated Or Not g_tem_eycomp) Then
+            If m_tem_period = TeamCpc And (g_compstat <> 2 Or Not g_tem_eycomp) Then
                 cpcx = "Active"
             End If
             tem_periodx = "Period " & m_tem_period & " in the " & tem_periodx & " (" & cpcx & ")"
@@ -205,7 +205,7 @@ Public Class EiFrmTemDecOvh
             m_dec_mode_edit = False
             ' This test must stay the same as the ones in the load loop and the title below, or
             ' the menu label, title and edit mode will disagree.
-            If g_dec_per = TeamCpc And (g_compstat <> e_compstat.terminated Or Not g_tem_eycomp) Then
+            If g_dec_per = TeamCpc And (g_compstat <> 2 Or Not g_tem_eycomp) Then
                 m_dec_mode_edit = True
             End If
 
@@ -213,7 +213,7 @@ Public Class EiFrmTemDecOvh
             tem_description = ""
             Text_To_Int_Conversion(tem_description, g_dec_per, 1, "PERIOD_STATUS_LONG")
             temp_str = "REVIEWING"
-            If g_dec_per = TeamCpc And (g_compstat <> e_compstat.terminated Or Not g_tem_eycomp) Then
+            If g_dec_per = TeamCpc And (g_compstat <> 2 Or Not g_tem_eycomp) Then
                 temp_str = "MAKING"
             End If
             Me.Text = temp_str & " Overhead decisions for period " & g_dec_per & " in the " & tem_description

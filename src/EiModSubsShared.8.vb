@@ -223,7 +223,7 @@ Partial Module EiModSubsShared
         ' When the competition status is Ready_Started and p4 is set, jobs identified up to the
         ' period before p3 are included. Otherwise the limit is one period earlier. The Integer
         ' result is held as text because it is only spliced into a filter string.
-        If g_compstat = CompStat.Ready_Started And p4 Then
+        If g_compstat = 2 And p4 Then
             l_max_ongoing_tjiper = p3 - 1
         Else
             l_max_ongoing_tjiper = p3 - 2

@@ -519,7 +519,7 @@ Partial Module EiModSubsShared
             Next
 
             ' Employer and clone checks apply only in historic-match mode.
-            If g_compstat = Tables.competitivestatus.historicmatch Then
+            If g_compstat = 3 Then
 
                 ' The manager works for another team (employer is nonzero and not p2).
                 If dr1.Item("prd_employer") <> 0 And dr1.Item("prd_employer") <> p2 Then

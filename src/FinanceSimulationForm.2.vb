@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 
-Partial Public Class FinanceSimulationForm
+Partial Public Class EiFrmTemIiPar
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

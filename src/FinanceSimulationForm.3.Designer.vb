@@ -1,4 +1,4 @@
-Partial Class FinanceSimulationForm
+Partial Class EiFrmTemIiPar
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents tii_ohcompaddnumempper As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -5,7 +5,7 @@ Imports System.Math
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class FinanceSimulationForm
+Partial Public Class EiFrmTemIiPar
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Public Class FinancialDecisionImpactForm
+Public Class EiFrmTemDDIfd
 
     Private Sub FinancialDecisionImpactForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

@@ -1,6 +1,6 @@
 Option Explicit On
 Imports System.Data.OleDb
-Public Class ForwardWorkloadForm
+Public Class EiFrmTemDDFw
      ''' <summary>
      ''' Loads the team's status for the chosen period, builds the per-job forward workload table,
      ''' then fills the summary labels, the grid and the totals.

@@ -2,7 +2,7 @@
 ''' Read-only form that rebuilds the forward workload KPI workings for team g_tem_num, one row per
 ''' period.
 ''' </summary>
-Public Class ForwardWorkloadKpiForm
+Public Class EiFrmTemKPIDFw
 
     ''' <summary>
     ''' Loads the team's jobs, status and ratings, then fills an in-memory table that the grid binds

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class GlobalEconomicOutlookForm
+Partial Class EiFrmTemIiEo
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class GlobalEconomicOutlookForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GlobalEconomicOutlookForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EiFrmTemIiEo))
         Me.GeoPictureBox = New System.Windows.Forms.PictureBox
         Me.Bindingsource_Tf = New System.Windows.Forms.BindingSource(Me.components)
         CType(Me.GeoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()

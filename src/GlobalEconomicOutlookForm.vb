@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Holds no logic; the picture and window layout come from the designer file.
 ''' </summary>
-Public Class GlobalEconomicOutlookForm
+Public Class EiFrmTemIiEo
 
 End Class

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Public Class InvestmentReturnsForm
+Public Class EiFrmTemDDIr
     Private Sub InvestmentReturnsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'It shows the returns in a single period
         Dim lds_Ti As New DataSet

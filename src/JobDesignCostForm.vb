@@ -1,4 +1,4 @@
-Public Class JobDesignCostForm
+Public Class EiFrmTemDDDc
     Private Sub JobDesignCostForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '20090123. Will display
         ' (i) expected design cost for the job - view only

@@ -1,4 +1,4 @@
-Public Class KpiCalculationForm
+Public Class EiFrmTemKPIDSp
 
     Private Sub KpiCalculationForm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
 

@@ -1,4 +1,4 @@
-Public Class KpiForwardMarginForm
+Public Class EiFrmTemKPIDFm
 
     Private Sub KpiForwardMarginForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ds_initial As New DataSet

@@ -1,4 +1,4 @@
-Public Class KpiTurnoverForm
+Public Class EiFrmTemKPIDTur
 
     ''' <summary>
     ''' Builds one grid row per processed period, showing how the team's turnover KPI was

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms.DataVisualization
-Public Class MarketTrendForm
+Public Class EiFrmTemIiMt
     Dim m_analysis_data As New DataSet, m_dataset_db As New DataSet, m_npta As Integer, m_loading_screen As Boolean
     Private Sub MarketTrendForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim dset_adp As OleDb.OleDbDataAdapter, sqlstr As String

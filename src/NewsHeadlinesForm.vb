@@ -1,4 +1,4 @@
-Public Class NewsHeadlinesForm
+Public Class EiFrmTemIiNh
 
     ''' <summary>
     ''' The tables are read once when the form loads, so database changes are not seen until the

@@ -1,4 +1,4 @@
-Public Class OverheadAnalysisForm
+Public Class EiFrmTemDDOvh
     ''' <summary>
     ''' Loads the team's departmental overhead rows into the grid and the team's period totals into
     ''' the labels, for g_tem_num and g_period_chosen.

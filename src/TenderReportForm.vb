@@ -1,4 +1,4 @@
-Public Class TenderReportForm
+Public Class EiFrmTemAnaProTen
 
     Dim m_analysis_data As New DataSet
     Private Sub TenderReportForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

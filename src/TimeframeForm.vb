@@ -1,4 +1,4 @@
-Public Class TimeframeForm
+Public Class EiFrmTemIiTf
 
     Private Sub TimeframeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

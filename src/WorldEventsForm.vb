@@ -1,4 +1,4 @@
-Public Class WorldEventsForm
+Public Class EiFrmTemAnaWe
     Private m_dataset_db As DataSet = New DataSet
     Private m_setup_filters As Boolean
 
