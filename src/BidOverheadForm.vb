@@ -95,8 +95,8 @@ Partial Public Class EiFrmTemAnaMp
     ''' These fields are plain Private, not WithEvents, so no Handles clause can bind to them. They
     ''' hold form state rather than controls.
     ''' </summary>
-    Private m_dataset_db As DataSet
-    Private m_analysis_data As DataSet
+    Private m_dataset_db As New DataSet
+    Private m_analysis_data As New DataSet
     ''' <summary>
     ''' m_npp is an Integer and is 0 until assigned. Code that divides by it or uses it as a count
     ''' must allow for that zero.

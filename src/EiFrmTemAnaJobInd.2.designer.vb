@@ -12,7 +12,7 @@ Partial Class EiFrmTemAnaJobInd
     Friend WithEvents Mnu_Management_Consultants_Report As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lbl_choice_jp As System.Windows.Forms.Label
     Friend WithEvents lbl_choice_js As System.Windows.Forms.Label
-    Friend WithEvents _jobPanel As System.Windows.Forms.Panel
+    Friend WithEvents Pan_Jp As System.Windows.Forms.Panel
     Friend WithEvents Pan_Jp_Detail As System.Windows.Forms.Panel
     Friend WithEvents Btn_DD_Prj As System.Windows.Forms.Button
     Friend WithEvents Btn_DD_Mv As System.Windows.Forms.Button
@@ -20,7 +20,7 @@ Partial Class EiFrmTemAnaJobInd
     Friend WithEvents Btn_DD_Sc As System.Windows.Forms.Button
     Friend WithEvents Btn_DD_Bc As System.Windows.Forms.Button
     Friend WithEvents Btn_DD_Lats As System.Windows.Forms.Button
-    Friend WithEvents _jobDetailConsultantPanel As System.Windows.Forms.Panel
+    Friend WithEvents Pan_Jp_Dc As System.Windows.Forms.Panel
     Friend WithEvents Btn_DD_Dc As System.Windows.Forms.Button
     Friend WithEvents ListBox11 As System.Windows.Forms.ListBox
     Friend WithEvents ListBox12 As System.Windows.Forms.ListBox

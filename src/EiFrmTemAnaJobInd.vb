@@ -8,17 +8,10 @@ Partial Public Class EiFrmTemAnaJobInd
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Pan_Jp As System.Windows.Forms.Panel
-    Friend WithEvents Pan_Jp_Dc As System.Windows.Forms.Panel
-
-    ''' <summary>
-    ''' DataSet fields are Nothing until an instance is assigned, so any member access before then
-    ''' raises a NullReferenceException.
-    ''' </summary>
-    Private m_analysis_data As DataSet
+    Private m_analysis_data As New DataSet
 
     'project database
-    Private m_dataset_db As DataSet
+    Private m_dataset_db As New DataSet
 
     'data adapters
     Private m_dataAdapter_cou As OleDb.OleDbDataAdapter
