@@ -31,10 +31,10 @@ Public Class EiFrmOpeningPm
             g_dbsource = OpenFileDialog1.FileName
 
             str_temp = OpenFileDialog1.FileName
-            ' Scans backwards for the last backslash, so the folder and the file name split there:
-            ' "C:\Sim\AB_T3P2.dat" gives folder "C:\Sim" and name "AB_T3P2.dat".
+            ' Scans backwards for the last backslash (or the platform's separator), so the folder and
+            ' the file name split there: "C:\Sim\AB_T3P2.dat" gives folder "C:\Sim" and name "AB_T3P2.dat".
             For comp_name_pos = Len(str_temp) To 1 Step -1
-                If Mid(str_temp, comp_name_pos, 1) = "\" Then
+                If Mid(str_temp, comp_name_pos, 1) = "\" Or Mid(str_temp, comp_name_pos, 1) = System.IO.Path.DirectorySeparatorChar Then
                     Exit For
                 End If
             Next
@@ -131,6 +131,7 @@ Public Class EiFrmOpeningPm
             g_connectionstring = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
              "data source=" & g_dbsource & ";Jet OLEDB:Database Password=<database-password>;"
             Try
+                Connection.Close()   'a database rejected below was left open
                 Connection.ConnectionString = g_connectionstring
                 Connection.Open()
             Catch ex As Exception

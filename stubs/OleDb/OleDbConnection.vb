@@ -23,6 +23,10 @@ Namespace Global.System.Data.OleDb
             SqliteConnection.Open()
         End Sub
 
+        Public Sub Close()
+            SqliteConnection.Close()
+        End Sub
+
         ' Only "data source" is taken from the Jet string; the provider and the password are not used.
         ' As with Jet, a missing file is an error rather than a new empty database.
         Private Shared Function ToSqlite(ByVal jetString As String) As String
