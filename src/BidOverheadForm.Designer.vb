@@ -576,7 +576,6 @@ Partial Class EiFrmTemAnaMp
         Me.Dgv_Results_Pi.RowHeadersVisible = False
         Me.Dgv_Results_Pi.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
         Me.Dgv_Results_Pi.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.Dgv_Results_Pi.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         Me.Dgv_Results_Pi.Size = New System.Drawing.Size(977, 506)
         Me.Dgv_Results_Pi.TabIndex = 0
         '
@@ -734,6 +733,8 @@ Partial Class EiFrmTemAnaMp
         Me.tpr_totalrating.ReadOnly = True
         Me.tpr_totalrating.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.tpr_totalrating.Width = 72
+        ' Set once every column above is NotSortable: Mono refuses FullColumnSelect while a column sorts automatically.
+        Me.Dgv_Results_Pi.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         '
         'Bindingsource_Tpr
         '
