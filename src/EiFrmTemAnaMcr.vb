@@ -19,6 +19,257 @@ Public Class EiFrmTemAnaMcr
         AddHandler Me.Load, AddressOf EiFrmTemAnaMcr_Load
     End Sub
 
+    Private Sub EiFrmTemAnaMcr_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        '==================================================================================================
+        'Load the report for the team and set up the filters from g_mode_string
+        'row 1 = category, 2 = period, 3 = job, 4 = sub category, 5 = nature
+        'column 1 = "FIXED" (only the given value) or "CHOICE" ([ALL] plus the values found), column 2 = the value
+        '==================================================================================================
+        Dim cmd_string As String
+        Dim var_adapter As OleDb.OleDbDataAdapter
+        Dim var_datatable As DataTable
+        Dim var_dataview As DataView
+        Dim mode_string As String
+        Dim field_string As String
+        Dim where_master_string As String
+        Dim where_values As List(Of Object) = New List(Of Object)
+        Dim row As DataRow
+        Dim value_string As String
+        Dim wrk_int As Integer
+
+        Try
+            'Obtain the data
+            cmd_string = "select tmcr.*, per.per_status, per.per_yearqtr " & _
+                         "from " & _
+                         "       teams_management_consultant_report as tmcr, " & _
+                         "       period as per " & _
+                         "where " & _
+                         "       tmcr.tem_num = ? and " & _
+                         "       per.per_per = tmcr.tmcr_per " & _
+                         "order by tmcr.tmcr_per, tmcr.tmcr_id"
+            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
+            var_adapter.SelectCommand.Parameters.AddWithValue("?", g_tem_num)
+            var_adapter.Fill(m_dataset_db, "teams_management_consultant_report")
+
+        Catch ex As Exception
+            cmd_string = "Failed filling of the datastore in EiFrmTemAnaMcr/EiFrmTemAnaMcr_Load due to :-" & g_crlf_twice & ex.Message
+            MsgBox(cmd_string)
+            Me.Close()
+            Exit Sub
+
+        End Try
+
+        'Set up the filters
+        m_setup_filters = True
+        ' The lists offer only values that Display_Data can show, so the master clause keeps its
+        ' tmcr_type <> 0 rule. The "?" markers are positional: where_values follows their order.
+        where_master_string = "from teams_management_consultant_report " & _
+                              "where tem_num = ? and " & _
+                              "tmcr_type <> 0 "
+        where_values.Add(g_tem_num)
+
+        'Add the fixed filters to the master where clause
+        For mode_ind As Integer = 1 To 5
+            mode_string = g_mode_string(mode_ind, 1)
+            If mode_string = "FIXED" Then
+                field_string = g_mode_string(mode_ind, 2)
+                If field_string = "[ALL]" Then
+                    'do nothing here
+                ElseIf field_string = "None" Then
+                    where_master_string = where_master_string & "and joo_jobnum = 0 "
+                Else
+                    Select Case mode_ind
+                        Case 1
+                            ' The category is held as its code (FIN, OVH, PRO, JOB), as in Display_Data.
+                            Call Text_To_Int_Conversion(field_string, wrk_int, 0, "MCR_CATEGORY")
+                            cmd_string = "and tmcr_type = ? "
+                            where_values.Add(wrk_int)
+                        Case 2
+                            cmd_string = "and tmcr_per = ? "
+                            where_values.Add(CInt(field_string))
+                        Case 3
+                            cmd_string = "and joo_jobnum = ? "
+                            where_values.Add(CInt(field_string))
+                        Case 4
+                            cmd_string = "and tmcr_subcat = ? "
+                            where_values.Add(field_string)
+                        Case Else
+                            cmd_string = "and tmcr_nature = ? "
+                            where_values.Add(field_string)
+                    End Select
+                    where_master_string = where_master_string + cmd_string
+                End If
+            End If
+        Next
+
+        'set up the tmcr_type filter
+        mode_string = g_mode_string(1, 1)
+        If mode_string = "CHOICE" Then
+            'The filter is variable at the category level
+            'Set the list to [All] or actual values
+            Cmb_Filter_Category.Items.Add("[ALL]")
+            cmd_string = "select tmcr_type " & where_master_string & _
+                         "group by tmcr_type"
+            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
+            Add_Parameters(var_adapter, where_values)
+            var_adapter.Fill(m_dataset_db, "filter_category")
+            var_dataview = New DataView(m_dataset_db.Tables("filter_category"))
+
+            var_datatable = var_dataview.ToTable(True, "tmcr_type")
+            For Each row In var_datatable.Rows
+                ' The list shows the category code, which Display_Data turns back into tmcr_type.
+                wrk_int = row("tmcr_type")
+                value_string = ""
+                Call Text_To_Int_Conversion(value_string, wrk_int, 1, "MCR_CATEGORY")
+                Cmb_Filter_Category.Items.Add(value_string)
+                If value_string = g_mode_string(1, 2) Then
+                    Cmb_Filter_Category.SelectedIndex = Cmb_Filter_Category.Items.IndexOf(value_string)
+                End If
+            Next
+        ElseIf mode_string = "FIXED" Then
+            Cmb_Filter_Category.Items.Add(g_mode_string(1, 2))
+        End If
+
+        'set up the tmcr_per filter
+        mode_string = g_mode_string(2, 1)
+        If mode_string = "CHOICE" Then
+            'The filter is variable at the period level
+            'Set the list to [All] or actual values
+            Cmb_Filter_Period.Items.Add("[ALL]")
+            cmd_string = "select tmcr_per " & where_master_string & _
+                         "group by tmcr_per"
+            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
+            Add_Parameters(var_adapter, where_values)
+            var_adapter.Fill(m_dataset_db, "filter_period")
+            var_dataview = New DataView(m_dataset_db.Tables("filter_period"))
+
+            var_datatable = var_dataview.ToTable(True, "tmcr_per")
+            For Each row In var_datatable.Rows
+                Cmb_Filter_Period.Items.Add(row("tmcr_per"))
+                value_string = row("tmcr_per")
+                If value_string = g_mode_string(2, 2) Then
+                    Cmb_Filter_Period.SelectedIndex = Cmb_Filter_Period.Items.IndexOf(row("tmcr_per"))
+                End If
+            Next
+        ElseIf mode_string = "FIXED" Then
+            Cmb_Filter_Period.Items.Add(g_mode_string(2, 2))
+        End If
+
+        'set up the joo_jobnum filter
+        mode_string = g_mode_string(3, 1)
+        If mode_string = "CHOICE" Then
+            'The filter is variable at the job level
+            'Set the list to [All] or actual values
+            Cmb_Filter_Job.Items.Add("[ALL]")
+            cmd_string = "select joo_jobnum " & where_master_string & _
+                         "group by joo_jobnum"
+            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
+            Add_Parameters(var_adapter, where_values)
+            var_adapter.Fill(m_dataset_db, "filter_job")
+            var_dataview = New DataView(m_dataset_db.Tables("filter_job"))
+
+            var_datatable = var_dataview.ToTable(True, "joo_jobnum")
+            For Each row In var_datatable.Rows
+                ' Job 0 is listed as "None", and Display_Data turns "None" back into joo_jobnum =
+                ' 0.
+                If row("joo_jobnum") = 0 Then
+                    Cmb_Filter_Job.Items.Add("None")
+                Else
+                    Cmb_Filter_Job.Items.Add(row("joo_jobnum"))
+                End If
+                value_string = row("joo_jobnum")
+                If value_string = g_mode_string(3, 2) Then
+                    Cmb_Filter_Job.SelectedIndex = Cmb_Filter_Job.Items.IndexOf(row("joo_jobnum"))
+                End If
+            Next
+        ElseIf mode_string = "FIXED" Then
+            Cmb_Filter_Job.Items.Add(g_mode_string(3, 2))
+        End If
+
+        'set up the tmcr_subcat filter
+        mode_string = g_mode_string(4, 1)
+        If mode_string = "CHOICE" Then
+            'The filter is variable at the sub category level
+            'Set the list to [All] or actual values
+            Cmb_Filter_Sub_Category.Items.Add("[ALL]")
+            cmd_string = "select tmcr_subcat " & where_master_string & _
+                         "group by tmcr_subcat"
+            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
+            Add_Parameters(var_adapter, where_values)
+            var_adapter.Fill(m_dataset_db, "filter_sub_category")
+            var_dataview = New DataView(m_dataset_db.Tables("filter_sub_category"))
+
+            var_datatable = var_dataview.ToTable(True, "tmcr_subcat")
+            For Each row In var_datatable.Rows
+                Cmb_Filter_Sub_Category.Items.Add(row("tmcr_subcat"))
+                value_string = row("tmcr_subcat")
+                If value_string = g_mode_string(4, 2) Then
+                    Cmb_Filter_Sub_Category.SelectedIndex = Cmb_Filter_Sub_Category.Items.IndexOf(row("tmcr_subcat"))
+                End If
+            Next
+        ElseIf mode_string = "FIXED" Then
+            Cmb_Filter_Sub_Category.Items.Add(g_mode_string(4, 2))
+        End If
+
+        'set up the tmcr_nature filter
+        mode_string = g_mode_string(5, 1)
+        If mode_string = "CHOICE" Then
+            'The filter is variable at the nature level
+            'Set the list to [All] or actual values
+            Cmb_Filter_Nature.Items.Add("[ALL]")
+            cmd_string = "select tmcr_nature " & where_master_string & _
+                         "group by tmcr_nature"
+            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
+            Add_Parameters(var_adapter, where_values)
+            var_adapter.Fill(m_dataset_db, "filter_nature")
+            var_dataview = New DataView(m_dataset_db.Tables("filter_nature"))
+
+            var_datatable = var_dataview.ToTable(True, "tmcr_nature")
+            For Each row In var_datatable.Rows
+                Cmb_Filter_Nature.Items.Add(row("tmcr_nature"))
+                value_string = row("tmcr_nature")
+                If value_string = g_mode_string(5, 2) Then
+                    Cmb_Filter_Nature.SelectedIndex = Cmb_Filter_Nature.Items.IndexOf(row("tmcr_nature"))
+                End If
+            Next
+        ElseIf mode_string = "FIXED" Then
+            Cmb_Filter_Nature.Items.Add(g_mode_string(5, 2))
+        End If
+
+        'Set up choices to ALL if fixed
+        If Cmb_Filter_Category.SelectedIndex = -1 Then
+            ' With no preselection, index 0 is "[ALL]" in CHOICE mode or the single fixed value in
+            ' FIXED mode.
+            Cmb_Filter_Category.SelectedIndex = 0
+        End If
+        If Cmb_Filter_Period.SelectedIndex = -1 Then
+            Cmb_Filter_Period.SelectedIndex = 0
+        End If
+        If Cmb_Filter_Job.SelectedIndex = -1 Then
+            Cmb_Filter_Job.SelectedIndex = 0
+        End If
+        If Cmb_Filter_Sub_Category.SelectedIndex = -1 Then
+            Cmb_Filter_Sub_Category.SelectedIndex = 0
+        End If
+        If Cmb_Filter_Nature.SelectedIndex = -1 Then
+            Cmb_Filter_Nature.SelectedIndex = 0
+        End If
+
+        'Set up the binding source
+        m_setup_filters = False
+        Bindingsource_Tmcr.DataSource = m_dataset_db
+        Bindingsource_Tmcr.DataMember = "teams_management_consultant_report"
+
+        'Display the data
+        Call Display_Data()
+    End Sub
+
+    Private Sub Add_Parameters(ByVal p_adapter As OleDb.OleDbDataAdapter, ByVal p_values As List(Of Object))
+        For Each param_value As Object In p_values
+            p_adapter.SelectCommand.Parameters.AddWithValue("?", param_value)
+        Next
+    End Sub
+
     Private Sub Display_Data()
         '==================================================================================================
         'Display the data according to the filters set up in the comboboxes
