@@ -348,7 +348,7 @@ Partial Public Class EiFrmTemAnaJobPerf
     ''' <summary>
     ''' One handler for all six filter combos; any change rebuilds the whole filter.
     ''' </summary>
-    Private Sub Cmb_Filter_TextChanged(sender As Object, e As EventArgs) Handles Cmb_Filter_Clients.TextChanged, Cmb_Filter_Sector.TextChanged, Cmb_Filter_Size.TextChanged, Cmb_Filter_Type.TextChanged, Cmb_Filter_Status.TextChanged, Cmb_Filter_Countrys.TextChanged
+    Private Sub Cmb_Filter_TextChanged(sender As Object, e As EventArgs) Handles Cmb_Filter_Clients.SelectedIndexChanged, Cmb_Filter_Sector.SelectedIndexChanged, Cmb_Filter_Size.SelectedIndexChanged, Cmb_Filter_Type.SelectedIndexChanged, Cmb_Filter_Status.SelectedIndexChanged, Cmb_Filter_Countrys.SelectedIndexChanged
 
         If Not m_setup_filters Then
             Display_Data()

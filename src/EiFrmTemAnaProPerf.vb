@@ -544,7 +544,7 @@ Public Class EiFrmTemAnaProPerf
         End If
     End Sub
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Client.TextChanged, Cmb_Filter_Sector.TextChanged, Cmb_Filter_Country.TextChanged, Cmb_Filter_Job.TextChanged, Cmb_Filter_Bidding_Period.TextChanged, Cmb_Filter_Company.TextChanged
+    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Client.SelectedIndexChanged, Cmb_Filter_Sector.SelectedIndexChanged, Cmb_Filter_Country.SelectedIndexChanged, Cmb_Filter_Job.SelectedIndexChanged, Cmb_Filter_Bidding_Period.SelectedIndexChanged, Cmb_Filter_Company.SelectedIndexChanged
 
         If m_setup_filters = False Then
 

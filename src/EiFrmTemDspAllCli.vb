@@ -101,7 +101,7 @@ Public Class EiFrmTemDspAllCli
         Next
     End Sub
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.TextChanged, Cmb_Filter_Restrictions.TextChanged
+    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, Cmb_Filter_Restrictions.SelectedIndexChanged
         If m_setup_filters Then
         Else
             Me.Display_Data()

@@ -117,7 +117,7 @@ Public Class EiFrmTemSelInv
 
     Private Sub Cmb_Filter_TextChanged(ByVal sender As Object,
                             ByVal e As System.EventArgs) _
-                            Handles Cmb_Filter_Status.TextChanged
+                            Handles Cmb_Filter_Status.SelectedIndexChanged
         If m_setup_filters = False Then
             Call Display_Data()
         End If

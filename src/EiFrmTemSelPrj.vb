@@ -113,8 +113,8 @@ Public Class EiFrmTemSelPrj
         '
     End Function
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.TextChanged, _
-                                                                                                           Cmb_Filter_Status.TextChanged
+    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, _
+                                                                                                           Cmb_Filter_Status.SelectedIndexChanged
         If m_setup_filters = False Then
             Display_Data()
         End If

@@ -290,10 +290,10 @@ Public Class EiFrmTemAnaWe
     ''' Display_Data is skipped while m_setup_filters is True. Filling the combo lists during load
     ''' fires TextChanged before the binding source has its data.
     ''' </summary>
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Period.TextChanged, _
-                                                                                                    Cmb_Filter_Category.TextChanged, _
-                                                                                                    Cmb_Filter_Job.TextChanged, _
-                                                                                                    Cmb_Filter_Nature.TextChanged
+    Private Sub Cmb_Filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Period.SelectedIndexChanged, _
+                                                                                                    Cmb_Filter_Category.SelectedIndexChanged, _
+                                                                                                    Cmb_Filter_Job.SelectedIndexChanged, _
+                                                                                                    Cmb_Filter_Nature.SelectedIndexChanged
         'Refresh unless you are still setting up the filters
         If m_setup_filters = False Then
             Display_Data()
