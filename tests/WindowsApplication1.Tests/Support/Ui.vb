@@ -11,7 +11,7 @@ Public Module Ui
 
     Private ReadOnly m_work As New BlockingCollection(Of Action)
     Private m_thread As Thread
-    Private m_timer As Timer
+    Private m_timer As System.Windows.Forms.Timer
     Private ReadOnly m_replies As New Queue(Of Action(Of Form))
     Private ReadOnly m_answered As New HashSet(Of Form)
 
@@ -36,7 +36,7 @@ Public Module Ui
             m_work.Add(Sub()
                            Try
                                If m_timer Is Nothing Then
-                                   m_timer = New Timer With {.Interval = 50}
+                                   m_timer = New System.Windows.Forms.Timer With {.Interval = 50}
                                    AddHandler m_timer.Tick, AddressOf Answer_Dialogs
                                    m_timer.Start()
                                End If
@@ -46,13 +46,16 @@ Public Module Ui
                            Catch ex As Exception
                                failure = ExceptionDispatchInfo.Capture(ex)
                            Finally
-                               For Each open_form In Application.OpenForms.Cast(Of Form).ToList()
-                                   open_form.Dispose()
+                               For Each left_open In Application.OpenForms.Cast(Of Form).ToList()
+                                   left_open.Dispose()
                                Next
                                done.Set()
                            End Try
                        End Sub)
-            done.Wait()
+            If Not done.Wait(TimeSpan.FromMinutes(2)) Then
+                Throw New TimeoutException("The UI thread did not finish; open forms: " &
+                                           String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & " '" & f.Text & "'")))
+            End If
         End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub
@@ -70,7 +73,7 @@ Public Module Ui
     ''' <summary>Queues text for the next file dialog or input box, then its OK/Open button.</summary>
     Public Sub Type(ByVal text As String)
         m_replies.Enqueue(Sub(dialog)
-                              Dim entry = All_Controls(dialog).First(Function(c) TypeOf c Is TextBox Or TypeOf c Is ComboBox)
+                              Dim entry = All_Controls(dialog).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
                               entry.Text = text
                               Dim ok = All_Controls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" Or b.Text.Replace("&", "") = "OK")
                               ok.PerformClick()
@@ -93,6 +96,7 @@ Public Module Ui
     End Function
 
     Private Sub Answer_Dialogs(ByVal sender As Object, ByVal e As EventArgs)
+        m_answered.RemoveWhere(Function(f) Not f.Visible)   ' a dialog may be shown again
         For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal And Not m_answered.Contains(f)).ToList()
             m_answered.Add(dialog)
             Dim text_field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
