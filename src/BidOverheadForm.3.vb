@@ -10,6 +10,7 @@ Partial Public Class EiFrmTemAnaMp
     ''' </summary>
     Private Sub EiFrmTemAnaMp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim dt As DataTable
         Dim col As DataColumn
 

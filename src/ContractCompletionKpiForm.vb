@@ -3,6 +3,7 @@ Public Class EiFrmTemKPIDCc
 
     Private Sub ContractCompletionKpiForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim com_adp As OleDbDataAdapter
         Dim jji_adp As OleDbDataAdapter
         Dim prf_adp As OleDbDataAdapter

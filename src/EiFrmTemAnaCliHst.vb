@@ -4,6 +4,7 @@ Public Class EiFrmTemAnaCliHst
 
     Private Sub EiFrmTemAnaCliHst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         '___________________________________________________________________________
         'OBTAINS DATA FILES ABOUT THE CLIENT RELATIONSHIPS
         Call Extract_Client_History(m_analysis_data, g_tem_num, "ALL", g_client_relationship_factor, g_client_relationship_desc)

@@ -4,6 +4,7 @@ Public Class EiFrmTemAnaConHst
 
     Private Sub EiFrmTemAnaConHst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         '------------------------------------
         'Make sure details are up-to-date...
         '------------------------------------

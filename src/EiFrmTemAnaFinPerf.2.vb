@@ -4,6 +4,7 @@ Partial Public Class EiFrmTemAnaFinPerf
     Inherits System.Windows.Forms.Form
 
     Private Sub EiFrmTemAnaFinPerf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         'load the datastore
         Dim sql As String
         Dim ad_db_inv As OleDbDataAdapter

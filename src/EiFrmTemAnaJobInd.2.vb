@@ -3,6 +3,7 @@ Partial Public Class EiFrmTemAnaJobInd
 
     Private Sub EiFrmTemAnaJobInd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim l_cpc As Integer
         Dim l_msg As String
         Dim l_result As Single

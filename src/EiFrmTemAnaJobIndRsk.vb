@@ -5,6 +5,7 @@ Public Class EiFrmTemAnaJobIndRsk
     ''' </summary>
     Dim m_analysis_data As New DataSet
     Private Sub EiFrmTemAnaJobIndRsk_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Rebind_Grids_On_New_List(Me)
         '******************************************************************************
         'UPDATE target summary data set 
         '******************************************************************************

@@ -4,6 +4,7 @@ Partial Public Class EiFrmTemAnaJobPerf
 
     Private Sub EiFrmTemAnaJobPerf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim odataadpter_cou As OleDbDataAdapter
         Dim odataadpter_cli As OleDbDataAdapter
         Dim odataadpter_joo As OleDbDataAdapter

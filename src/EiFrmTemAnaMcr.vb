@@ -20,6 +20,7 @@ Public Class EiFrmTemAnaMcr
     End Sub
 
     Private Sub EiFrmTemAnaMcr_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Rebind_Grids_On_New_List(Me)
         '==================================================================================================
         'Load the report for the team and set up the filters from g_mode_string
         'row 1 = category, 2 = period, 3 = job, 4 = sub category, 5 = nature

@@ -23,6 +23,7 @@ Public Class EiFrmTemAnaOvhPerf
     ''' </summary>
     Private Sub EiFrmTemAnaOvhPerf_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim dttab As DataTable
         Dim dtrow As DataRow
         Dim dtrowfound() As DataRow

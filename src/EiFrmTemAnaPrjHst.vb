@@ -8,6 +8,7 @@ Public Class EiFrmTemAnaPrjHst
     '     *****************************************************
     Private Sub EiFrmTemAnaPrjHst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         '*****************************
         '*** Extract project manager history for TEM and CPC
         '*****************************

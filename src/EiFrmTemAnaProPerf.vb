@@ -17,6 +17,7 @@ Public Class EiFrmTemAnaProPerf
 
     Private Sub EiFrmTemAnaProPerf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim I As Integer
         Dim item As DataRow
         Dim local_sql As String

@@ -6,6 +6,7 @@ Public Class EiFrmTemDDCorp
     'this form doesn't directly derive its data from datastore ds but instead it uses data from tables loaded from the teams_status table
 
     Private Sub EiFrmTemDDCorp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         ' Set up DataTables and columns
         Dim dscorp As New DataSet
         Dim strSQLTsf As String

@@ -6,6 +6,7 @@ Public Class EiFrmTemDDMrict
     Private Sub EiFrmTemDDMrict_Load(ByVal sender As System.Object, _
                                       ByVal e As System.EventArgs) _
                                     Handles Me.Load
+        Rebind_Grids_On_New_List(Me)
         'Need two datasets as using two tables returns too much information.
         'First one is to hold the teams_investments infromation and the second will hold form data 
         Dim data_set_one As New DataSet

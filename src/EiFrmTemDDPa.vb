@@ -19,6 +19,7 @@ Public Class EiFrmTemDDPa
     Private Sub EiFrmTemDDPa_Load(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim ds_source As DataSet = New DataSet
         Dim ds_target As DataSet = New DataSet
         Dim msg As String

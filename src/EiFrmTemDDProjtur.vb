@@ -8,6 +8,7 @@ Public Class EiFrmTemDDProjtur
     ''' identified jobs, then binds it to the grid and shows the period total.
     ''' </summary>
     Private Sub EiFrmTemDDProjtur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         '
         ' load the results into the dataset 
         '

@@ -9,6 +9,7 @@ Imports WindowsApplication1.EiModSubsPm
 Public Class EiFrmTemDDRet
 
     Private Sub EiFrmTemDDRet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim enDatable As DataTable
         Dim enDatarow As DataRow
         Dim enDatacolumn As DataColumn

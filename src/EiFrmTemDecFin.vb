@@ -36,6 +36,7 @@ Public Class EiFrmTemDecFin
     Private m_cbad As Single
 
     Private Sub EiFrmTemDecFin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         'Normally I would fill the have filled the data tables during form load, then bind to the controls
         'but could not get it to work (ie to update database correctly) as the update of the
         '2 tables is linked with a foreignkey, and you need the number supplied after insert of the

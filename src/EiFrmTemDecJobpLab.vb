@@ -12,6 +12,7 @@ Public Class EiFrmTemDecJobpLab
 
     Private Sub EiFrmTemDecJobpLab_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim jmp_str, per_string As String
 
         ' get the data

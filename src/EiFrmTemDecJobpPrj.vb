@@ -29,6 +29,7 @@ Public Class EiFrmTemDecJobpPrj
 
     Private Sub EiFrmTemDecJobpPrj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         'catch any database exceptions when filling the dataset and related dataadapters
         Dim ex As System.Exception
         Dim sql As String

@@ -12,6 +12,7 @@ Public Class EiFrmTemDecOvh
 
     Private Sub EiFrmTemDecOvh_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim sql_string As String
         Dim m_tem_period As Integer
         Dim tem_periodx As String

@@ -20,6 +20,7 @@ Public Class EiFrmTemDecPro
     Private m_jobnum As Integer
 
     Private Sub EiFrmTemDecPro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         ' Set up all the datasets
 
         Dim l_str_select As String

@@ -26,6 +26,7 @@ Public Class EiFrmTemDecProBid
 
     Private Sub EiFrmTemDecProBid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        Rebind_Grids_On_New_List(Me)
         ' The essential parameters for this form are:
         '    JobNumber
 

@@ -9,6 +9,7 @@ Public Class EiFrmTemDspAllCli
     Private m_cli_name As String
 
     Private Sub EiFrmTemDspAllCli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim sql As String
         Dim dataAdapter As OleDbDataAdapter
         Dim newrow As DataRow

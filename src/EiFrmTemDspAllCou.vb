@@ -6,6 +6,7 @@ Public Class EiFrmTemDspAllCou
 
     Private Sub EiFrmTemDspAllCou_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim ls_sql As String
         Dim lo_exp As Exception
         Dim ls_message As String

@@ -1,6 +1,7 @@
 Public Class EiFrmTemDspIndBid
 
     Private Sub EiFrmTemDspIndBid_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim ds As New DataSet
         Dim da_countrys, da_pmd, da_joor, da_joorisk, da_tdg, da_tdp, da_tdr As OleDb.OleDbDataAdapter
         Dim dr_joo, dr_pmd, dr_tdp As DataRow

@@ -9,6 +9,7 @@ Imports System.Data.OleDb
 Public Class EiFrmTemDspIndCli
 
     Private Sub EiFrmTemDspIndCli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         'purpose : load the client details to the panel for viewing
 
         ' ''''''''''''''''''

@@ -2,6 +2,7 @@ Public Class EiFrmTemDspIndCon
     Private Sub EiFrmTemDspIndCon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
+        Rebind_Grids_On_New_List(Me)
         Dim Sql As String
         Dim Da1 As OleDb.OleDbDataAdapter
         Dim Ds1 As New DataSet

@@ -1,6 +1,7 @@
 Public Class EiFrmTemDspIndPrj
 
     Private Sub EiFrmTemDspIndPrj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         '---------------
         'stage 1        : Set up the values for the Project Manager and display them to the user
         '-------------------------------------------------------------------------

@@ -8,6 +8,7 @@ Public Class EiFrmTemKPIDCe
 
     Private Sub EiFrmTemKPIDCe_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         REM ----  DEFINE VARIABLES AND SUBSIDIARY VARIABLES WITHIN THIS CODE
         Dim ad_ind As Single
         Dim ad_delta As Single

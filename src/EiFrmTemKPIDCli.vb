@@ -9,6 +9,7 @@ Public Class EiFrmTemKPIDCli
     ' *******************************************************
     Private Sub EiFrmTemKPIDCli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         ' -----------------------------------------
         '              THIS DECLARES DATABASE
         ' -----------------------------------------

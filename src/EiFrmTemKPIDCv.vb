@@ -3,6 +3,7 @@ Option Explicit On
 Public Class EiFrmTemKPIDCv
     'This form is to show how the company value has been calculated at the end of each period.
     Private Sub EiFrmTemKPIDCv_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim cls_comp_val, per4_comp_val, comp_val As Single
         Dim sql_string As String
         Dim da_t_sta As OleDb.OleDbDataAdapter

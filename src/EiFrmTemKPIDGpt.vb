@@ -10,6 +10,7 @@ Public Class EiFrmTemKPIDGpt
     ''' </summary>
     Private Sub EiFrmTemKPIDGpt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim l_ds As New DataSet
         Dim l_dataAdapter As OleDbDataAdapter
         Dim l_cmd As OleDbCommand

@@ -2,6 +2,7 @@ Public Class EiFrmTemKPIDOpt
 
     Private Sub EiFrmTemKPIDOpt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim ls_str As String
         Dim lr_newrow As DataRow
         Dim lr_row As DataRow

@@ -7,6 +7,7 @@ Public Class EiFrmTemSelCon
 
     Private Sub EiFrmTemSelCon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         ' - read the whole database
 
         Dim l_sqlstring As String

@@ -12,6 +12,7 @@ Public Class EiFrmTemSelInv
                             ByVal e As System.EventArgs) _
                             Handles Me.Load
 
+        Rebind_Grids_On_New_List(Me)
         ' //////////////////////////////////////////////////////////////////////////
         ' This form populates those profiles available to the team
         '

@@ -9,6 +9,7 @@ Public Class EiFrmTemSelPrj
     Dim m_prd_num As Integer
     '
     Private Sub EiFrmTemSelPrj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Rebind_Grids_On_New_List(Me)
         '
         Dim cou_codes_data_adapter As OleDb.OleDbDataAdapter
         Dim q_string As String

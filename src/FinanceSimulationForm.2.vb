@@ -9,6 +9,7 @@ Partial Public Class EiFrmTemIiPar
     ''' tab switch is what sizes the form.
     ''' </summary>
     Private Sub EiFrmTemIiPar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         ' ===========================
         ' load data into the dataset
         ' ===========================

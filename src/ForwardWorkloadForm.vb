@@ -6,6 +6,7 @@ Public Class EiFrmTemDDFw
      ''' then fills the summary labels, the grid and the totals.
      ''' </summary>
      Private Sub ForwardWorkloadForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim ds_datasource As New DataSet
         Dim ds_fwdworkload As New DataSet
         Dim fw_fm_total_margin As Single

@@ -10,6 +10,7 @@ Public Class EiFrmTemKPIDFw
     ''' </summary>
     Private Sub EiFrmTemKPIDFw_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        Rebind_Grids_On_New_List(Me)
         ' ================================================
         ' Form to describe how the fw workload has been
         ' calculated.

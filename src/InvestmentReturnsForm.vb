@@ -1,6 +1,7 @@
 Imports System.Data.OleDb
 Public Class EiFrmTemDDIr
     Private Sub InvestmentReturnsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         'It shows the returns in a single period
         Dim lds_Ti As New DataSet
         Dim lobj_DataAdapterTi As OleDbDataAdapter

@@ -2,6 +2,7 @@ Public Class EiFrmTemKPIDSp
 
     Private Sub KpiCalculationForm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
 
+        Rebind_Grids_On_New_List(Me)
         Dim ds_myds As New DataSet
         Dim ds_ds As New DataSet
         Dim sql_string As String

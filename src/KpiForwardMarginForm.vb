@@ -1,6 +1,7 @@
 Public Class EiFrmTemKPIDFm
 
     Private Sub KpiForwardMarginForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim ds_initial As New DataSet
         Dim ds_working As New DataSet
         Dim dtb_tableadd As DataTable

@@ -7,6 +7,7 @@ Public Class EiFrmTemKPIDTur
     Private Sub EiFrmTemKPIDTur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
+        Rebind_Grids_On_New_List(Me)
         Dim dstsf As New DataSet
         Dim dstsfkpi As New DataSet
         Dim min_apd As Single

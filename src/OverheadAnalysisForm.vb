@@ -4,6 +4,7 @@ Public Class EiFrmTemDDOvh
     ''' the labels, for g_tem_num and g_period_chosen.
     ''' </summary>
     Private Sub OverheadAnalysisForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Rebind_Grids_On_New_List(Me)
         'In addition select summation of last 4 columns
         'to give cost per overhead item and grand total cost for that overhead item
 

@@ -3,6 +3,7 @@ Public Class EiFrmTemAnaProTen
     Dim m_analysis_data As New DataSet
     Private Sub TenderReportForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         'Fill the m_analysis_data dataset with information based on g_tem_num
         Call Extract_Tender_Report(m_analysis_data, g_tem_num)
 

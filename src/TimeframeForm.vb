@@ -2,6 +2,7 @@ Public Class EiFrmTemIiTf
 
     Private Sub TimeframeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Rebind_Grids_On_New_List(Me)
         ' Loads and displays the timeframe including current period
         'set up dataset, datatable and datafields for timeframe file
         ' load the timeframe from the database to establish rivalry structure

@@ -3,6 +3,7 @@ Public Class EiFrmTemAnaWe
     Private m_setup_filters As Boolean
 
     Private Sub EiFrmTemAnaWe_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Rebind_Grids_On_New_List(Me)
         Dim cmd_string As String
         Dim var_adapter As OleDb.OleDbDataAdapter
         Dim var_datatable As DataTable
