@@ -175,6 +175,7 @@ Public Class EiFrmTemTools
                             EiModSubsPm.g_crlf_twice & ex.Message
                 MsgBox(instring)
                 Me.Close()
+                Exit Sub
             End Try
 
             ' Same folder and prefix as lbl_ed_path. Any existing file of that name is deleted, so
@@ -535,6 +536,7 @@ Public Class EiFrmTemTools
                 risk_dr.Fill(ps, "jobs_on_offer_risks")
             Catch ex As Exception
                 MsgBox("failed filling of datastore in EiFrmTemTools/Btn_Export_Information_Click")
+                Exit Sub
             End Try
             ' Same prefix as lbl_ei_path with a .csv extension. Any existing file of that name is
             ' replaced.
@@ -680,7 +682,9 @@ Public Class EiFrmTemTools
                                "Profile"
                     ftile.Write(instring)
                     ftile.WriteLine()
-                    Determine_Project_Manager_Availability(temp_data1, EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc, EiModSubsPm.g_list)
+                    ' No managers are placed on a screen here, so the list is empty (g_list holds
+                    ' what the last decision screen left in it, e.g. bare investment numbers).
+                    Determine_Project_Manager_Availability(temp_data1, EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc, New List(Of String))
                     ' Project managers whose prd_status_id is "UACLO" are left out. The rest are
                     ' sorted by prd_name. Extract reads the selprj table that
                     ' Determine_Project_Manager_Availability places in temp_data1.
