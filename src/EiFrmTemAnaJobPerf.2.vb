@@ -395,7 +395,7 @@ Partial Public Class EiFrmTemAnaJobPerf
                 sqlstr = sqlstr & " and tji_status = 'COMPLETED' and tji_statusdesc = 'Completed early'"
             Case Is = "Completed (on time)"
                 sqlstr = sqlstr & " and tji_status = 'COMPLETED' and tji_statusdesc = 'Completed on time'"
-            Case Is = " Completed (late)"
+            Case Is = "Completed (late)"
                 sqlstr = sqlstr & " and tji_status = 'COMPLETED' and tji_statusdesc = 'Completed late'"
         End Select
 
