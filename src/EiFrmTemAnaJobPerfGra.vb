@@ -211,7 +211,7 @@ Public Class EiFrmTemAnaJobPerfGra
         ' Rescale after all series are added so the axes fit the new data.
         Chart_Results.ChartAreas(0).RecalculateAxesScale()
 
-        If axis_label <> "" Then Chart_Results.ChartAreas(0).AxisY.Title = axis_label
+        Chart_Results.ChartAreas(0).AxisY.Title = axis_label
         Pan_Display.Visible = True
         DGV_Results.ClearSelection()
 
