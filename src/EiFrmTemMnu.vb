@@ -123,7 +123,8 @@ Public Class EiFrmTemMnu
     Private Sub EiFrmTemMnu_FormClosing(ByVal sender As Object, _
         ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' In controller mode only this menu closes; otherwise closing it ends the application.
-        If Not g_competition_controller_mode Then
+        ' Application.Exit closes this form once more, and that close must not call it again.
+        If Not g_competition_controller_mode And e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
         End If
     End Sub

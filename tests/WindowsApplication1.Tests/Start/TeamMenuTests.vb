@@ -28,6 +28,16 @@ Public Class TeamMenuTests
     End Sub
 
     <Fact>
+    Public Sub Closing_the_team_menu_ends_the_program()
+        Dim database = TestDatabase.Create()
+        Ui.Run(Sub()
+                   Session.Open_Database(database).Close()
+                   Ui.Pump()
+                   Assert.Empty(Application.OpenForms)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Once_the_early_years_are_complete_the_menu_shows_the_decision_history_without_tools()
         Dim database = TestDatabase.Create("update teams set tem_eycomp = 1 where tem_num = 1;")
         Ui.Run(Sub()
