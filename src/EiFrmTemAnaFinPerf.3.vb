@@ -359,8 +359,9 @@ Partial Public Class EiFrmTemAnaFinPerf
             Case Else
                 m_inv_num = DGV_Inv_Ind_Job.Item("inv_num_ind_job", p1).Value ' investment number
         End Select
-        ' An investment number of 0 returns with the details panel still hidden.
-        If m_inv_num = 0 Then
+        ' An investment number of 0, or 9998/9999 on the OVERALL and grand-total rows, returns with
+        ' the details panel still hidden.
+        If m_inv_num = 0 Or m_inv_num >= 9998 Then
             Return
         End If
 
