@@ -59,9 +59,8 @@ Partial Public Class EiFrmTemIiPar
             .DataSource = m_dataset_db
             .DataMember = "teams_industry_information"
             .Filter = l_str_filter
-            ' Column names in a sort expression are matched without regard to case, so
-            ' tii_Ohno finds tii_ohno.
-            .Sort = "tii_Ohno"
+            ' Mono's BindingSource matches the column name in a sort expression by case.
+            .Sort = "tii_ohno"
         End With
         ' the binding source for the sectors
         l_str_filter = "tii_sect <> 0"
@@ -147,7 +146,7 @@ Partial Public Class EiFrmTemIiPar
         ' ------------
         ' build the overheads grid
         ' -----------------------------
-        DGV_Results_Ovh.Columns("tii_ohdesc").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
+        DGV_Results_Ovh.Columns("OverheadDescriptionColumn").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
         DGV_Results_Ovh.Columns("tii_ohcompsalary").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
         DGV_Results_Ovh.Columns("tii_ohcomprecruittraincost").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
         DGV_Results_Ovh.Columns("tii_ohcomppayoffcost").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
@@ -156,7 +155,7 @@ Partial Public Class EiFrmTemIiPar
         ' ----------------------
         ' bind the risk data to the DGv
         ' ----------------------
-        DGV_Results_Risk.Columns("tii_lvlrskdesc").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
+        DGV_Results_Risk.Columns("LevelRiskDescriptionColumn").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleRight
         DGV_Results_Risk.Columns("tii_lvlrskchanceoccurring").HeaderCell.Style.Alignment() = DataGridViewContentAlignment.MiddleCenter
         ' ----------------------
         ' bind the skills data to the DGv
