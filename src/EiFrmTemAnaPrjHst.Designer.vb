@@ -361,7 +361,7 @@ Partial Class EiFrmTemAnaPrjHst
         '
         'ad_reasonforleaving
         '
-        Me.ad_reasonforleaving.DataPropertyName = "ad_reasonforleaving"
+        Me.ad_reasonforleaving.DataPropertyName = "ad_reasonleaving"
         DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.ad_reasonforleaving.DefaultCellStyle = DataGridViewCellStyle10
         Me.ad_reasonforleaving.HeaderText = "Reason for leaving"

@@ -430,7 +430,7 @@ Partial Class EiFrmTemDspIndPrj
         '
         'ad_reasonforleaving
         '
-        Me.ad_reasonforleaving.DataPropertyName = "ad_reasonforleaving"
+        Me.ad_reasonforleaving.DataPropertyName = "ad_reasonleaving"
         DataGridViewCellStyle30.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.ad_reasonforleaving.DefaultCellStyle = DataGridViewCellStyle30
         Me.ad_reasonforleaving.HeaderText = "Reason for leaving"
