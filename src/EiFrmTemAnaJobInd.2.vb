@@ -264,6 +264,7 @@ Partial Public Class EiFrmTemAnaJobInd
                     lbl_bidding_result.BackColor = Color.Green
                     lbl_bidding_result.ForeColor = Color.White
                     lbl_valratio.Text = Format(m_row_tji.Item("tji_valratio"), "###,###,##0")
+                    Pan_Bid_Ratios.Visible = True
             End Select
 
 

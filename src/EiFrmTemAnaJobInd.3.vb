@@ -288,6 +288,7 @@ Partial Public Class EiFrmTemAnaJobInd
         Pan_Completion_Ratio.Visible = False
         If row_joo("toj_actpercomp") = 100 Then
             lbltoj_compratio.Text = row_joo("toj_compratio")
+            Pan_Completion_Ratio.Visible = True
         End If
 
         'Activate potential Drill-downs buttons. Irrelevant if cost is 0
