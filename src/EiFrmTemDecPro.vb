@@ -128,7 +128,7 @@ Public Class EiFrmTemDecPro
         Dgv_Results_V.Columns("joo_dur").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 
         DGV_Results_U.Columns("joo_jobnum_u").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DGV_Results_U.Columns("submitted").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DGV_Results_U.Columns("Submitted").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         DGV_Results_U.Columns("tdp_bid").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
 
     End Sub
