@@ -47,21 +47,13 @@ Public Class ProjectManagerDecisionTests
                         End Sub)))
     End Sub
 
+    ''' <summary>This period's idle pool as saved: "prd_num name country new=flag", by prd_num.</summary>
     Private Shared Function Pool(ByVal database As String) As String
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & database)
-            connection.Open()
-            Using command As New Mono.Data.Sqlite.SqliteCommand("select prd_num, tdip_prdname, tdip_prdcountry, tdip_newthisperiod from teams_decisions_idle_project_manager_pool where tem_num = 1 and tdip_per = 5 and not tdip_start order by prd_num", connection)
-                Using reader = command.ExecuteReader()
-                    Dim rows As New List(Of String)
-                    While reader.Read()
-                        rows.Add(String.Join(" ", Enumerable.Range(0, reader.FieldCount).Select(Function(i) reader.GetValue(i).ToString())))
-                    End While
-                    Return String.Join(", ", rows)
-                End Using
-            End Using
-        End Using
+        Return CStr(TestDatabase.Scalar(database, "select group_concat(prd_num || ' ' || tdip_prdname || ' ' || tdip_prdcountry || ' new=' || tdip_newthisperiod, ', ') from " &
+                                                  "(select * from teams_decisions_idle_project_manager_pool where tem_num = 1 and tdip_per = 5 and not tdip_start order by prd_num)"))
     End Function
 
+    ''' <summary>The manager asked for on the job this period as saved: "prd_num name country new=flag bonus=%".</summary>
     Private Shared Function Job_Manager(ByVal database As String, ByVal jobnum As Integer) As String
         Return CStr(TestDatabase.Scalar(database, "select tdo_reqprdnum || ' ' || tdo_reqprdname || ' ' || tdo_reqprdcountry || ' new=' || tdo_newthisperiod || ' bonus=' || tdo_prjmanbonus from teams_decisions_ongoing_jobs where tem_num = 1 and tdo_per = 5 and joo_jobnum = " & jobnum))
     End Function
@@ -101,7 +93,7 @@ Public Class ProjectManagerDecisionTests
                    screen.Close()
                    Assert.Empty(Ui.Messages)
                End Sub)
-        Assert.Equal("1 Sarah Whitfield UK True, 2 Tom Okafor UK False, 5 Priya Raman UK False", Pool(database))
+        Assert.Equal("1 Sarah Whitfield UK new=1, 2 Tom Okafor UK new=0, 5 Priya Raman UK new=0", Pool(database))
         Assert.Equal("7 Claire Dubois FR new=1 bonus=0", Job_Manager(database, 301))
         Assert.Equal("6 Martin Keller DE new=0 bonus=20", Job_Manager(database, 202))
     End Sub
@@ -122,7 +114,7 @@ Public Class ProjectManagerDecisionTests
                    screen.Close()
                    Assert.Empty(Ui.Messages)
                End Sub)
-        Assert.Equal("2 Tom Okafor UK False", Pool(database))
+        Assert.Equal("2 Tom Okafor UK new=0", Pool(database))
         Assert.Equal("0   new=0 bonus=0", Job_Manager(database, 301))
         ' Priya Raman stood in the pool at the start of the period, so she is not new.
         Assert.Equal("5 Priya Raman UK new=0 bonus=0", Job_Manager(database, 302))
@@ -147,7 +139,7 @@ Public Class ProjectManagerDecisionTests
                                  "Are you sure you want to payoff project manager Martin Keller from job 202"}, Ui.Messages)
                    screen.Close()
                End Sub)
-        Assert.Equal("4 Aisling Byrne IE False, 5 Priya Raman UK False", Pool(database))
+        Assert.Equal("4 Aisling Byrne IE new=0, 5 Priya Raman UK new=0", Pool(database))
         Assert.Equal(2L, TestDatabase.Scalar(database, "select count(*) from teams_decisions_idle_project_manager_pool where tdip_per = 5 and tdip_start"))
         Assert.Equal("0   new=0 bonus=0", Job_Manager(database, 202))
         Assert.Equal("0   new=0 bonus=0", Job_Manager(database, 103))
@@ -172,7 +164,7 @@ Public Class ProjectManagerDecisionTests
                                  "job number 401 is not a job currently in progress"}, Ui.Messages)
                    screen.Close()
                End Sub)
-        Assert.Equal("2 Tom Okafor UK False, 5 Priya Raman UK False", Pool(database))
+        Assert.Equal("2 Tom Okafor UK new=0, 5 Priya Raman UK new=0", Pool(database))
         Assert.Equal("4 Aisling Byrne IE new=0 bonus=0", Job_Manager(database, 103))
     End Sub
 
