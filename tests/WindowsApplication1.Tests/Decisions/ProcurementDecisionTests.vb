@@ -31,12 +31,9 @@ Public Class ProcurementDecisionTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>
-    ''' Handles the next modal form once its own message loop runs, so that the dialogs it opens in turn
-    ''' (message boxes, pickers) are answered too.
-    ''' </summary>
+    ''' <summary>Handles the next modal form, the program's dialog of type T.</summary>
     Private Shared Sub On_Dialog(Of T As Form)(ByVal work As Action(Of T))
-        Ui.OnDialog(Sub(dialog) dialog.BeginInvoke(New MethodInvoker(Sub() work(CType(dialog, T)))))
+        Ui.OnDialog(Sub(dialog) work(CType(dialog, T)))
     End Sub
 
     Private Shared Function Saved(ByVal database As String, ByVal column As String, ByVal jobnum As Integer) As Object

@@ -38,13 +38,12 @@ Public Class ProjectManagerDecisionTests
 
     ''' <summary>Answers the agency picker: selects the manager's row and clicks "Select ...".</summary>
     Private Shared Sub Pick_From_Agency(ByVal name As String)
-        Ui.OnDialog(Sub(dialog) dialog.BeginInvoke(New MethodInvoker(
-                        Sub()
+        Ui.OnDialog(Sub(dialog)
                             Dim picker = CType(dialog, EiFrmTemSelPrj)
                             Dim row = picker.Dgv_Results.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("prd_name").Value) = name)
                             picker.Dgv_Results.CurrentCell = row.Cells("prd_name")
                             Click_Item(picker.LB_Options, "Select")
-                        End Sub)))
+                        End Sub)
     End Sub
 
     ''' <summary>This period's idle pool as saved: "prd_num name country new=flag", by prd_num.</summary>
@@ -66,13 +65,12 @@ Public Class ProjectManagerDecisionTests
                    Assert.Equal("MAKING Job progression decisions for period 5 in the Early Years", screen.Text)
 
                    Dim statuses As String() = Nothing
-                   Ui.OnDialog(Sub(dialog) dialog.BeginInvoke(New MethodInvoker(
-                                   Sub()
+                   Ui.OnDialog(Sub(dialog)
                                        Dim picker = CType(dialog, EiFrmTemSelPrj)
                                        statuses = picker.Dgv_Results.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("prd_name").Value) & ": " & CStr(r.Cells("prd_status_desc").Value)).ToArray()
                                        picker.Dgv_Results.CurrentCell = picker.Dgv_Results.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("prd_name").Value) = "Sarah Whitfield").Cells("prd_name")
                                        Click_Item(picker.LB_Options, "Select")
-                                   End Sub)))
+                                   End Sub)
                    screen.Btn_Recruit_From_Agency_To_Pool.PerformClick()
                    Assert.Equal({"Aisling Byrne: Already allocated to Job 103", "Claire Dubois: Available", "Martin Keller: Already allocated to Job 202",
                                  "Priya Raman: Already allocated to the idle project manager pool", "Sarah Whitfield: Available",

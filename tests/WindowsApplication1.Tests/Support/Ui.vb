@@ -95,23 +95,21 @@ Public Module Ui
         Return Application.OpenForms.OfType(Of T)().SingleOrDefault()
     End Function
 
+    ' The answer runs once this timer event has returned, so that the dialogs it opens in turn (a
+    ' message box, a picker) are answered by later ticks.
     Private Sub Answer_Dialogs(ByVal sender As Object, ByVal e As EventArgs)
         m_answered.RemoveWhere(Function(f) Not f.Visible)   ' a dialog may be shown again
         For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal And Not m_answered.Contains(f)).ToList()
             m_answered.Add(dialog)
+            Dim answer As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Cancel
             Dim text_field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text_field IsNot Nothing Then
                 Messages.Add(CStr(text_field.GetValue(dialog)))
-                If m_replies.Count > 0 Then
-                    m_replies.Dequeue()(dialog)
-                Else
-                    dialog.DialogResult = DialogResult.OK
-                End If
-            ElseIf m_replies.Count > 0 Then
-                m_replies.Dequeue()(dialog)
-            Else
-                dialog.DialogResult = DialogResult.Cancel
+                answer = Sub(f) f.DialogResult = DialogResult.OK
             End If
+            If m_replies.Count > 0 Then answer = m_replies.Dequeue()
+            Dim shown = dialog
+            dialog.BeginInvoke(New MethodInvoker(Sub() answer(shown)))
         Next
     End Sub
 
