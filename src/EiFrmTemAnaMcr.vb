@@ -28,14 +28,10 @@ Public Class EiFrmTemAnaMcr
         '==================================================================================================
         Dim cmd_string As String
         Dim var_adapter As OleDb.OleDbDataAdapter
-        Dim var_datatable As DataTable
-        Dim var_dataview As DataView
         Dim mode_string As String
         Dim field_string As String
         Dim where_master_string As String
         Dim where_values As List(Of Object) = New List(Of Object)
-        Dim row As DataRow
-        Dim value_string As String
         Dim wrk_int As Integer
 
         Try
@@ -103,158 +99,12 @@ Public Class EiFrmTemAnaMcr
             End If
         Next
 
-        'set up the tmcr_type filter
-        mode_string = g_mode_string(1, 1)
-        If mode_string = "CHOICE" Then
-            'The filter is variable at the category level
-            'Set the list to [All] or actual values
-            Cmb_Filter_Category.Items.Add("[ALL]")
-            cmd_string = "select tmcr_type " & where_master_string & _
-                         "group by tmcr_type"
-            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
-            Add_Parameters(var_adapter, where_values)
-            var_adapter.Fill(m_dataset_db, "filter_category")
-            var_dataview = New DataView(m_dataset_db.Tables("filter_category"))
-
-            var_datatable = var_dataview.ToTable(True, "tmcr_type")
-            For Each row In var_datatable.Rows
-                ' The list shows the category code, which Display_Data turns back into tmcr_type.
-                wrk_int = row("tmcr_type")
-                value_string = ""
-                Call Text_To_Int_Conversion(value_string, wrk_int, 1, "MCR_CATEGORY")
-                Cmb_Filter_Category.Items.Add(value_string)
-                If value_string = g_mode_string(1, 2) Then
-                    Cmb_Filter_Category.SelectedIndex = Cmb_Filter_Category.Items.IndexOf(value_string)
-                End If
-            Next
-        ElseIf mode_string = "FIXED" Then
-            Cmb_Filter_Category.Items.Add(g_mode_string(1, 2))
-        End If
-
-        'set up the tmcr_per filter
-        mode_string = g_mode_string(2, 1)
-        If mode_string = "CHOICE" Then
-            'The filter is variable at the period level
-            'Set the list to [All] or actual values
-            Cmb_Filter_Period.Items.Add("[ALL]")
-            cmd_string = "select tmcr_per " & where_master_string & _
-                         "group by tmcr_per"
-            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
-            Add_Parameters(var_adapter, where_values)
-            var_adapter.Fill(m_dataset_db, "filter_period")
-            var_dataview = New DataView(m_dataset_db.Tables("filter_period"))
-
-            var_datatable = var_dataview.ToTable(True, "tmcr_per")
-            For Each row In var_datatable.Rows
-                Cmb_Filter_Period.Items.Add(row("tmcr_per"))
-                value_string = row("tmcr_per")
-                If value_string = g_mode_string(2, 2) Then
-                    Cmb_Filter_Period.SelectedIndex = Cmb_Filter_Period.Items.IndexOf(row("tmcr_per"))
-                End If
-            Next
-        ElseIf mode_string = "FIXED" Then
-            Cmb_Filter_Period.Items.Add(g_mode_string(2, 2))
-        End If
-
-        'set up the joo_jobnum filter
-        mode_string = g_mode_string(3, 1)
-        If mode_string = "CHOICE" Then
-            'The filter is variable at the job level
-            'Set the list to [All] or actual values
-            Cmb_Filter_Job.Items.Add("[ALL]")
-            cmd_string = "select joo_jobnum " & where_master_string & _
-                         "group by joo_jobnum"
-            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
-            Add_Parameters(var_adapter, where_values)
-            var_adapter.Fill(m_dataset_db, "filter_job")
-            var_dataview = New DataView(m_dataset_db.Tables("filter_job"))
-
-            var_datatable = var_dataview.ToTable(True, "joo_jobnum")
-            For Each row In var_datatable.Rows
-                ' Job 0 is listed as "None", and Display_Data turns "None" back into joo_jobnum =
-                ' 0.
-                If row("joo_jobnum") = 0 Then
-                    Cmb_Filter_Job.Items.Add("None")
-                Else
-                    Cmb_Filter_Job.Items.Add(row("joo_jobnum"))
-                End If
-                value_string = row("joo_jobnum")
-                If value_string = g_mode_string(3, 2) Then
-                    Cmb_Filter_Job.SelectedIndex = Cmb_Filter_Job.Items.IndexOf(row("joo_jobnum"))
-                End If
-            Next
-        ElseIf mode_string = "FIXED" Then
-            Cmb_Filter_Job.Items.Add(g_mode_string(3, 2))
-        End If
-
-        'set up the tmcr_subcat filter
-        mode_string = g_mode_string(4, 1)
-        If mode_string = "CHOICE" Then
-            'The filter is variable at the sub category level
-            'Set the list to [All] or actual values
-            Cmb_Filter_Sub_Category.Items.Add("[ALL]")
-            cmd_string = "select tmcr_subcat " & where_master_string & _
-                         "group by tmcr_subcat"
-            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
-            Add_Parameters(var_adapter, where_values)
-            var_adapter.Fill(m_dataset_db, "filter_sub_category")
-            var_dataview = New DataView(m_dataset_db.Tables("filter_sub_category"))
-
-            var_datatable = var_dataview.ToTable(True, "tmcr_subcat")
-            For Each row In var_datatable.Rows
-                Cmb_Filter_Sub_Category.Items.Add(row("tmcr_subcat"))
-                value_string = row("tmcr_subcat")
-                If value_string = g_mode_string(4, 2) Then
-                    Cmb_Filter_Sub_Category.SelectedIndex = Cmb_Filter_Sub_Category.Items.IndexOf(row("tmcr_subcat"))
-                End If
-            Next
-        ElseIf mode_string = "FIXED" Then
-            Cmb_Filter_Sub_Category.Items.Add(g_mode_string(4, 2))
-        End If
-
-        'set up the tmcr_nature filter
-        mode_string = g_mode_string(5, 1)
-        If mode_string = "CHOICE" Then
-            'The filter is variable at the nature level
-            'Set the list to [All] or actual values
-            Cmb_Filter_Nature.Items.Add("[ALL]")
-            cmd_string = "select tmcr_nature " & where_master_string & _
-                         "group by tmcr_nature"
-            var_adapter = New OleDb.OleDbDataAdapter(cmd_string, Connection)
-            Add_Parameters(var_adapter, where_values)
-            var_adapter.Fill(m_dataset_db, "filter_nature")
-            var_dataview = New DataView(m_dataset_db.Tables("filter_nature"))
-
-            var_datatable = var_dataview.ToTable(True, "tmcr_nature")
-            For Each row In var_datatable.Rows
-                Cmb_Filter_Nature.Items.Add(row("tmcr_nature"))
-                value_string = row("tmcr_nature")
-                If value_string = g_mode_string(5, 2) Then
-                    Cmb_Filter_Nature.SelectedIndex = Cmb_Filter_Nature.Items.IndexOf(row("tmcr_nature"))
-                End If
-            Next
-        ElseIf mode_string = "FIXED" Then
-            Cmb_Filter_Nature.Items.Add(g_mode_string(5, 2))
-        End If
-
-        'Set up choices to ALL if fixed
-        If Cmb_Filter_Category.SelectedIndex = -1 Then
-            ' With no preselection, index 0 is "[ALL]" in CHOICE mode or the single fixed value in
-            ' FIXED mode.
-            Cmb_Filter_Category.SelectedIndex = 0
-        End If
-        If Cmb_Filter_Period.SelectedIndex = -1 Then
-            Cmb_Filter_Period.SelectedIndex = 0
-        End If
-        If Cmb_Filter_Job.SelectedIndex = -1 Then
-            Cmb_Filter_Job.SelectedIndex = 0
-        End If
-        If Cmb_Filter_Sub_Category.SelectedIndex = -1 Then
-            Cmb_Filter_Sub_Category.SelectedIndex = 0
-        End If
-        If Cmb_Filter_Nature.SelectedIndex = -1 Then
-            Cmb_Filter_Nature.SelectedIndex = 0
-        End If
+        'set up the five filter lists
+        Call Fill_Filter(Cmb_Filter_Category, 1, "tmcr_type", where_master_string, where_values)
+        Call Fill_Filter(Cmb_Filter_Period, 2, "tmcr_per", where_master_string, where_values)
+        Call Fill_Filter(Cmb_Filter_Job, 3, "joo_jobnum", where_master_string, where_values)
+        Call Fill_Filter(Cmb_Filter_Sub_Category, 4, "tmcr_subcat", where_master_string, where_values)
+        Call Fill_Filter(Cmb_Filter_Nature, 5, "tmcr_nature", where_master_string, where_values)
 
         'Set up the binding source
         m_setup_filters = False
@@ -263,6 +113,41 @@ Public Class EiFrmTemAnaMcr
 
         'Display the data
         Call Display_Data()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the list p_combo from row p_mode of g_mode_string: "FIXED" gives only the given value,
+    ''' "CHOICE" gives "[ALL]" and the values of p_field in the report, with the given value
+    ''' selected. Categories are listed as their codes and job 0 as "None", which is how Display_Data
+    ''' reads them back. With nothing selected, the first item is.
+    ''' </summary>
+    Private Sub Fill_Filter(ByVal p_combo As ComboBox, ByVal p_mode As Integer, ByVal p_field As String, _
+                            ByVal p_where As String, ByVal p_values As List(Of Object))
+        Dim var_adapter As OleDb.OleDbDataAdapter
+        Dim value_string As String
+        Dim wrk_int As Integer
+
+        If g_mode_string(p_mode, 1) = "CHOICE" Then
+            p_combo.Items.Add("[ALL]")
+            var_adapter = New OleDb.OleDbDataAdapter("select " & p_field & " " & p_where & "group by " & p_field, Connection)
+            Add_Parameters(var_adapter, p_values)
+            var_adapter.Fill(m_dataset_db, "filter_" & p_field)
+            For Each row As DataRow In m_dataset_db.Tables("filter_" & p_field).Rows
+                value_string = row(p_field).ToString
+                If p_field = "tmcr_type" Then
+                    wrk_int = row(p_field)
+                    value_string = ""
+                    Call Text_To_Int_Conversion(value_string, wrk_int, 1, "MCR_CATEGORY")
+                ElseIf p_field = "joo_jobnum" And value_string = "0" Then
+                    value_string = "None"
+                End If
+                p_combo.Items.Add(value_string)
+                If value_string = g_mode_string(p_mode, 2) Then p_combo.SelectedIndex = p_combo.Items.Count - 1
+            Next
+        ElseIf g_mode_string(p_mode, 1) = "FIXED" Then
+            p_combo.Items.Add(g_mode_string(p_mode, 2))
+        End If
+        If p_combo.SelectedIndex = -1 Then p_combo.SelectedIndex = 0
     End Sub
 
     Private Sub Add_Parameters(ByVal p_adapter As OleDb.OleDbDataAdapter, ByVal p_values As List(Of Object))
