@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' What a user does on the financial, overhead and labour decision screens (type into a box and leave it,
@@ -48,12 +47,6 @@ Friend NotInheritable Class Decision_Input
     Public Shared Sub Go_To_Row(ByVal grid As DataGridView, ByVal key_column As String, ByVal key As Object, Optional ByVal column As String = Nothing)
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(key_column).Value.ToString() = key.ToString())
         grid.CurrentCell = If(column Is Nothing, row.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible), row.Cells(column))
-    End Sub
-
-    ''' <summary>Clicks the entry of an options list that starts with the given text.</summary>
-    Public Shared Sub Click_Option(ByVal options As ListBox, ByVal starting As String)
-        options.SelectedIndex = options.Items.Cast(Of Object).ToList().FindIndex(Function(i) i.ToString().StartsWith(starting))
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(options, {EventArgs.Empty})
     End Sub
 
 End Class

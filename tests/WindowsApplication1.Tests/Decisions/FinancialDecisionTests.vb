@@ -13,13 +13,13 @@ Public Class FinancialDecisionTests
                    Ui.OnDialog(Sub(picker)
                                    Dim sel = CType(picker, EiFrmTemSelInv)
                                    Decision_Input.Go_To_Row(sel.Dgv_Results, "inv_num", 4)
-                                   Decision_Input.Click_Option(sel.LB_Options, "Select Plant Hire Direct")
+                                   Ui.Click_Item(sel.LB_Options, "Select Plant Hire Direct")
                                End Sub)
                    fin.Btn_Add_Investment.PerformClick()
                    Decision_Input.Type_Into_Cell(fin.Dgv_Results, "inv_num", 4, "tdi_incinvest", "100000")
                    ' Removing an investment held from earlier periods sells all of it.
                    Decision_Input.Go_To_Row(fin.Dgv_Results, "inv_num", 2)
-                   Decision_Input.Click_Option(fin.LB_Options, "Remove SafeSite Analytics")
+                   Ui.Click_Item(fin.LB_Options, "Remove SafeSite Analytics")
 
                    ' Cash 1,119,352 - dividend 250,000 - new investment 100,000 + sale 300,000; investments
                    ' 800,000 + 100,000 - 300,000; company value = capital base + investments + cash.
@@ -28,7 +28,7 @@ Public Class FinancialDecisionTests
                    Assert.Equal(Format(CSng(11389972 + 600000 + 1069352), "###,###,##0"), fin.lbl_finalcompvalue.Text)
 
                    Decision_Input.Go_To_Row(fin.Dgv_Results, "inv_num", 1)
-                   Decision_Input.Click_Option(fin.LB_Options, "Display details for Modular Systems Ltd")
+                   Ui.Click_Item(fin.LB_Options, "Display details for Modular Systems Ltd")
                    Dim details = Ui.Open_Form(Of EiFrmTemDspIndInv)()
                    Assert.Equal("MODULAR SYSTEMS LTD", details.lbl_current.Text)
                    Assert.Equal(500000.0F, details.DGV_Pr.Rows(0).Cells("invh_amtinvested").Value)
@@ -82,7 +82,7 @@ Public Class FinancialDecisionTests
                    Ui.OnDialog(Sub(picker)
                                    Dim sel = CType(picker, EiFrmTemSelInv)
                                    Decision_Input.Go_To_Row(sel.Dgv_Results, "inv_num", 4)
-                                   Decision_Input.Click_Option(sel.LB_Options, "Select")
+                                   Ui.Click_Item(sel.LB_Options, "Select")
                                End Sub)
                    fin.Btn_Add_Investment.PerformClick()
                    Decision_Input.Type_Into_Cell(fin.Dgv_Results, "inv_num", 4, "tdi_incinvest", "100000")

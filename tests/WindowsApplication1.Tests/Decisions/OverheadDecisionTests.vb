@@ -16,8 +16,8 @@ Public Class OverheadDecisionTests
                    Decision_Input.Type_Into_Cell(ovh.Dgv_Results_MrkEffort, "tds_desc", "Industrial", "tds_reqmaohsplit", "15")
                    Decision_Input.Type_Into_Cell(ovh.Dgv_Results_MrkEffort, "tds_desc", "Water and Sewage", "tds_reqmaohsplit", "15")
                    Decision_Input.Go_To_Row(ovh.Dgv_Results_MrkEffort, "tds_desc", "Transport")
-                   Decision_Input.Click_Option(ovh.LB_Options_MrkEffort_Cou, "Prefer Overseas jobs")
-                   Decision_Input.Click_Option(ovh.LB_Options_MrkEffort_Js, "Prefer medium jobs")
+                   Ui.Click_Item(ovh.LB_Options_MrkEffort_Cou, "Prefer Overseas jobs")
+                   Ui.Click_Item(ovh.LB_Options_MrkEffort_Js, "Prefer medium jobs")
                    Assert.Equal("100 %", ovh.lbl_totmrksplit.Text)
 
                    ' Projected turnover = labour on site x expected turnover per man: 46 x 54,857 for job 103;

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Procurement decisions (EiFrmTemDecPro) opened from the team menu: bidding Yes/No per job on offer,
@@ -28,7 +27,7 @@ Public Class ProcurementDecisionTests
     ''' <summary>A click on a list box item: the item is selected, then the list box raises Click.</summary>
     Private Shared Sub Click_Item(ByVal list As ListBox, ByVal index As Integer)
         list.SelectedIndex = index
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+        Ui.Click(list)
     End Sub
 
     ''' <summary>Handles the next modal form, the program's dialog of type T.</summary>

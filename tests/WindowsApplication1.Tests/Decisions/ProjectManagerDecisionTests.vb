@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Project manager decisions (EiFrmTemDecJobpPrj) opened from the team menu: recruiting through the
@@ -28,12 +27,6 @@ Public Class ProjectManagerDecisionTests
     Private Shared Sub Select_Pool_Manager(ByVal screen As EiFrmTemDecJobpPrj, ByVal name As String)
         Dim row = screen.DGV_Results_Tdip_A.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("tdip_prdname_a").Value) = name)
         screen.DGV_Results_Tdip_A.CurrentCell = row.Cells("tdip_prdname_a")
-    End Sub
-
-    ''' <summary>A click on the list box item that starts with the text: the item is selected, then the list box raises Click.</summary>
-    Private Shared Sub Click_Item(ByVal list As ListBox, ByVal text As String)
-        list.SelectedIndex = list.Items.Cast(Of Object).ToList().FindIndex(Function(item) CStr(item).StartsWith(text))
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Answers the agency picker: selects the manager's row and clicks "Select ...".</summary>

@@ -43,7 +43,8 @@ Public Class DrillDownTests
                        Assert.True(buttons(i).Visible, buttons(i).Name)
                        buttons(i).PerformClick()
                        Ui.Pump()
-                       Dim drill_down = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType() Is opens(i))
+                       Dim form_type = opens(i)
+                       Dim drill_down = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType() Is form_type)
                        Assert.EndsWith("period 3", drill_down.Text.ToLower())
                        drill_down.Close()
                    Next
@@ -56,7 +57,7 @@ Public Class DrillDownTests
                    Dim accounts = Ui.Open_Form(Of EiFrmTemDDPa)()
                    Enter_Row(accounts.DGV_Results, 0)
                    Assert.Equal("Display details for job 101", accounts.LB_Options_Job_Details.Items(0))
-                   Click_Control(accounts.LB_Options_Job_Details)
+                   Ui.Click(accounts.LB_Options_Job_Details)
                    Assert.Equal(101, JobNumber)
                    Assert.NotNull(Ui.Open_Form(Of EiFrmTemAnaJobInd)())
                    Assert.Empty(Ui.Messages)

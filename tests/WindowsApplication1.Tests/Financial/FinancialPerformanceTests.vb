@@ -56,7 +56,7 @@ Public Class FinancialPerformanceTests
         Dim database = Financial_Database()
         Ui.Run(Sub()
                    Dim screen = Open_Financial_Performance(database)
-                   Click_Control(screen.lbl_choice_inv)
+                   Ui.Click(screen.lbl_choice_inv)
                    Assert.True(screen.Pan_Inv.Visible)
 
                    ' Summary, period 3: Modular Systems 500,000 returning 12,500, GreenConcrete 400,000 gone bust.

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' What the financial-performance tests share: their test database (TestData/financial.sql, the history
@@ -9,7 +8,7 @@ Imports System.Reflection
 Public Module FinancialScreens
 
     Public Function Financial_Database(Optional ByVal extraSql As String = "") As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", "financial.sql")) & vbLf & extraSql)
+        Return TestDatabase.Create(TestDatabase.Test_Data("history.sql") & vbLf & TestDatabase.Test_Data("financial.sql") & vbLf & extraSql)
     End Function
 
     ''' <summary>Team menu, Measuring performance, then its menu Assessing performance, Financial.</summary>
@@ -20,11 +19,6 @@ Public Module FinancialScreens
         Ui.Pump()
         Return Ui.Open_Form(Of EiFrmTemAnaFinPerf)()
     End Function
-
-    Public Sub Click_Control(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-        Ui.Pump()
-    End Sub
 
     ''' <summary>Makes a grid row the current one, as a click on it does (its RowEnter handler runs).</summary>
     Public Sub Enter_Row(ByVal grid As DataGridView, ByVal row As Integer)

@@ -23,7 +23,7 @@ Public Class OverheadPerformanceTests
                    Assert.Equal({"", "Significant overstaffing", "", "Noticeable understaffing"}, comments("qhse"))
                    Assert.Equal("8", screen.DGV_Oth.Rows(3).Cells("ad_hototalnumstaff").Value)
 
-                   Click_Control(screen.lbl_choice_mrk)
+                   Ui.Click(screen.lbl_choice_mrk)
                    Assert.True(screen.Pan_Mrk.Visible)
                    ' Period 1: jobs 101 and 102 (UK, 1.1 + 5.2 million) were identified, job 106 (Singapore,
                    ' 3.4 million) was not: 6 of 10 million, a 65 % share.

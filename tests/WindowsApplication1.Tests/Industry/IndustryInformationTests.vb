@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' The team menu's "Industry information" screens: timeframe, market trend, industry parameters (in each
@@ -8,14 +7,8 @@ Imports System.Reflection
 Public Class IndustryInformationTests
 
     Friend Shared Function Industry_Database(Optional ByVal extraSql As String = "") As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", "industry.sql")) & vbLf & extraSql)
+        Return TestDatabase.Create(TestDatabase.Test_Data("history.sql") & vbLf & TestDatabase.Test_Data("industry.sql") & vbLf & extraSql)
     End Function
-
-    ''' <summary>Clicks a label (or any control without PerformClick) as a user does.</summary>
-    Friend Shared Sub Click(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-        Ui.Pump()
-    End Sub
 
     Private Shared Function Cell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Object) As String
         Return If(grid.Rows(row).Cells(column).Value, "").ToString()

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' What the jobs and procurement analysis tests share: their test data, the measuring-performance screen's
@@ -9,7 +8,7 @@ Friend Module JobAnalysesUi
 
     ''' <summary>A test database with the rows of TestData/job_analyses.sql.</summary>
     Public Function Create_Database() As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", "job_analyses.sql")))
+        Return TestDatabase.Create(TestDatabase.Test_Data("job_analyses.sql"))
     End Function
 
     ''' <summary>
@@ -24,12 +23,6 @@ Friend Module JobAnalysesUi
         Ui.Pump()
         Return Ui.Open_Form(Of T)()
     End Function
-
-    ''' <summary>A user's click on a control that has no PerformClick (a label, a list box).</summary>
-    Public Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-        Ui.Pump()
-    End Sub
 
     ''' <summary>The data rows a grid shows, in its order.</summary>
     Public Function Bound_Rows(ByVal grid As DataGridView) As List(Of DataRowView)

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Job details (EiFrmTemAnaJobInd) as its callers open it (JobNumber set, a fresh default instance shown), the
@@ -8,7 +7,7 @@ Imports System.Reflection
 Public Class JobDetailsTests
 
     Private Shared Function Job_Details_Database() As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", "job_details.sql")))
+        Return TestDatabase.Create(TestDatabase.Test_Data("job_details.sql"))
     End Function
 
     ''' <summary>What every caller does (EiFrmTemAnaJobPerf, EiFrmTemAnaProPerf, EiFrmTemDecPro, ...): set JobNumber, then show a new job screen.</summary>
@@ -20,11 +19,6 @@ Public Class JobDetailsTests
         Ui.Pump()
         Return Ui.Open_Form(Of EiFrmTemAnaJobInd)()
     End Function
-
-    ''' <summary>A click on one of the screen's tab labels (JOB SUMMARY, JOB PROGRESS).</summary>
-    Private Shared Sub Click(ByVal label As Label)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Enters the progress grid's row of a company period, as a click on that row does.</summary>
     Private Shared Sub Choose_Period(ByVal job As EiFrmTemAnaJobInd, ByVal period As Integer)

@@ -62,7 +62,7 @@ Public Class JobsAnalysisTests
                    analysis.Dgv_Jw_Sum.CurrentCell = analysis.Dgv_Jw_Sum.Rows(3).Cells(0)
                    Assert.Equal("Display details for job 104", analysis.LB_Jw_Sum.Items(0))
                    analysis.LB_Jw_Sum.SelectedIndex = 0
-                   JobAnalysesUi.Click(analysis.LB_Jw_Sum)
+                   Ui.Click(analysis.LB_Jw_Sum)
                    Dim details = Ui.Open_Form(Of EiFrmTemAnaJobInd)()
                    Assert.NotNull(details)
                    Assert.Equal(104, JobNumber)
@@ -77,7 +77,7 @@ Public Class JobsAnalysisTests
         Ui.Run(Sub()
                    Session.Open_Database(database)
                    Dim analysis = Open_Jobs_Analysis()
-                   JobAnalysesUi.Click(analysis.lbl_choice_aji)
+                   Ui.Click(analysis.lbl_choice_aji)
                    Assert.True(analysis.Pan_Aji.Visible)
                    Assert.Equal({101, 102, 103, 104, 105, 106}, Job_Numbers(analysis))
 
@@ -124,7 +124,7 @@ Public Class JobsAnalysisTests
                    ' Two % measures as bars: the bid markups and the profit on cost of each job won.
                    charts.CLB_Parameters.SetItemChecked(0, True)
                    charts.CLB_Parameters.SetItemChecked(1, True)
-                   JobAnalysesUi.Click(charts.PICB_Bar)
+                   Ui.Click(charts.PICB_Bar)
                    Assert.True(charts.Pan_Display.Visible)
                    Dim chart = charts.Chart_Results
                    Assert.Equal({"% markup in the bid", "% profit actually made"}, chart.Series.Select(Function(s) s.Name).ToArray())
@@ -139,7 +139,7 @@ Public Class JobsAnalysisTests
 
                    ' Adding the profit in money, as lines: three series and no common unit for the axis.
                    charts.CLB_Parameters.SetItemChecked(2, True)
-                   JobAnalysesUi.Click(charts.PICB_Line)
+                   Ui.Click(charts.PICB_Line)
                    Assert.Equal(3, chart.Series.Count)
                    Assert.All(chart.Series, Sub(s) Assert.Equal(DataVisualization.Charting.SeriesChartType.Line, s.ChartType))
                    Assert.Equal({-20000.0F, 250000.0F, 400000.0F, 0F}, chart.Series(2).Points.Select(Function(p) CSng(p.YValues(0))).ToArray())
@@ -158,11 +158,11 @@ Public Class JobsAnalysisTests
                    Ui.Pump()
                    Dim charts = Ui.Open_Form(Of EiFrmTemAnaJobPerfGra)()
 
-                   JobAnalysesUi.Click(charts.PICB_Bar)
+                   Ui.Click(charts.PICB_Bar)
                    For i = 0 To 4
                        charts.CLB_Parameters.SetItemChecked(i, True)
                    Next
-                   JobAnalysesUi.Click(charts.PICB_Line)
+                   Ui.Click(charts.PICB_Line)
                    Assert.Equal({"You must select between 1 and 4 parameters", "You must select between 1 and 4 parameters"}, Ui.Messages)
                    Assert.False(charts.Pan_Display.Visible)
                    Assert.Empty(charts.Chart_Results.Series.SelectMany(Function(s) s.Points))

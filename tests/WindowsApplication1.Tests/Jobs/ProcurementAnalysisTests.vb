@@ -38,7 +38,7 @@ Public Class ProcurementAnalysisTests
                    Assert.Equal({"No", "No"}, bids.Select(Function(r) CStr(r.Cells("bimmodelused").Value)).ToArray())
 
                    ' Rival bids: only the companies that bid up to the last period, under the six filters.
-                   JobAnalysesUi.Click(analysis.lbl_choice_rb)
+                   Ui.Click(analysis.lbl_choice_rb)
                    Assert.True(analysis.Pan_Rb.Visible)
                    Dim rivals = Function() JobAnalysesUi.Bound_Rows(analysis.DGV_Rb)
                    Assert.Equal({"Albion Civil Engineering", "Bouygnet Travaux"}, rivals().Select(Function(r) r("cd_name").ToString()).Distinct().ToArray())
@@ -59,11 +59,11 @@ Public Class ProcurementAnalysisTests
                    Assert.Equal({"Albion Civil Engineering", "Bouygnet Travaux"}, rivals().Select(Function(r) r("cd_name").ToString()).ToArray())
 
                    ' A bid's row offers the job's details, which open on that job.
-                   JobAnalysesUi.Click(analysis.lbl_choice_pb)
+                   Ui.Click(analysis.lbl_choice_pb)
                    analysis.Dgv_Pb.CurrentCell = analysis.Dgv_Pb.Rows(1).Cells(1)
                    Assert.Equal({"Display details for job 105", "Tender report for job 105"}, analysis.LB_Pb.Items.Cast(Of String)().ToArray())
                    analysis.LB_Pb.SelectedIndex = 0
-                   JobAnalysesUi.Click(analysis.LB_Pb)
+                   Ui.Click(analysis.LB_Pb)
                    Dim details = Ui.Open_Form(Of EiFrmTemAnaJobInd)()
                    Assert.NotNull(details)
                    Assert.Equal(105, JobNumber)
@@ -103,7 +103,7 @@ Public Class ProcurementAnalysisTests
                    ' One job's report from a bid's row: its bids only, without the closing row.
                    analysis.Dgv_Pb.CurrentCell = analysis.Dgv_Pb.Rows(1).Cells(1)
                    analysis.LB_Pb.SelectedIndex = 1
-                   JobAnalysesUi.Click(analysis.LB_Pb)
+                   Ui.Click(analysis.LB_Pb)
                    report = Ui.Open_Form(Of EiFrmTemAnaProTen)()
                    Assert.Equal("Tender Report for job 105", report.Text)
                    rows = JobAnalysesUi.Bound_Rows(report.Dgv_Results)

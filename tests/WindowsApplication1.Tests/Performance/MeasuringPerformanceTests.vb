@@ -16,7 +16,7 @@ Public Class MeasuringPerformanceTests
                    Assert.Equal({"History", "History", "History", "History", "Early Years"}, PerformanceScreens.Column(kpis, "per_status"))
                    Assert.Equal({"1867", "2719", "2854", "3722", "3950"}, PerformanceScreens.Column(kpis, "tpr_totalrating"))
 
-                   PerformanceScreens.Click(screen.lbl_choice_ps)
+                   Ui.Click(screen.lbl_choice_ps)
                    Assert.True(screen.Pan_Ps.Visible)
                    Assert.False(screen.Pan_Kpi.Visible)
                    Assert.True(screen.Pan_Sh.Visible)
@@ -39,7 +39,7 @@ Public Class MeasuringPerformanceTests
         Ui.Run(Sub()
                    Dim screen = PerformanceScreens.Open_Measuring_Performance(database)
                    Assert.Equal({"1", "2", "3", "4"}, PerformanceScreens.Column(screen.Dgv_Results_Pi, "tpr_baseper"))
-                   PerformanceScreens.Click(screen.lbl_choice_ps)
+                   Ui.Click(screen.lbl_choice_ps)
                    Assert.True(screen.Pan_Ps.Visible)
                    Assert.False(screen.Pan_Sh.Visible)
                    ' The forward workload at the end of period 4.

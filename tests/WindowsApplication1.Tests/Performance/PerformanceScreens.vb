@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
@@ -10,15 +9,11 @@ Imports System.Reflection
 Public Module PerformanceScreens
 
     Public Function History_Database() As String
-        Return TestDatabase.Create(Test_Data("performance.sql"))
+        Return TestDatabase.Create(TestDatabase.Test_Data("history.sql") & vbLf & TestDatabase.Test_Data("performance.sql"))
     End Function
 
     Public Function Period_5_Database() As String
-        Return TestDatabase.Create(Test_Data("performance.sql") & vbLf & Test_Data("performance_period5.sql"), "AB_T1P6.dat")
-    End Function
-
-    Private Function Test_Data(ByVal name As String) As String
-        Return File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", name))
+        Return TestDatabase.Create(TestDatabase.Test_Data("history.sql") & vbLf & TestDatabase.Test_Data("performance.sql") & vbLf & TestDatabase.Test_Data("performance_period5.sql"), "AB_T1P6.dat")
     End Function
 
     Public Function Open_Measuring_Performance(ByVal database As String) As EiFrmTemAnaMp
@@ -26,11 +21,6 @@ Public Module PerformanceScreens
         Ui.Pump()
         Return Ui.Open_Form(Of EiFrmTemAnaMp)()
     End Function
-
-    ''' <summary>A click on a label (the screen's tabs).</summary>
-    Public Sub Click(ByVal label As Label)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>A mouse click in the middle of a column header: button down, up, click.</summary>
     Public Sub Click_Column_Header(ByVal grid As DataGridView, ByVal column As Integer)

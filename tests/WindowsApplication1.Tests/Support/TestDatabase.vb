@@ -20,10 +20,14 @@ Public Module TestDatabase
         Dim folder = Path.Combine(Path.GetTempPath(), "wa1tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim database = Path.Combine(folder, fileName)
-        Dim tests_folder = Path.Combine(Repository_Folder(), "tests", "WindowsApplication1.Tests")
         Execute(database, File.ReadAllText(Path.Combine(Repository_Folder(), "src", "CompanyDatabase.sql")) & vbLf &
-                          File.ReadAllText(Path.Combine(tests_folder, "TestData", "base.sql")) & vbLf & extraSql)
+                          Test_Data("base.sql") & vbLf & extraSql)
         Return database
+    End Function
+
+    ''' <summary>The text of a file of TestData.</summary>
+    Public Function Test_Data(ByVal name As String) As String
+        Return File.ReadAllText(Path.Combine(Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", name))
     End Function
 
     Public Sub Execute(ByVal database As String, ByVal sql As String)

@@ -87,6 +87,18 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>A user's click on a control that has no PerformClick (a label used as a tab, a list box).</summary>
+    Public Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Pump()
+    End Sub
+
+    ''' <summary>A click on the entry of a list box that starts with the given text.</summary>
+    Public Sub Click_Item(ByVal list As ListBox, ByVal starting As String)
+        list.SelectedIndex = list.Items.Cast(Of Object).ToList().FindIndex(Function(item) item.ToString().StartsWith(starting))
+        Click(list)
+    End Sub
+
     Public Function All_Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All_Controls(c)))
     End Function
