@@ -8,8 +8,7 @@ Friend NotInheritable Class Decision_Input
 
     ''' <summary>A test database with the rows of TestData/finance_overheads_labour.sql, then the test's own SQL.</summary>
     Public Shared Function Create_Database(Optional ByVal extraSql As String = "") As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests",
-                                                                 "TestData", "finance_overheads_labour.sql")) & vbLf & extraSql)
+        Return TestDatabase.Create(TestDatabase.Test_Data("finance_overheads_labour.sql") & vbLf & extraSql)
     End Function
 
     ''' <summary>
