@@ -1,4 +1,3 @@
-Imports System.IO
 
 ''' <summary>
 ''' Procurement decisions (EiFrmTemDecPro) opened from the team menu: bidding Yes/No per job on offer,
@@ -8,7 +7,7 @@ Imports System.IO
 Public Class ProcurementDecisionTests
 
     Private Shared Function Procurement_Database(Optional ByVal extraSql As String = "") As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", "procurement.sql")) & vbLf & extraSql)
+        Return TestDatabase.Create(TestDatabase.Test_Data("procurement.sql") & vbLf & extraSql)
     End Function
 
     Private Shared Function Open_Procurement(ByVal database As String) As EiFrmTemDecPro

@@ -1,4 +1,3 @@
-Imports System.IO
 
 ''' <summary>
 ''' Project manager decisions (EiFrmTemDecJobpPrj) opened from the team menu: recruiting through the
@@ -9,7 +8,7 @@ Imports System.IO
 Public Class ProjectManagerDecisionTests
 
     Private Shared Function Project_Manager_Database() As String
-        Return TestDatabase.Create(File.ReadAllText(Path.Combine(TestDatabase.Repository_Folder(), "tests", "WindowsApplication1.Tests", "TestData", "project_managers.sql")))
+        Return TestDatabase.Create(TestDatabase.Test_Data("project_managers.sql"))
     End Function
 
     Private Shared Function Open_Project_Managers(ByVal database As String) As EiFrmTemDecJobpPrj
