@@ -257,8 +257,8 @@ Public Class EiFrmTemAnaFinPerfGra
                 End If
             Next
 
-            ' The Y axis title is set only when every chosen parameter shares the same unit. Mixed
-            ' units leave Dec_Str empty.
+            ' The Y axis title shows the unit only when every chosen parameter shares it. Mixed
+            ' units leave Dec_Str empty, which clears the title.
             If local_parpos2 = 1 Then
                 'This is the first time through the loop then set up for units as suffux
                 Dec_Str = local_units
@@ -273,9 +273,7 @@ Public Class EiFrmTemAnaFinPerfGra
 
         'Recalculate the scale of the chart
         Chart_Results.ChartAreas(0).RecalculateAxesScale()
-        If Dec_Str <> "" Then
-            Chart_Results.ChartAreas(0).AxisY.Title = Dec_Str
-        End If
+        Chart_Results.ChartAreas(0).AxisY.Title = Dec_Str
 
         Pan_Display.Visible = True
 

@@ -416,6 +416,7 @@ Partial Public Class EiFrmTemAnaJobInd
         ' the global value of the reporting 
         ' period
 
+        JobNumber = m_row_joo("joo_jobnum")
         g_mode_string(1, 1) = "FIXED"
         ' Each row pairs a mode with a value. Row 3 fixes the report to this job. The settings are
         ' written before the report form is recreated, so its load sees them.
@@ -447,6 +448,7 @@ Partial Public Class EiFrmTemAnaJobInd
         ' starting situation when the delay risk analysis
         ' for job identified is first loaded
 
+        JobNumber = m_row_joo("joo_jobnum")
         g_mode_string(1, 1) = "DELAY"
 
         ' Opening the respective forms

@@ -14,7 +14,8 @@ Partial Public Class EiFrmTemAnaJobInd
         ' "Btn_DD_Rsk" gives "Rsk".
         Dim ls_btn As String = Mid(ls_btn_name, 8)
 
-        ' The period is put in the shared global before any screen is opened.
+        ' The job and the period are put in the shared globals before any screen is opened.
+        JobNumber = m_row_joo("joo_jobnum")
         g_period_chosen = m_period_chosen
 
         'set up the criteria and map to a specific screen
@@ -83,6 +84,7 @@ Partial Public Class EiFrmTemAnaJobInd
 
     Private Sub Btn_Tender_Report_Click(sender As Object, e As EventArgs) Handles Btn_Tender_Report.Click
 
+        JobNumber = m_row_joo("joo_jobnum")
         g_mode_string(1, 1) = "SINGLE_JOB"
         ' The tender report is given the period after the job's own period. For example, joo_per 3
         ' opens period 4.

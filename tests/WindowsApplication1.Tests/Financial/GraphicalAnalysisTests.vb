@@ -57,4 +57,18 @@ Public Class GraphicalAnalysisTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub A_chart_of_mixed_units_drawn_after_a_percentage_chart_has_no_y_axis_title()
+        Dim database = Financial_Database()
+        Ui.Run(Sub()
+                   Dim screen = Open_Graphical_Analysis(database)
+                   Tick(screen, "Gross profit (% of job costs)")
+                   Ui.Click(screen.PICB_Bar)
+                   Assert.Equal("%", screen.Chart_Results.ChartAreas(0).AxisY.Title)
+                   Tick(screen, "Company value")
+                   Ui.Click(screen.PICB_Bar)
+                   Assert.Equal("", screen.Chart_Results.ChartAreas(0).AxisY.Title)
+               End Sub)
+    End Sub
+
 End Class

@@ -161,6 +161,19 @@ Public Class JobDetailsTests
     End Sub
 
     <Fact>
+    Public Sub A_question_mark_opens_the_screens_own_job_after_another_screen_changed_the_job_number()
+        Dim database = Job_Details_Database()
+        Ui.Run(Sub()
+                   Session.Open_Database(database)
+                   Dim job = Open_Job(102)
+                   Choose_Period(job, 4)
+                   JobNumber = 0   ' what the procurement screen's "Full Tender Report" leaves
+                   Assert.Equal("Build Cost for Job 102 in Period 4", Opened(Of EiFrmTemDDBc)(job.Btn_DD_Bc).Text)
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Each_question_mark_opens_its_drill_down_for_the_chosen_period_and_the_menu_opens_the_risk_delays()
         Dim database = Job_Details_Database()
         Ui.Run(Sub()
