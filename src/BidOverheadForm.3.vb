@@ -36,6 +36,7 @@ Partial Public Class EiFrmTemAnaMp
             ' On a failed fill the user sees the provider's message and the form is asked to
             ' close.
             Me.Close()
+            Exit Sub
         End Try
 
         Bindingsource_Tpr.DataSource = m_dataset_db
