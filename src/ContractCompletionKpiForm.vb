@@ -59,6 +59,7 @@ Public Class EiFrmTemKPIDCc
                          & ex.Message
             MsgBox(qry_string)
             Me.Close()
+            Exit Sub
         End Try
 
         'specify the table to place the jobs in that are progressed this period
