@@ -123,7 +123,7 @@ Public Class EiFrmOpeningPm
                 If System.IO.File.Exists(str_per_name) Then
                     str_temp = "The database " & g_dbsource & " is in use, implying that the software was not closed down properly the last time it was used." & g_crlf_twice & _
                       "Delete the lock file, " & str_per_name & ", and then try again."
-                    MsgBox(str_temp, vbOKOnly + 16, str_temp)
+                    MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
                     Exit Sub
                 End If
             End If
@@ -161,6 +161,7 @@ Public Class EiFrmOpeningPm
             Catch ex As Exception
                 str_temp = "Failed filling of the datastore in EiFrmOpeningPm/Btn_Select_Click due to :-" & g_crlf_twice & ex.Message
                 MsgBox(str_temp)
+                Connection.Close()
                 Exit Sub
             End Try
 
@@ -170,6 +171,7 @@ Public Class EiFrmOpeningPm
             If UCase(r_param.Item("par_compid")) <> UCase(str_comp_id) Then
                 str_temp = "Database " & str_comp_name & " has the wrong internal competition identifier"
                 MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                Connection.Close()
                 Exit Sub
             End If
 
@@ -179,6 +181,7 @@ Public Class EiFrmOpeningPm
             If r_tdg.Item("tem_num") <> str_team_no Then
                 str_temp = "The data in " & str_comp_name & " is not for team " & str_team_no & " but for team number " & r_tdg.Item("tem_num")
                 MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                Connection.Close()
                 Exit Sub
             End If
 
@@ -187,6 +190,7 @@ Public Class EiFrmOpeningPm
             If r_team.Item("tem_cpc") <> str_period_no Then
                 str_temp = "Database " & str_comp_name & " has the wrong internal period number." & g_crlf_twice & "The internal period number is " & (r_team.Item("tem_cpc"))
                 MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                Connection.Close()
                 Exit Sub
             End If
 
@@ -197,6 +201,7 @@ Public Class EiFrmOpeningPm
             If drArr.Count = 0 Then
                 str_temp = "Database " & str_comp_name & " does not contain the correct internal period details for Team " & str_team_no
                 MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                Connection.Close()
                 Exit Sub
             End If
 
