@@ -64,7 +64,7 @@ Public Class EiFrmTemAnaConHst
             my_row = select_rows(0)
 
             lblcou_name.Text = my_row.Item("cou_name_cod")
-            lblcod_bimrating.Text = my_row.Item("cod_bimrating")
+            lblcod_bimrating.Text = my_row.Item("cod_bimrating").ToString()
             Try
                 ' The inner Try only clears the flag when the image lookup fails, so the profile
                 ' text is still filled in.
@@ -72,7 +72,7 @@ Public Class EiFrmTemAnaConHst
             Catch ex As Exception
                 Pic_country_flag.Image = Nothing
             End Try
-            lblcod_profile.Text = my_row.Item("cod_profile")
+            lblcod_profile.Text = my_row.Item("cod_profile").ToString()
 
 
         Catch ex As Exception
