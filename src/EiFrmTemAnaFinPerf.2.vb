@@ -79,6 +79,7 @@ Partial Public Class EiFrmTemAnaFinPerf
             & g_crlf_twice & ex.Message
             MsgBox(sql)
             Me.Close()
+            Exit Sub
         End Try
         'extract operating performance summary data
         Extract_Operating_Performance_Summary()
