@@ -142,6 +142,7 @@ Partial Public Class EiFrmTemAnaFinPerf
             adapter_ts.Fill(extract_data, "teams_status")
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiFrmTemAnaFinPerf/Extract_Operating_Performance_Summary")
+            Exit Sub
         End Try
 
         'Create the new table and dimension all new variables within
@@ -320,6 +321,7 @@ Partial Public Class EiFrmTemAnaFinPerf
             adapter_tpaf.Fill(extract_data, "teams_period_affects")
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiFrmTemAnaFinPerf/Extract_Share_Price_Summary")
+            If extract_data.Tables("teams_status") Is Nothing Then Exit Sub
         End Try
 
 
