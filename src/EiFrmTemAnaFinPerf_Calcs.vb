@@ -61,8 +61,9 @@ Partial Public Class EiFrmTemAnaFinPerf
             loc_ra_temp.Fill(loc_dataset_temp, "teams_investments")
 
         Catch Ex As Exception
-            ' A failed fill is only reported in a message box, and the routine goes on afterwards.
+            ' A failed fill is reported in a message box, and the routine stops there.
             MsgBox("failed filling of datastore in EiFrmTemAnaFinPerf/Extract_Investment_Summary")
+            Exit Sub
         End Try
 
         ' Adding a second table with the same name to the DataSet throws, so the table from any
@@ -221,6 +222,7 @@ Partial Public Class EiFrmTemAnaFinPerf
 
         Catch Ex As Exception
             MsgBox("failed filling of datastore in EiFrmTemAnaFinPerf/Extract_Investment_History_All_Periods")
+            Exit Sub
         End Try
 
         ' ReDim gives indexes 0 to 6 set to zero, and 1 to 6 are used. The all-investments array
