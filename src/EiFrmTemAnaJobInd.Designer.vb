@@ -2402,7 +2402,8 @@ Partial Class EiFrmTemAnaJobInd
         '
         Me.joop_estsitecost.DataPropertyName = "joop_estsitecost"
         DataGridViewCellStyle29.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle29.NullValue = "###,##0"
+        DataGridViewCellStyle29.Format = "###,##0"
+        DataGridViewCellStyle29.NullValue = Nothing
         Me.joop_estsitecost.DefaultCellStyle = DataGridViewCellStyle29
         Me.joop_estsitecost.HeaderText = "Estimated site cost"
         Me.joop_estsitecost.Name = "joop_estsitecost"
