@@ -238,7 +238,7 @@ Public Class EiFrmTemAnaMcr
         'Reset fields to non visible
         Pan_Help.Visible = False
         'set help information tutorial id in global
-        m_tmcr_tutorialid = Dgv_Results.Item("tmcr_tutorialid", p1).Value
+        m_tmcr_tutorialid = Convert.ToString(Dgv_Results.Item("tmcr_tutorialid", p1).Value)
         ' In VB a Nothing string also equals "", so a row without a tutorial id keeps the help
         ' panel hidden.
         If m_tmcr_tutorialid = "" Then
