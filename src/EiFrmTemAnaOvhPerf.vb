@@ -54,6 +54,7 @@ Public Class EiFrmTemAnaOvhPerf
             strval = "Failed filling of the datastore in EiFrmTemAnaOvhPerf/EiFrmTemAnaOvhPerf_Load due to :-" & g_crlf_twice & exp.Message
             MsgBox(strval)
             Me.Close()
+            Exit Sub
         End Try
 
         'Create the analysis table
@@ -269,6 +270,7 @@ Public Class EiFrmTemAnaOvhPerf
         Select Case LB_Mrk_Type.SelectedIndex
             Case 0
                 LB_Mrk_Cou.SelectedIndex = 0
+                LB_Mrk_Cou.Visible = True
             Case 1
                 LB_Mrk_Sec_Choice.SelectedIndex = 0
                 LB_Mrk_Sec_Choice.Visible = True

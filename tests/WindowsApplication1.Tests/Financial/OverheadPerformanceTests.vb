@@ -37,6 +37,13 @@ Public Class OverheadPerformanceTests
                    Ui.Pump()
                    Assert.Equal(0, CInt(screen.Chart_Mrk.Series(0).Points(0).YValues(0)))
                    Assert.Equal(3, CInt(screen.DGV_Mrk.Rows(3).Cells(1).Value))
+
+                   ' The sector view of marketing effort hides the country list; the overall view shows it again.
+                   screen.LB_Mrk_Type.SelectedIndex = 1
+                   screen.LB_Mrk_Sec_Choice.SelectedIndex = 2
+                   Assert.False(screen.LB_Mrk_Cou.Visible)
+                   screen.LB_Mrk_Type.SelectedIndex = 0
+                   Assert.True(screen.LB_Mrk_Cou.Visible)
                    Assert.Empty(Ui.Messages)
                End Sub)
     End Sub
