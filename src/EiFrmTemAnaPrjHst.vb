@@ -72,9 +72,9 @@ Public Class EiFrmTemAnaPrjHst
 
             'Set data to be displayed from first row
             lblcou_name.Text = row.Item("cou_name_prd")
-            lblprd_age.Text = row.Item("prd_age")
-            lblprd_qualifications.Text = row.Item("prd_qualifications")
-            lblprd_salary.Text = row.Item("prd_salary")
+            lblprd_age.Text = row.Item("prd_age").ToString()
+            lblprd_qualifications.Text = row.Item("prd_qualifications").ToString()
+            lblprd_salary.Text = row.Item("prd_salary").ToString()
 
             Try
                 ' A missing or unmatched flag image only clears the picture, so the profile below
