@@ -106,6 +106,7 @@ Public Class EiFrmTemAnaProPerf
                         "due to :-" & g_crlf_twice & ex.Message
             MsgBox(local_sql)
             Me.Close()
+            Exit Sub
 
         End Try
 
@@ -562,6 +563,9 @@ Public Class EiFrmTemAnaProPerf
         Dim to_be_displayed As String
         Dim text_string As String
 
+        If LB_Pb.SelectedIndex < 0 Then
+            Exit Sub
+        End If
         to_be_displayed = LB_Pb.Items.Item(LB_Pb.SelectedIndex).ToString()
         ' The first three characters of the item text choose the action, so the captions built in
         ' Setup_Options must keep starting with "Dis" and "Ten".
