@@ -20,6 +20,7 @@ Public Class EiFrmTemDDAlcildce
             s_sql = "Failed filling of the datastore in EiFrmTemDDAlcildce/EiFrmTemDDAlcildce_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(s_sql)
             Close()
+            Exit Sub
         End Try
         ' Only the first matching row is used.
         row_toj = ds_toj.Tables("teams_ongoing_jobs").Rows(0)
