@@ -46,6 +46,7 @@ Public Class EiFrmTemDDBc
             & "EiFrmTemDDBc/EiFrmTemDDBc_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(Exception_msg)
             Me.Close()
+            Exit Sub
         End Try
 
         row_joo = ds_tsf.Tables("jobs_on_offer").Rows(0)
