@@ -62,6 +62,7 @@ Public Class EiFrmTemDDPa
             msg = "Failed filling of the datastore in EiFrmTemDDPa/EiFrmTemDDPA_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(msg)
             Me.Close()
+            Exit Sub
         End Try
 
         With ds_target
