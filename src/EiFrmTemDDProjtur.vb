@@ -44,6 +44,7 @@ Public Class EiFrmTemDDProjtur
             sql = "Failed filling of the datastore in EiFrmTemDDProjtur/EiFrmTemDDProjtur_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(sql)
             Me.Close()
+            Exit Sub
         End Try
         ' 
         '
@@ -74,7 +75,7 @@ Public Class EiFrmTemDDProjtur
         '
         ' fill the rows of the source virtual table
         '
-        Dim total_turnover As Single
+        Dim total_turnover As Double
         ' each selected row supplies the job number and the labour figures. With no rows the grid
         ' is empty and the total shows 0.
         For Each row_source_filter In g_selectRows
