@@ -78,6 +78,7 @@ Public Class EiFrmTemDDRet
             MsgBox(Sqlstring)
 
             Me.Close()
+            Exit Sub
         End Try
 
         'Now we create the datatable in which we will place our results and that is linked to the datagrid
