@@ -53,6 +53,7 @@ Public Class EiFrmTemDDSc
             query = "Failed filling of the datastore in EiFrmTemDDSc/EiFrmTemDDSc_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(query)
             Me.Close()
+            Exit Sub
         End Try
 
         ' Set dr for the one and only row in jobs_on_offer
