@@ -65,6 +65,7 @@ Public Class EiFrmTemDecFin
                 "EiFrmTemDecFin/EiFrmTemDecFin_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(err_str)
             Me.Close()
+            Exit Sub
         End Try
 
         'SET UP DATA BINDINGS
@@ -154,7 +155,8 @@ Public Class EiFrmTemDecFin
 
         Catch ex As Exception
             ' If the update fails, only this message is shown and the close goes ahead.
-            MsgBox("failed to update database in EiFrmTemDecFin/EiFrmTemDecFin_FormClosing")
+            MsgBox("failed to update database in EiFrmTemDecFin/EiFrmTemDecFin_FormClosing due to :-" & _
+                g_crlf_twice & ex.Message)
         End Try
     End Sub
     Private Sub Mnu_Change_Period_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mnu_Change_Period.Click
@@ -682,6 +684,7 @@ Public Class EiFrmTemDecFin
         Dim row_key_col As String
         Dim row_array() As DataRow
 
+        If LB_Options.SelectedIndex < 0 Then Exit Sub
         row_key_col_1 = LB_Options.Items(LB_Options.SelectedIndex).ToString
         'should probably make in to constants here, but cass makes it difficult as multiple listboxes
         Select Case row_key_col_1.Substring(0, 3)
