@@ -32,6 +32,7 @@ Public Class EiFrmTemDecJobpLab
             jmp_str = "Failed filling of the datastore in EiFrmTemDecJobpLab/EiFrmTemDecJobpLab_Load due to :-" & EiModSubsPm.g_crlf_twice & ex.Message
             MsgBox(jmp_str)
             Me.Close()
+            Exit Sub
         End Try
 
         ' setup and load the binding sources 
@@ -94,7 +95,7 @@ Public Class EiFrmTemDecJobpLab
     Private Sub EiFrmTemDecJobp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' do a last validation of the grid (mainly over labour figures)
-        Validate_Labour_Changes()
+        If m_old_dec_per <> 0 Then Validate_Labour_Changes()
         Recalculate_Pool_Details()
         ' validate the data (includes the decision validation)
         Validate_Data()
@@ -420,6 +421,7 @@ Public Class EiFrmTemDecJobpLab
 
     Private Sub LB_Options_Tdo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LB_Options_Tdo.Click
 
+        If LB_Options_Tdo.SelectedIndex < 0 Then Exit Sub
         Dim option_string As String = LB_Options_Tdo.Items(LB_Options_Tdo.SelectedIndex).ToString
         ' The action is chosen by the first three characters of the option text, so "Dis" must
         ' match the wording added in Setup_Tdo_Options.
