@@ -55,6 +55,7 @@ Public Class EiFrmTemDecJobpPrj
             sql = "Failed filling of the datastore in EiFrmTemDecJobpPrj/EiFrmTemDecJobpPrj_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(sql)
             Me.Close()
+            Exit Sub
         End Try
 
         'Set the binding source
@@ -143,7 +144,7 @@ Public Class EiFrmTemDecJobpPrj
                 m_dataAdapter_tdo.Update(m_dataset_db, "teams_decisions_ongoing_jobs")
 
             Catch ex As Exception
-                MsgBox("failed to update database in EiFrmTemDecJobpPrj")
+                MsgBox("failed to update database in EiFrmTemDecJobpPrj due to :-" & g_crlf_twice & ex.Message)
             End Try
         End If
 
@@ -299,6 +300,7 @@ Public Class EiFrmTemDecJobpPrj
             End If
         Next
         If Not ok_check Then
+            m_data_ok = False
             error_message = error_message & "At least one project manager bonus exceeds 50%, which is far more than is needed to achieve the maximum project manager improvement."
         End If
 

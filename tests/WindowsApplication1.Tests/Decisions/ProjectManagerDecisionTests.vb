@@ -78,7 +78,13 @@ Public Class ProjectManagerDecisionTests
                    Pick_From_Agency("Claire Dubois")
                    Click_Item(screen.LB_Options_Tdo, "Recruit from the agency onto job 301")
 
+                   ' A bonus over 50% keeps the screen open until it is put right.
                    Select_Job(screen, 202)
+                   screen.DGV_Results_Tdo.CurrentRow.Cells("tdo_prjmanbonus").Value = 60
+                   screen.Close()
+                   Assert.Equal("At least one project manager bonus exceeds 50%, which is far more than is needed to achieve the maximum project manager improvement.", Ui.Messages.Single())
+                   Assert.Same(screen, Ui.Open_Form(Of EiFrmTemDecJobpPrj)())
+                   Ui.Messages.Clear()
                    screen.DGV_Results_Tdo.CurrentRow.Cells("tdo_prjmanbonus").Value = 20
                    screen.Close()
                    Assert.Empty(Ui.Messages)
