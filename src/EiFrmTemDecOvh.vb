@@ -43,6 +43,7 @@ Public Class EiFrmTemDecOvh
             sql_string = "Failed filling of the datastore in EiFrmTemDecOvh/EiFrmTemDecOvh_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(sql_string)
             Me.Close()
+            Exit Sub
         End Try
 
         Bindingsource_Tdoh_Mrk.DataSource = m_dataset_db
@@ -427,6 +428,7 @@ Public Class EiFrmTemDecOvh
         End If
 
         'check that the MAOH sector splits =100%
+        Screen_Calculations()
         If lbl_totmrksplit.Text <> "100 %" Then
             msg_string = "Marketing Overhead sector splits must sum to 100%."
             MessageBox.Show(msg_string, "Validating Decisions", MessageBoxButtons.OK, MessageBoxIcon.Stop)
