@@ -83,6 +83,7 @@ Public Class EiFrmTemDecPro
             & ex.Message
             MsgBox(l_str_select)
             Me.Close()
+            Exit Sub
         End Try
 
         ' Set up the reporting binding source
@@ -482,6 +483,7 @@ InitialiseErrorExit:
         Dim l_data_set_client_decisions As New DataSet
 
         Dim l_last_cur_job_num As Integer = m_jobnum
+        If LB_Options_Bid.SelectedIndex < 0 Then Exit Sub
         Dim l_bidyesno As String = LB_Options_Bid.Items(LB_Options_Bid.SelectedIndex).ToString
 
         ' Set the linked joo table rows
