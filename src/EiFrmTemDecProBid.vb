@@ -73,6 +73,7 @@ Public Class EiFrmTemDecProBid
                 ex.Message
             MsgBox(l_str_sql)
             Me.Close()
+            Exit Sub
         End Try
 
         ' The tdp and risk rows edited on this form are rows of the shared g_dataset.
@@ -182,6 +183,9 @@ Public Class EiFrmTemDecProBid
 
     Private Sub EiFrmTemDecProBid_FormClosing(ByVal sender As System.Object, _
                                           ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+
+        ' The job row is not set when loading failed, so there is nothing to validate or save.
+        If m_row_joo Is Nothing Then Exit Sub
 
         Call Validate_Data()
 
