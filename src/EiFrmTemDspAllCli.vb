@@ -27,6 +27,7 @@ Public Class EiFrmTemDspAllCli
                 g_crlf_twice & ex.Message
             MsgBox(sql)
             Me.Close()
+            Exit Sub
         End Try
         ' Suppresses the TextChanged handler while the combos are filled, so Display_Data doesn't
         ' run before the binding source has its data.
@@ -119,7 +120,7 @@ Public Class EiFrmTemDspAllCli
         If Me.m_cli_name = "" Then
             ' do nothing
         Else
-            Me.lblcli_profile.Text = Me.Dgv_Results.Item("cli_profile", p1).Value
+            Me.lblcli_profile.Text = Convert.ToString(Me.Dgv_Results.Item("cli_profile", p1).Value)
         End If
     End Sub
 
