@@ -20,6 +20,7 @@ Public Class EiFrmTemDspAllCou
             ls_message = "Failed filling of the datastore in EiFrmTemDspAllCou/EiFrmTemDspAllCou_Load due to :-" + g_crlf_twice + lo_exp.Message
             MsgBox(ls_message)
             Me.Close()
+            Exit Sub
         End Try
 
         ' Associate the data in the datasets to the binding sources
