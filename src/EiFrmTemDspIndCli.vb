@@ -47,6 +47,7 @@ Public Class EiFrmTemDspIndCli
                         g_crlf_twice & ex.Message
             MsgBox(mySqlStr)
             Me.Close()
+            Exit Sub
         End Try
 
         ' nominate the single row in this table.
