@@ -30,6 +30,7 @@ Public Class EiFrmTemDspIndCon
                   ex.Message
             MsgBox(Sql)
             Me.Close()
+            Exit Sub
         End Try
 
         ' Needs a matching consultant whose cou_id exists in countrys, since the join drops it
