@@ -29,6 +29,7 @@ Public Class EiFrmTemDspIndPrj
             sql = "Failed filling of the datastore in EiFrmTemDspIndPrj/EiFrmTemDspIndPrj_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(sql)
             Me.Close()
+            Exit Sub
         End Try
         '
         'now set up the datarow for simplicity of reference and set up the page
