@@ -50,6 +50,7 @@ Public Class EiFrmTemKPIDCli
             sqlstring = "Failed filling of the datastore in EiFrmTemKPIDli/EiFrmTemKPIDCli_Load due to :-" & g_crlf_twice & excpt.Message
             MsgBox(sqlstring)
             Me.Close()
+            Exit Sub
         End Try
 
         ' --------------------------------------------------------------------------------
