@@ -33,6 +33,7 @@ Public Class EiFrmTemKPIDCv
             & g_crlf_twice & exception_sql_do.Message
             MsgBox(sql_string)
             Me.Close()
+            Exit Sub
         End Try
         ' Every value column is a String so the grid shows the preformatted text. Column names
         ' must match the grid columns' DataPropertyName.
@@ -73,7 +74,7 @@ Public Class EiFrmTemKPIDCv
                 per4_comp_val = dr_ds_row.Item("tsf_compvalue")
 
             End If
-            If dr_ds_row.Item("tsf_per") >= 5 Then
+            If dr_ds_row.Item("tsf_per") >= 5 And per4_comp_val <> 0 Then
                 ' Multiple = (end value - period 4 value) / |period 4 value| + 1. With period 4 at
                 ' 200,000 and end at 250,000 it gives 1.25. The absolute divisor keeps the
                 ' direction right when period 4 is negative: -100,000 then -50,000 gives 1.5.
