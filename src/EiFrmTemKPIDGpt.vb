@@ -58,6 +58,7 @@ Public Class EiFrmTemKPIDGpt
             l_com = "Failed filling of the datastore in EiFrmTemKPIDGpt/EiFrmTemKPIDGpt_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(l_com)
             Me.Close()
+            Exit Sub
         End Try
 
         ' Populate the dataset table
@@ -139,8 +140,10 @@ Public Class EiFrmTemKPIDGpt
                 ' size, plus 1. For example, benchmark 0.2000 and ratio 0.2500 give (0.05 / 0.2) +
                 ' 1 = 1.2500. Math.Abs keeps a rise above a negative benchmark above 1: benchmark
                 ' -0.1 and ratio 0.1 give 3. With no period 4 row the benchmark stays 0.
-                l_temp = ((l_cumulturnover - l_benchmark_ratio) / Math.Abs(l_benchmark_ratio)) + 1
-                row("ad_multofbenchmark") = Format(l_temp, "##0.0000")
+                If l_benchmark_ratio <> 0 Then
+                    l_temp = ((l_cumulturnover - l_benchmark_ratio) / Math.Abs(l_benchmark_ratio)) + 1
+                    row("ad_multofbenchmark") = Format(l_temp, "##0.0000")
+                End If
             End If
 
             'Add teams_performance_ratings to the data grid view for the kpis to yield the
