@@ -26,6 +26,8 @@ Public Class EiFrmTemSelCon
                 " due to :-" + EiModSubsPm.g_crlf_twice + ex.Message
             MsgBox(l_string)
 
+            EiModSubsPm.g_cod_num = 0
+            EiModSubsPm.g_cod_name = ""
             Me.Close()
             Exit Sub
 
@@ -219,6 +221,11 @@ Public Class EiFrmTemSelCon
     Private Sub LB_Options_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LB_Options.Click
 
         Dim l_selected_option As String
+
+        If Me.LB_Options.SelectedIndex < 0 Then
+            Me.Close()
+            Exit Sub
+        End If
 
         l_selected_option = Me.LB_Options.Items(Me.LB_Options.SelectedIndex).ToString
 
