@@ -46,6 +46,7 @@ Public Class EiFrmTemSelInv
                         ex.Message
             MsgBox(CStr_sql)                                    ' AUDIT=1
             Me.Close()
+            Return
         End Try
 
         ' //
@@ -214,6 +215,9 @@ Public Class EiFrmTemSelInv
                             ByVal e As System.EventArgs) _
                             Handles LB_Options.Click
 
+        If LB_Options.SelectedIndex < 0 Then
+            Return
+        End If
         Dim lb_text As String = LB_Options.Items(LB_Options.SelectedIndex).ToString
         Select Case lb_text.Substring(0, 6)
             Case "Select"
