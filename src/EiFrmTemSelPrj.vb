@@ -24,7 +24,10 @@ Public Class EiFrmTemSelPrj
         Catch ex1
             q_string = "Failed filling of the datastore in EiFrmTemSelPrj/EiFrmTemSelPrj_Load due to :-" + g_crlf_twice + ex1.Message
             MsgBox(q_string)
+            g_prd_num = 0
+            g_prd_name = ""
             Me.Close()
+            Exit Sub
         End Try
         '
         g_prd_num = 0
@@ -168,6 +171,9 @@ Public Class EiFrmTemSelPrj
         Dim command As String
         Dim q_string As String
         '
+        If LB_Options.SelectedIndex < 0 Then
+            Exit Sub
+        End If
         command = LB_Options.Items(LB_Options.SelectedIndex).ToString
         ' The only items come from "Select " + name, so the first six characters identify the
         ' command.
