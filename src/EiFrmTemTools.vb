@@ -185,6 +185,7 @@ Public Class EiFrmTemTools
                 File.Delete(ftilestring)
             End If
             ftile = New StreamWriter(ftilestring)
+            Try
 
             ' The team and period header is always written. If no box is ticked, the file holds
             ' only this header.
@@ -417,7 +418,9 @@ Public Class EiFrmTemTools
                 ftile.WriteLine()
             End If
             ' The file is closed before the message, so it is complete when the user opens it.
-            ftile.Close()
+            Finally
+                ftile.Close()
+            End Try
             instring = "The selected decisions have been exported to :-" & EiModSubsPm.g_crlf_single &
                                ftilestring &
                                EiModSubsPm.g_crlf_twice &
@@ -545,6 +548,7 @@ Public Class EiFrmTemTools
                 File.Delete(ftilestring)
             End If
             ftile = New StreamWriter(ftilestring)
+            Try
             selected_string = Cmb_Ei.Text
             Select Case selected_string
                 Case "Client details"
@@ -821,7 +825,9 @@ Public Class EiFrmTemTools
 
             End Select
             ' Closed before the message so the CSV is complete when it is reported.
-            ftile.Close()
+            Finally
+                ftile.Close()
+            End Try
             instring = "The selected information has been exported to :-" & EiModSubsPm.g_crlf_single &
                                 ftilestring &
                                 EiModSubsPm.g_crlf_twice
