@@ -164,11 +164,11 @@ Partial Module EiModSubsShared
                         Select Case Math.Abs(p3)
                             Case Is <= 0
                                 vi_lion = "has no affect on"
-                            Case Is <= 0.2
+                            Case Is <= 0.2F
                                 vi_lion = "slightly"
-                            Case Is <= 0.4
+                            Case Is <= 0.4F
                                 vi_lion = "noticeably"
-                            Case Is <= 0.6
+                            Case Is <= 0.6F
                                 vi_lion = "significantly"
                             Case Else
                                 vi_lion = "dramatically"
@@ -214,13 +214,13 @@ Partial Module EiModSubsShared
                         Select Case Math.Abs(p3)
                             Case Is <= 0
                                 vi_lion = "none"
-                            Case Is <= 0.2
+                            Case Is <= 0.2F
                                 vi_lion = "marginal"
-                            Case Is <= 0.4
+                            Case Is <= 0.4F
                                 vi_lion = "small"
-                            Case Is <= 0.6
+                            Case Is <= 0.6F
                                 vi_lion = "reasonable"
-                            Case Is <= 0.8
+                            Case Is <= 0.8F
                                 vi_lion = "noticeable"
                             Case Is <= 0.9
                                 vi_lion = "considerable"
