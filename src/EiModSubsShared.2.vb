@@ -64,6 +64,7 @@ Partial Module EiModSubsShared
             teamsongoingjadp.Fill(tempds, "teams_ongoing_jobs")
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Client_History")
+            Exit Sub
         End Try
 
         ' The table is dropped and rebuilt on every call, so earlier rows and columns never mix
