@@ -96,9 +96,10 @@ Partial Module EiModSubsShared
             adrdr_tpaf.Fill(local_ds, "teams_period_affects")
 
         Catch excep As Exception
-            ' Processing continues after this message, and the lookups below use whichever tables
-            ' were filled.
+            ' Processing stops after this message, so no summary is built from partly filled
+            ' tables.
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Company_Performance_Summary")
+            Exit Sub
         End Try
 
         ' DECLARE LOCAL VARIABLES
@@ -1050,8 +1051,10 @@ Partial Module EiModSubsShared
             percent_mke = Math.Round(row_data(7) / (endp - startp + 1), 0)
             row_tso.Item("ad_avgamtworkwon") = percent_mke
             ' AVG % MARGIN ON BID
-            percent_mke = Math.Round(((row_data(7) - row_data(8)) / row_data(8)) * 100, 1)
-            row_tso.Item("ad_avgmrginworkwon") = percent_mke
+            If row_data(8) <> 0 Then
+                percent_mke = Math.Round(((row_data(7) - row_data(8)) / row_data(8)) * 100, 1)
+                row_tso.Item("ad_avgmrginworkwon") = percent_mke
+            End If
             If row_data(4) <> 0 Then
                 row_tso.Item("ad_njwbo") = row_data(5)
                 row_tso.Item("ad_njwdb") = row_data(6)
