@@ -118,6 +118,7 @@ Partial Module EiModSubsShared
 
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Consultant_History")
+            Exit Sub
         End Try
 
         Select Case p4
