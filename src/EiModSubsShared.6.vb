@@ -152,6 +152,7 @@ Partial Module EiModSubsShared
 
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Period_Analysis")
+            Exit Sub
         End Try
 
         'populate datatable wih necessary rows
