@@ -152,9 +152,9 @@ Partial Module EiModSubsShared
       da_coun.Fill(ds, "project_managers_details")
 
     Catch ex As Exception
-      ' A failed fill is only reported. The loops below still run against whatever tables were
-      ' filled.
+      ' A failed fill is reported and the history is left empty, with p5 still False.
       MsgBox("failed filling of datastore in EiModSubsShared/Extract_Project_Manager_History")
+      Return
     End Try
 
     For Each dr In ds.Tables.Item("project_managers_details").Rows
@@ -358,6 +358,7 @@ Partial Module EiModSubsShared
             p2 = Mid(p2, i_pos + i_del)
           End If
         Case "TEAM_MEMBERS"
+          p2 = ""
         Case "EMAIL_ADDRESSES"
           If i_pos = 0 Then
             If InStr(p2, "@") <> 0 Then
