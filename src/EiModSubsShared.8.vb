@@ -99,6 +99,7 @@ Partial Module EiModSubsShared
 
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Forward_Workload_And_Margin")
+            Exit Sub
         End Try
 
         l_array_rows_tji = l_ds.Tables("teams_jobs_identified").Select
@@ -155,6 +156,7 @@ Partial Module EiModSubsShared
             l_rowdisp("joo_desc") = l_rowjoo("joo_desc")
             l_rowdisp("joo_sectdesc") = l_rowjoo("joo_sectdesc")
             l_rowdisp("cli_name") = l_rowjoo("cli_name")
+            l_rowdisp("joo_bimmodelused") = IIf(l_rowjoo("joo_bimmodelused"), "Yes", "No")
             l_rowdisp("joo_type") = l_rowjoo("joo_type")
             l_rowdisp("joo_typedesc") = l_rowjoo("joo_typedesc")
             l_rowdisp("joo_sizedesc") = l_rowjoo("joo_sizedesc")
@@ -257,6 +259,7 @@ Partial Module EiModSubsShared
 
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Risk_Analysis")
+            Exit Sub
         End Try
 
         ' The table is rebuilt on each call so old risk rows never mix with new ones.
