@@ -51,6 +51,7 @@ Partial Module EiModSubsShared
 
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Company_Performance_Summary")
+            Exit Sub
 
         End Try
         ' Removed first so that repeated calls rebuild the table rather than fail on a duplicate
@@ -218,6 +219,7 @@ Partial Module EiModSubsShared
             g_da.Fill(g_ds, "teams_period_affects")
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiModSubsShared/Extract_Team_Period_Affects")
+            Exit Sub
 
         End Try
 
