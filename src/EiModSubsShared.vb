@@ -130,6 +130,8 @@ Partial Module EiModSubsShared
 
             MsgBox("failed filling of datastore in EiModSubsShared/Determine_Consultant_Availability")
 
+            Exit Sub
+
         End Try
 
         For Each dr1 In ds1.Tables("consultants_details").Rows
@@ -265,6 +267,8 @@ Partial Module EiModSubsShared
         Catch ex As Exception
 
             MsgBox("failed filling of datastore in EiModSubsShared/Determine_Investment_Availability")
+
+            Exit Sub
 
         End Try
 
@@ -455,6 +459,8 @@ Partial Module EiModSubsShared
         Catch ex As Exception
 
             MsgBox("failed filling of datastore in EiModSubsShared/Determine_Project_Manager_Availability")
+
+            Exit Sub
 
         End Try
 
@@ -777,6 +783,8 @@ Partial Module EiModSubsShared
         Catch ex As Exception
 
             MsgBox("failed filling of datastore in EiModSubsCc/Determine_Rival_Companies")
+
+            Exit Sub
 
         End Try
 
