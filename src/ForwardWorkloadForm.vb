@@ -36,6 +36,7 @@ Public Class EiFrmTemDDFw
             sql = "Failed filling of the datastore in ForwardWorkloadForm/ForwardWorkloadForm_Load due to :-" & g_crlf_twice & excep.Message
             MsgBox(sql)
             Me.Close()
+            Exit Sub
         End Try
         ' end of retrieving data/..
 
