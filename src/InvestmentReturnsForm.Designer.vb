@@ -128,7 +128,7 @@ Partial Class EiFrmTemDDIr
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle4.Format = "###,##0"
         Me.ti_reqvalue.DefaultCellStyle = DataGridViewCellStyle4
-        Me.ti_reqvalue.HeaderText = "Investment"
+        Me.ti_reqvalue.HeaderText = "Invested"
         Me.ti_reqvalue.Name = "ti_reqvalue"
         Me.ti_reqvalue.ReadOnly = True
         Me.ti_reqvalue.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
