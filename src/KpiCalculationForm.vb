@@ -57,6 +57,7 @@ Public Class EiFrmTemKPIDSp
 
         Catch ex As Exception
             MsgBox("failed filling of datastore in KpiCalculationForm/KpiCalculationForm_Load")
+            Exit Sub
         End Try
 
         ' Every display column after the first is a string holding already formatted text. The
@@ -162,7 +163,7 @@ Public Class EiFrmTemKPIDSp
                 shareprice_bench = dr_mystatusrow("tsf_shrprc")
             End If
 
-            If dr_mystatusrow("tsf_per") >= 5 Then
+            If dr_mystatusrow("tsf_per") >= 5 And shareprice_bench <> 0 Then
                 ' For a positive benchmark this equals shareprice / shareprice_bench, e.g. bench
                 ' 2.00 and price 2.50 give 0.25 + 1 = 1.2500. Taking Abs of the benchmark keeps a
                 ' rise counted as growth when the benchmark is negative, e.g. bench -2.00 and
