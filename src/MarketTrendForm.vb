@@ -25,6 +25,7 @@ Public Class EiFrmTemIiMt
             ' The error text is shown before the form is closed.
             MsgBox(sqlstr)
             Me.Close()
+            Exit Sub
         End Try
         ' While this flag is set, the SelectedIndexChanged handlers exit early, so setting the
         ' four list indexes below does not redraw each view once per change.
