@@ -27,6 +27,7 @@ Public Class EiFrmTemIiTf
                            " due to :-" & EiModSubsPm.g_crlf_twice & ex.Message
             MsgBox(ls_str)
             Me.Close()
+            Exit Sub
         End Try
 
         ltb_Temp = lds_Results.Tables.Add("timeframe")
