@@ -51,13 +51,13 @@ Public Class EiFrmTemAnaWe
         where_values.Add(g_tem_num)
 
         'Add the fixed filters to the master where clause
-        For mode_ind As Integer = 1 To 2
+        For mode_ind As Integer = 1 To 4
             mode_string = g_mode_string(mode_ind, 1)
             If mode_string = "FIXED" Then
                 field_string = g_mode_string(mode_ind, 2)
                 If field_string = "[ALL]" Then
                     'do nothing here
-                ElseIf field_string = "None" Then
+                ElseIf mode_ind = 3 AndAlso field_string = "None" Then
                     where_master_string = where_master_string & "and joo_jobnum = 0 "
                 Else
                     Select Case mode_ind
@@ -67,6 +67,12 @@ Public Class EiFrmTemAnaWe
                         Case 2
                             cmd_string = "and twe_impactcat = ? "
                             where_values.Add(g_mode_string(2, 2))
+                        Case 3
+                            cmd_string = "and joo_jobnum = ? "
+                            where_values.Add(g_mode_string(3, 2))
+                        Case 4
+                            cmd_string = "and twe_impactnature = ? "
+                            where_values.Add(g_mode_string(4, 2))
                     End Select
                     where_master_string = where_master_string + cmd_string
                 End If
