@@ -58,6 +58,7 @@ Partial Public Class EiFrmTemAnaFinPerf
             tAdapter2.Fill(tDs2, "investments_used")
         Catch ex As Exception
             MsgBox("failed filling of datastore in EiFrmTemAnaFinPerf/Extract_Investment_History_All_Jobs")
+            If tDs2.Tables("investments_used") Is Nothing Then tDs2.Tables.Add("investments_used")
         End Try
 
         ' create a data table to contain the values to present
