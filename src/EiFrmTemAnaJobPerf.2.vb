@@ -109,6 +109,7 @@ Partial Public Class EiFrmTemAnaJobPerf
             sqlstr = "Failed filling of the datastore in EiFrmTemAnaJobPerf/EiFrmTemAnaJobPerf_Load due to :-" & g_crlf_twice & ex.Message
             MsgBox(sqlstr)
             Me.Close()
+            Exit Sub
         End Try
 
         ' While this flag is True, the TextChanged handler skips Display_Data, so filling and
