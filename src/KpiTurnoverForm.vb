@@ -158,7 +158,7 @@ Public Class EiFrmTemKPIDTur
                 dsrow_kpi("ad_benchmark") = "YES"
             End If
 
-            If dsrow_status.Item("tsf_per") >= 5 Then
+            If dsrow_status.Item("tsf_per") >= 5 And min_apd <> 0 Then
                 ' The multiple is (this year's average minus the benchmark) over the size of
                 ' the benchmark, plus 1. For example, a benchmark of 120,000 and a year
                 ' average of 150,000 give 30,000 / 120,000 + 1 = 1.25. Math.Abs keeps a rise
