@@ -185,7 +185,7 @@ Public Class EiFrmTemKPIDFw
                 benchmark = dr_tsf.Item("tsf_fwdwrk")
                 dr.Item("ad_benchmark") = "YES"
             End If
-            If dr_tsf.Item("tsf_per") >= 5 Then
+            If dr_tsf.Item("tsf_per") >= 5 And benchmark <> 0 Then
                 ' The multiple is (end forward workload - benchmark) / |benchmark| + 1, e.g.
                 ' 250,000 against a benchmark of 200,000 gives 50,000 / 200,000 + 1 = 1.25. Taking
                 ' the absolute value keeps a rise above a negative benchmark showing as more than
