@@ -160,12 +160,12 @@ Public Class EiFrmTemKPIDCe
                 ad_bmark = ad_delta
             End If
             REM ---- Multiple of benchmark (Average CBU / Average CBU Hist (Period 4)) measured for period 5 to n
-            If dr_status("tsf_per") >= 5 Then
+            If dr_status("tsf_per") >= 5 And ad_bmark <> 0 Then
                 ' The multiple of the benchmark compares the current average CBU with the period-4
                 ' average. For example, a benchmark of 80.0 and an average of 88.0 give (8 / 80) +
                 ' 1 = 1.1000. For a positive benchmark this equals average / benchmark, and
                 ' Math.Abs keeps a rise above a negative benchmark showing as more than 1. A zero
-                ' benchmark gives Infinity or NaN from Single division rather than an error.
+                ' benchmark leaves the multiple blank.
                 ad_ind = ((ad_delta - ad_bmark) / Math.Abs(ad_bmark)) + 1
                 dr_ad("ad_multofbenchmark") = Format(ad_ind, "##0.0000")
             End If
