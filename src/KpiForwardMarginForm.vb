@@ -156,7 +156,7 @@ Public Class EiFrmTemKPIDFm
                 sng_benchmark = drw_data("tsf_fwdmrg")
                 drw_mod("ad_benchmark") = "YES"
             End If
-            If drw_data("tsf_per") >= 5 Then
+            If drw_data("tsf_per") >= 5 And sng_benchmark <> 0 Then
                 ' The distance from the benchmark is divided by the benchmark's absolute value, so
                 ' a rise always gives a multiple above 1, even when the benchmark is negative. For
                 ' example, a benchmark of 200,000 and a margin of 250,000 give 1.2500. A benchmark
