@@ -1,4 +1,0 @@
-Partial Public Class EiFrmTemAnaMp
-    Inherits System.Windows.Forms.Form
-
-End Class
