@@ -48,7 +48,7 @@ Public Class EiFrmOpeningPm
             If comp_name_pos <> 0 Or i <> 0 Then
                 str_temp = "BECAUSE OF WINDOWS SECURITY FEATURES, DO NOT PUT YOUR COMPANY DATABASE IN THE 'PROGRAM FILES' OR 'WINDOWS' FOLDERS ON YOUR COMPUTER." & g_crlf_twice & _
                   "If you have done so, close the software down, and move your database to a more appropriate folder, as explained in the Torritro Installation Guide when the software was installed."
-                MsgBox(str_temp, vbOKOnly + 16, "Database Location")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Database Location")
                 Exit Sub
             End If
 
@@ -58,7 +58,7 @@ Public Class EiFrmOpeningPm
             ' identifier always has at least one character.
             If comp_name_pos <= 1 Then
                 str_temp = "Database " & str_comp_name & " does not have a competition identifier"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
             str_comp_id = Microsoft.VisualBasic.Left(str_comp_name, comp_name_pos - 1)
@@ -68,7 +68,7 @@ Public Class EiFrmOpeningPm
             comp_name_pos = InStr(UCase(str_per_name), ".DAT")
             If comp_name_pos = 0 Then
                 str_temp = "Database " & str_comp_name & " does not have a valid extension"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
             ' This drops the last four characters, so "T3P2.dat" becomes "T3P2".
@@ -77,14 +77,14 @@ Public Class EiFrmOpeningPm
             comp_name_pos = InStr(UCase(str_per_name), "T")
             If comp_name_pos = 0 Then
                 str_temp = "Database " & str_comp_name & " does not have a valid team identifier/number"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
             comp_name_pos = comp_name_pos + 1
             i = InStr(UCase(str_per_name), "P")
             If i = 0 Then
                 str_temp = "Database " & str_comp_name & " does not have a valid period identifier/number"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
             ' P must sit at least two places after T, so the team number has at least one
@@ -92,7 +92,7 @@ Public Class EiFrmOpeningPm
             ' team text is 1 character long.
             If i <= comp_name_pos Then
                 str_temp = "Database " & str_comp_name & " does not have valid team/period number structure"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
             j = i - comp_name_pos
@@ -101,7 +101,7 @@ Public Class EiFrmOpeningPm
             str_team_no = Val(Mid(str_per_name, comp_name_pos, j))
             If Not (str_team_no >= 0 And str_team_no <= 999) Then
                 str_temp = "Database " & str_comp_name & " has an invalid team number"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
             ' Everything after the P is the period number, so "T3P2" gives "2". Zero or text that
@@ -109,7 +109,7 @@ Public Class EiFrmOpeningPm
             str_period_no = Val(Microsoft.VisualBasic.Right(str_per_name, Len(str_per_name) - i))
             If Not (str_period_no >= 1) Then
                 str_temp = "Database " & str_comp_name & " has an invalid period number"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Exit Sub
             End If
 
@@ -123,7 +123,7 @@ Public Class EiFrmOpeningPm
                 If System.IO.File.Exists(str_per_name) Then
                     str_temp = "The database " & g_dbsource & " is in use, implying that the software was not closed down properly the last time it was used." & g_crlf_twice & _
                       "Delete the lock file, " & str_per_name & ", and then try again."
-                    MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                    MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                     Exit Sub
                 End If
             End If
@@ -170,7 +170,7 @@ Public Class EiFrmOpeningPm
             r_param = ds.Tables("parameter").Rows(0)
             If UCase(r_param.Item("par_compid")) <> UCase(str_comp_id) Then
                 str_temp = "Database " & str_comp_name & " has the wrong internal competition identifier"
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Connection.Close()
                 Exit Sub
             End If
@@ -180,7 +180,7 @@ Public Class EiFrmOpeningPm
             ' from the file name.
             If r_tdg.Item("tem_num") <> str_team_no Then
                 str_temp = "The data in " & str_comp_name & " is not for team " & str_team_no & " but for team number " & r_tdg.Item("tem_num")
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Connection.Close()
                 Exit Sub
             End If
@@ -189,7 +189,7 @@ Public Class EiFrmOpeningPm
             r_team = ds.Tables("teams").Rows(0)
             If r_team.Item("tem_cpc") <> str_period_no Then
                 str_temp = "Database " & str_comp_name & " has the wrong internal period number." & g_crlf_twice & "The internal period number is " & (r_team.Item("tem_cpc"))
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Connection.Close()
                 Exit Sub
             End If
@@ -200,7 +200,7 @@ Public Class EiFrmOpeningPm
             drArr = ds.Tables("teams_decisions_general").Select(str_temp)
             If drArr.Count = 0 Then
                 str_temp = "Database " & str_comp_name & " does not contain the correct internal period details for Team " & str_team_no
-                MsgBox(str_temp, vbOKOnly + 16, "Selecting the Company Database")
+                MsgBox(str_temp, vbOKOnly + vbCritical, "Selecting the Company Database")
                 Connection.Close()
                 Exit Sub
             End If
