@@ -13,7 +13,7 @@ Partial Public Class EiFrmTemAnaJobInd
         Dim dataarray() As DataRow
         Dim sqlstring, perstart As String
         Dim value As Single
-        Dim pastjob As Boolean
+        Dim first_period As Boolean
 
         Dim datatablenew As DataTable = m_analysis_data.Tables.Add("jobsummary")
         Dim datacolumn As DataColumn
@@ -129,7 +129,7 @@ Partial Public Class EiFrmTemAnaJobInd
                 datarow("ad_status") = "Current"
                 'Find out whether this period is a past period 
                 perstart = ""
-                Call Current_Job_Period(TeamCpc, m_row_tji("tji_per"), perfin, perstart, pastjob)
+                Call Current_Job_Period(TeamCpc, m_row_tji("tji_per"), perfin, perstart, first_period)
                 ' For example, joo_dur 5 and perfin 3 give duration 2, shown as "3 planned periods
                 ' left". A negative value means the job has run past its planned duration.
                 duration = m_row_joo("joo_dur") - perfin
@@ -140,8 +140,8 @@ Partial Public Class EiFrmTemAnaJobInd
                         datarow("ad_compstatus") = "FINAL planned period"
                     Case Else
                         ' A positive duration still shows "About to start" when Current_Job_Period
-                        ' reports pastjob.
-                        If pastjob = True Then
+                        ' reports first_period.
+                        If first_period = True Then
                             datarow("ad_compstatus") = "About to start"
                         Else
                             datarow("ad_compstatus") = (duration + 1) & " planned periods left"

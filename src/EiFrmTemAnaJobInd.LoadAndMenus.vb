@@ -10,7 +10,7 @@ Partial Public Class EiFrmTemAnaJobInd
         Dim l_res2 As Integer
         Dim l_sql As String
         Dim l_rows() As System.Data.DataRow
-        Dim l_sqr_error As Boolean
+        Dim l_first_period As Boolean
 
         Try
 
@@ -309,7 +309,7 @@ Partial Public Class EiFrmTemAnaJobInd
                                                m_row_tji.Item("tji_per"), _
                                                l_cpc, _
                                                l_msg, _
-                                               l_sqr_error)
+                                               l_first_period)
                 m_job_overrun = False
                 ' Example: with a duration of 8 periods and a current period of 9, the job is
                 ' overrunning.
@@ -329,7 +329,7 @@ Partial Public Class EiFrmTemAnaJobInd
                     .DataMember = "jobsummary"
                     .Sort = "ad_compper"
                 End With
-                If Not l_sqr_error Then
+                If Not l_first_period Then
                     ' An empty mode string selects the last processed period. Otherwise Val reads
                     ' its leading digits, so "12" gives 12 and text without digits gives 0.
                     If g_mode_string(1, 1) = "" Then

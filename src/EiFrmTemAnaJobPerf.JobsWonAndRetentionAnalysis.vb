@@ -32,7 +32,7 @@ Partial Public Class EiFrmTemAnaJobPerf
         Dim l_npp As Integer
         Dim l_labcontingency As Single
         Dim l_labadjrisk As Single
-        Dim l_copmleted As Integer
+        Dim l_completion_status As Integer
 
 
         l_datatable = m_analysis_data.Tables.Add("jobswon_analysis")
@@ -145,11 +145,11 @@ Partial Public Class EiFrmTemAnaJobPerf
                     l_datarow_ana("ad_compratio") = l_datarow_toj("toj_compratio")
 
                     l_jobdataid = l_datarow_jo("tji_compstatus")
-                    Text_To_Int_Conversion(l_jobdataid, l_copmleted, 0, "COMPLETION_STATUS")
+                    Text_To_Int_Conversion(l_jobdataid, l_completion_status, 0, "COMPLETION_STATUS")
                     ' A converted status of zero or more takes the early-completion bonus. A
                     ' negative status stores the penalty negated, so the column holds one signed
                     ' amount.
-                    If l_copmleted >= 0 Then
+                    If l_completion_status >= 0 Then
                         l_datarow_ana("ad_completionbonuspen") = l_datarow_toj("toj_bonusearlycomplete")
                     Else
                         l_datarow_ana("ad_completionbonuspen") = (-1) * l_datarow_toj("toj_penalty")

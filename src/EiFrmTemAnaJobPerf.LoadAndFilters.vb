@@ -112,7 +112,7 @@ Partial Public Class EiFrmTemAnaJobPerf
             Exit Sub
         End Try
 
-        ' While this flag is True, the TextChanged handler skips Display_Data, so filling and
+        ' While this flag is True, the SelectedIndexChanged handler skips Display_Data, so filling and
         ' defaulting the six combos does not refilter the grid on every change; the single filter
         ' pass is the Display_Data call after binding.
         m_setup_filters = True
@@ -350,7 +350,7 @@ Partial Public Class EiFrmTemAnaJobPerf
     ''' <summary>
     ''' One handler for all six filter combos; any change rebuilds the whole filter.
     ''' </summary>
-    Private Sub Cmb_Filter_TextChanged(sender As Object, e As EventArgs) Handles Cmb_Filter_Clients.SelectedIndexChanged, Cmb_Filter_Sector.SelectedIndexChanged, Cmb_Filter_Size.SelectedIndexChanged, Cmb_Filter_Type.SelectedIndexChanged, Cmb_Filter_Status.SelectedIndexChanged, Cmb_Filter_Countrys.SelectedIndexChanged
+    Private Sub Cmb_Filter_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cmb_Filter_Clients.SelectedIndexChanged, Cmb_Filter_Sector.SelectedIndexChanged, Cmb_Filter_Size.SelectedIndexChanged, Cmb_Filter_Type.SelectedIndexChanged, Cmb_Filter_Status.SelectedIndexChanged, Cmb_Filter_Countrys.SelectedIndexChanged
 
         If Not m_setup_filters Then
             Display_Data()

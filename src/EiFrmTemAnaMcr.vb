@@ -222,7 +222,7 @@ Public Class EiFrmTemAnaMcr
     ''' <summary>
     ''' While m_setup_filters is True, changes to the combo boxes do not refilter the grid.
     ''' </summary>
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Period.SelectedIndexChanged, Cmb_Filter_Category.SelectedIndexChanged, Cmb_Filter_Job.SelectedIndexChanged, Cmb_Filter_Sub_Category.SelectedIndexChanged, Cmb_Filter_Nature.SelectedIndexChanged
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Period.SelectedIndexChanged, Cmb_Filter_Category.SelectedIndexChanged, Cmb_Filter_Job.SelectedIndexChanged, Cmb_Filter_Sub_Category.SelectedIndexChanged, Cmb_Filter_Nature.SelectedIndexChanged
         '============================================================================
         'Filter has changed so reset
         '============================================================================

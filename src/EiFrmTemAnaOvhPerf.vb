@@ -291,7 +291,7 @@ Public Class EiFrmTemAnaOvhPerf
         'redraw chart
         Call Display_Marketing_Information()
     End Sub
-    Private Sub LB_Mark_Cou_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LB_Mrk_Cou.SelectedIndexChanged
+    Private Sub LB_Mrk_Cou_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LB_Mrk_Cou.SelectedIndexChanged
         If m_loading_screen = True Then Exit Sub
 
         'redraw chart

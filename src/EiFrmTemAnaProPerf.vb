@@ -116,7 +116,7 @@ Public Class EiFrmTemAnaProPerf
             Cmb_Filter_Period.Items.Add(I)
         Next I
 
-        ' While this is True, Cmb_Filter_TextChanged skips Display_Data, so adding items and
+        ' While this is True, Cmb_Filter_SelectedIndexChanged skips Display_Data, so adding items and
         ' setting each SelectedIndex to 0 does not filter six times on a half-built set of
         ' filters.
         m_setup_filters = True
@@ -546,7 +546,7 @@ Public Class EiFrmTemAnaProPerf
         End If
     End Sub
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Client.SelectedIndexChanged, Cmb_Filter_Sector.SelectedIndexChanged, Cmb_Filter_Country.SelectedIndexChanged, Cmb_Filter_Job.SelectedIndexChanged, Cmb_Filter_Bidding_Period.SelectedIndexChanged, Cmb_Filter_Company.SelectedIndexChanged
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Client.SelectedIndexChanged, Cmb_Filter_Sector.SelectedIndexChanged, Cmb_Filter_Country.SelectedIndexChanged, Cmb_Filter_Job.SelectedIndexChanged, Cmb_Filter_Bidding_Period.SelectedIndexChanged, Cmb_Filter_Company.SelectedIndexChanged
 
         If m_setup_filters = False Then
 

@@ -10,7 +10,7 @@ Public Class EiFrmTemDDMv
         Dim comJoo_df As OleDbDataAdapter
         Dim comJoo_init As OleDbDataAdapter
         Dim comJoo_topf As OleDbDataAdapter
-        Dim comma As String
+        Dim work_string As String
         Dim cjfjobRows() As DataRow
 
         Dim mytext, mytext2 As String
@@ -18,24 +18,24 @@ Public Class EiFrmTemDDMv
 
         Try
 
-            comma = "select * from jobs_on_offer where joo_jobnum = ?"
-            comJoo_df = New OleDbDataAdapter(comma, Connection)
+            work_string = "select * from jobs_on_offer where joo_jobnum = ?"
+            comJoo_df = New OleDbDataAdapter(work_string, Connection)
             ' OLE DB binds parameters by position, not by name, so each AddWithValue must follow
             ' the order of the ? marks.
             comJoo_df.SelectCommand.Parameters.AddWithValue("@joo_jobnum", JobNumber)
-            comma = "Select * from teams_jobs_identified where tem_num = ?" _
+            work_string = "Select * from teams_jobs_identified where tem_num = ?" _
             & " and joo_jobnum = ?"
-            comJoo_init = New OleDbDataAdapter(comma, Connection)
+            comJoo_init = New OleDbDataAdapter(work_string, Connection)
             comJoo_init.SelectCommand.Parameters.AddWithValue("@tem_num", g_tem_num)
             comJoo_init.SelectCommand.Parameters.AddWithValue("@joo_jobnum", JobNumber)
 
             comJoo_init.Fill(dsmv, "teams_jobs_identified")
             comJoo_df.Fill(dsmv, "jobs_on_offer")
 
-            comma = "Select * from teams_ongoing_jobs where tem_num = ?" _
+            work_string = "Select * from teams_ongoing_jobs where tem_num = ?" _
             & " and joo_jobnum = ?" _
             & " and toj_per = ?"
-            comJoo_topf = New OleDbDataAdapter(comma, Connection)
+            comJoo_topf = New OleDbDataAdapter(work_string, Connection)
             comJoo_topf.SelectCommand.Parameters.AddWithValue("@tem_num", g_tem_num)
             comJoo_topf.SelectCommand.Parameters.AddWithValue("@joo_jobnum", JobNumber)
             comJoo_topf.SelectCommand.Parameters.AddWithValue("@toj_per", g_period_chosen)
@@ -43,10 +43,10 @@ Public Class EiFrmTemDDMv
 
             ' Zero changes are left out here, so they never show as factors. Rows are ordered by
             ' affector, which sets the order of the lines shown.
-            comma = "Select * from teams_period_affects where tem_num = ?" _
+            work_string = "Select * from teams_period_affects where tem_num = ?" _
             & " and joo_jobnum = ?" _
             & " and tpaf_per = ? and tpaf_change <> 0 order by tpaf_affector"
-            comma_df = New OleDbDataAdapter(comma, Connection)
+            comma_df = New OleDbDataAdapter(work_string, Connection)
             comma_df.SelectCommand.Parameters.AddWithValue("@tem_num", g_tem_num)
             comma_df.SelectCommand.Parameters.AddWithValue("@joo_jobnum", JobNumber)
             comma_df.SelectCommand.Parameters.AddWithValue("@tpaf_per", g_period_chosen)
@@ -55,8 +55,8 @@ Public Class EiFrmTemDDMv
         Catch ex As Exception
 
             ' On any failure the form closes before any row is read.
-            comma = "Failed filling of the datastore in EiFrmTemDDMv/EiFrmTemDDMv_Load due to :-" & g_crlf_twice & ex.Message
-            MsgBox(comma)
+            work_string = "Failed filling of the datastore in EiFrmTemDDMv/EiFrmTemDDMv_Load due to :-" & g_crlf_twice & ex.Message
+            MsgBox(work_string)
             Me.Close()
             Exit Sub
 
@@ -86,8 +86,8 @@ Public Class EiFrmTemDDMv
 
         mytext = ""
 
-        comma = "tpaf_what = 'EXPVAL'"
-        cjfjobRows = dsmv.Tables("teams_period_affects").Select(comma)
+        work_string = "tpaf_what = 'EXPVAL'"
+        cjfjobRows = dsmv.Tables("teams_period_affects").Select(work_string)
 
         For Each tpafRow In cjfjobRows
 
@@ -98,27 +98,27 @@ Public Class EiFrmTemDDMv
             Select Case tpafRow("tpaf_affector")
                 Case 1
                     If tpafRow("tpaf_change") < 0 Then
-                        comma = "The lack of project manager expertise reduces job value by "
+                        work_string = "The lack of project manager expertise reduces job value by "
                     Else
-                        comma = "Project manager expertise increases job value by "
+                        work_string = "Project manager expertise increases job value by "
                     End If
                 Case 2
                     If tpafRow("tpaf_change") < 0 Then
-                        comma = "The level of own labour layoffs across the company reduces job value by "
+                        work_string = "The level of own labour layoffs across the company reduces job value by "
                     Else
-                        comma = "The level of own labour layoffs across the company increases job value by "
+                        work_string = "The level of own labour layoffs across the company increases job value by "
                     End If
                 Case 3
                     If tpafRow("tpaf_change") < 0 Then
-                        comma = "The number of subcontractors used across the company reduces job value by "
+                        work_string = "The number of subcontractors used across the company reduces job value by "
                     Else
-                        comma = "The number of subcontractors used across the company increases job value by "
+                        work_string = "The number of subcontractors used across the company increases job value by "
                     End If
                 Case 6
-                    comma = "Completing the job before the end of the period reduces job value by "
+                    work_string = "Completing the job before the end of the period reduces job value by "
             End Select
 
-            mytext2 = comma & Format(System.Math.Abs(tpafRow("tpaf_change")), "##0.0##") & "% "
+            mytext2 = work_string & Format(System.Math.Abs(tpafRow("tpaf_change")), "##0.0##") & "% "
 
             ' The first line has no leading break; later lines are joined with g_crlf_single.
             If mycount = 1 Then
@@ -146,8 +146,8 @@ Public Class EiFrmTemDDMv
         mycount = 0
         mytext = ""
 
-        comma = "tpaf_what = 'ACTVAL'"
-        cjfjobRows = dsmv.Tables("teams_period_affects").Select(comma)
+        work_string = "tpaf_what = 'ACTVAL'"
+        cjfjobRows = dsmv.Tables("teams_period_affects").Select(work_string)
 
         For Each tpafRow In cjfjobRows
 
@@ -155,10 +155,10 @@ Public Class EiFrmTemDDMv
 
             Select Case tpafRow("tpaf_affector")
                 Case 1
-                    comma = "Understaffing of the measurement department reduces job value by "
+                    work_string = "Understaffing of the measurement department reduces job value by "
             End Select
 
-            mytext2 = comma & Format(System.Math.Abs(tpafRow("tpaf_change")), "##0.0##") & "% "
+            mytext2 = work_string & Format(System.Math.Abs(tpafRow("tpaf_change")), "##0.0##") & "% "
 
             If mycount = 1 Then
                 mytext = mytext2

@@ -29,7 +29,7 @@ Public Class EiFrmTemDspAllCli
             Me.Close()
             Exit Sub
         End Try
-        ' Suppresses the TextChanged handler while the combos are filled, so Display_Data doesn't
+        ' Suppresses the SelectedIndexChanged handler while the combos are filled, so Display_Data doesn't
         ' run before the binding source has its data.
         m_setup_filters = True
         sql = ""
@@ -103,7 +103,7 @@ Public Class EiFrmTemDspAllCli
         Next
     End Sub
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, Cmb_Filter_Restrictions.SelectedIndexChanged
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, Cmb_Filter_Restrictions.SelectedIndexChanged
         If m_setup_filters Then
         Else
             Me.Display_Data()

@@ -8,9 +8,9 @@ Public Class EiFrmTemDspIndBid
         Dim sql As String
         Dim drc_countrys, drc_joo, drc_pmd, drc_tdp As DataRow()
         Dim dr_countrys As DataRow
-        Dim rldwdb As Single
+        Dim total_oncost As Single
         Dim sal_details(2) As Single
-        Dim telldwdb As Single
+        Dim total_risk_contingency As Single
         Dim bid_submitted As Single
 
         Try
@@ -93,25 +93,25 @@ Public Class EiFrmTemDspIndBid
         lbljoo_estsitecost.Text = Format(dr_joo.Item("joo_estsitecost"), "###,###,##0")
         lbljoo_estbasecost.Text = Format(dr_joo.Item("joo_estbasecost"), "###,###,##0")
 
-        telldwdb = 0.0
+        total_risk_contingency = 0.0
         ' The contingency total is read from the grid's bound rows, so the binding of
         ' Bindingsource_Tdr above must be done before this loop.
         For Each dgr As DataGridViewRow In DGV_Results_U.Rows
-            telldwdb = telldwdb + dgr.Cells.Item("tdr_contingency").Value
+            total_risk_contingency = total_risk_contingency + dgr.Cells.Item("tdr_contingency").Value
         Next
-        lbl_risk_contingency.Text = Format(telldwdb, "###,###,##0")
+        lbl_risk_contingency.Text = Format(total_risk_contingency, "###,###,##0")
 
-        rldwdb = 0.0
+        total_oncost = 0.0
         ' Oncosts are the project manager allowance plus the total risk contingency, e.g. 20,000 +
         ' 30,000 = 50,000.
-        rldwdb = Val(lbltdp_oncostprjman.Text) + telldwdb
+        total_oncost = Val(lbltdp_oncostprjman.Text) + total_risk_contingency
 
-        lbl_oncost.Text = Format(rldwdb, "###,###,##0")
+        lbl_oncost.Text = Format(total_oncost, "###,###,##0")
 
         ' Build and site costs are not added again; only the base cost is used. For example, base
         ' 1,000,000 plus oncosts 50,000 at a 10 percent markup gives 1,155,000. Markup text that
         ' is not numeric reads as 0.
-        bid_submitted = Math.Round((dr_joo.Item("joo_estbasecost") + rldwdb) * (1.0 + (Val(Cmbtdp_markup.Text) / 100)))
+        bid_submitted = Math.Round((dr_joo.Item("joo_estbasecost") + total_oncost) * (1.0 + (Val(Cmbtdp_markup.Text) / 100)))
         Lbl_bid_submitted.Text = Format(bid_submitted, "###,###,##0")
 
         ' These starting values are replaced by the first salary read. With no project manager

@@ -147,7 +147,7 @@ Public Class EiFrmTemSelCon
         Return l_result.ToString
 
     End Function
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, Cmb_Filter_Status.SelectedIndexChanged
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, Cmb_Filter_Status.SelectedIndexChanged
         If Not Me.m_setup_filters Then
             Me.Display_Data()
         End If

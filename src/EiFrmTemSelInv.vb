@@ -55,7 +55,7 @@ Public Class EiFrmTemSelInv
         Call Determine_Investment_Availability(Me.m_analysis_data, g_tem_num, _
                     TeamCpc, g_list)
 
-        ' The flag stops Cmb_Filter_TextChanged from running Display_Data before the grid is
+        ' The flag stops Cmb_Filter_SelectedIndexChanged from running Display_Data before the grid is
         ' bound. Display_Data is called once below instead.
         m_setup_filters = True
         Me.Cmb_Filter_Status.SelectedIndex = 0
@@ -117,7 +117,7 @@ Public Class EiFrmTemSelInv
         Return
     End Sub
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As Object,
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As Object,
                             ByVal e As System.EventArgs) _
                             Handles Cmb_Filter_Status.SelectedIndexChanged
         If m_setup_filters = False Then

@@ -2,7 +2,7 @@ Public Class EiFrmTemSelPrj
     Dim m_dataset_db As New DataSet
     Dim m_analysis_data As New DataSet
     ''' <summary>
-    ''' True while the filter combos are being filled, so their TextChanged events do not filter
+    ''' True while the filter combos are being filled, so their SelectedIndexChanged events do not filter
     ''' before the binding source is set up.
     ''' </summary>
     Dim m_setup_filters As Boolean
@@ -117,7 +117,7 @@ Public Class EiFrmTemSelPrj
         '
     End Function
 
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, _
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Countrys.SelectedIndexChanged, _
                                                                                                            Cmb_Filter_Status.SelectedIndexChanged
         If m_setup_filters = False Then
             Display_Data()

@@ -106,7 +106,7 @@ Public Class EiFrmTemTools
         Dim tds_dr As OleDbDataAdapter
         Dim tdp_dr As OleDbDataAdapter
         Dim tdr_dr As OleDbDataAdapter
-        Dim ftile As StreamWriter
+        Dim export_writer As StreamWriter
         Dim tdg_row As DataRow
         Dim tdi_row As DataRow
         Dim tdoh_row As DataRow
@@ -119,7 +119,7 @@ Public Class EiFrmTemTools
         Dim risks_apply() As DataRow
         Dim tdip_row As DataRow
         Dim tdo_row As DataRow
-        Dim ftilestring As String
+        Dim export_path As String
 
         If txt_ed_filename.Text = "" Then
             instring = "You must enter an export filename"
@@ -180,36 +180,36 @@ Public Class EiFrmTemTools
 
             ' Same folder and prefix as lbl_ed_path. Any existing file of that name is deleted, so
             ' the export never adds to an earlier file.
-            ftilestring = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_" & txt_ed_filename.Text & ".txt"
-            If File.Exists(ftilestring) Then
-                File.Delete(ftilestring)
+            export_path = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_" & txt_ed_filename.Text & ".txt"
+            If File.Exists(export_path) Then
+                File.Delete(export_path)
             End If
-            ftile = New StreamWriter(ftilestring)
+            export_writer = New StreamWriter(export_path)
             Try
 
             ' The team and period header is always written. If no box is ticked, the file holds
             ' only this header.
-            ftile.Write("Team: " & EiModSubsPm.g_tem_num)
-            ftile.WriteLine()
-            ftile.Write("Decisions entered for period: " & EiModSubsPm.TeamCpc)
-            ftile.WriteLine()
-            ftile.WriteLine()
-            ftile.WriteLine()
+            export_writer.Write("Team: " & EiModSubsPm.g_tem_num)
+            export_writer.WriteLine()
+            export_writer.Write("Decisions entered for period: " & EiModSubsPm.TeamCpc)
+            export_writer.WriteLine()
+            export_writer.WriteLine()
+            export_writer.WriteLine()
 
             If Chk_Ed_Fin.Checked = True Then
-                ftile.Write("FINANCIAL DECISIONS")
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.Write("FINANCIAL DECISIONS")
+                export_writer.WriteLine()
+                export_writer.WriteLine()
                 ' "###,##0" gives thousands separators and no decimals, e.g. 1234567.6 becomes
                 ' 1,234,568.
-                ftile.Write("Dividend paid to shareholders: " & Format(tdg_row("tdg_divpaid"), "###,##0"))
-                ftile.WriteLine()
-                ftile.WriteLine()
-                ftile.Write("Increase capital base by: " & Format(tdg_row("tdg_inccapbse"), "###,##0"))
-                ftile.WriteLine()
-                ftile.Write("Reduce capital base by: " & Format(tdg_row("tdg_redcapbse"), "###,##0"))
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.Write("Dividend paid to shareholders: " & Format(tdg_row("tdg_divpaid"), "###,##0"))
+                export_writer.WriteLine()
+                export_writer.WriteLine()
+                export_writer.Write("Increase capital base by: " & Format(tdg_row("tdg_inccapbse"), "###,##0"))
+                export_writer.WriteLine()
+                export_writer.Write("Reduce capital base by: " & Format(tdg_row("tdg_redcapbse"), "###,##0"))
+                export_writer.WriteLine()
+                export_writer.WriteLine()
                 For Each tdi_row In ps.Tables("teams_decisions_investments").Rows
                     ' Required value = initial + increase - reduce, e.g. 100,000 + 20,000 - 5,000
                     ' = 115,000.
@@ -218,101 +218,101 @@ Public Class EiFrmTemTools
                     ' are zero. Initial 0 with increase 10,000 and reduce 10,000 is skipped.
                     ' Initial 0 with increase 5,000 is written.
                     If Not (tdi_row("tdi_initialvalue") = 0 And outvalue = 0) Then
-                        ftile.Write("Investment in: " & tdi_row("tdi_name"))
-                        ftile.WriteLine()
-                        ftile.Write("Initial value: " & Format(tdi_row("tdi_initialvalue"), "###,##0"))
-                        ftile.WriteLine()
-                        ftile.Write("Increase by: " & Format(tdi_row("tdi_incinvest"), "###,##0"))
-                        ftile.WriteLine()
-                        ftile.Write("Reduce by: " & Format(tdi_row("tdi_redinvest"), "###,##0"))
-                        ftile.WriteLine()
-                        ftile.Write("Required value: " & Format(outvalue, "###,##0"))
-                        ftile.WriteLine()
-                        ftile.WriteLine()
+                        export_writer.Write("Investment in: " & tdi_row("tdi_name"))
+                        export_writer.WriteLine()
+                        export_writer.Write("Initial value: " & Format(tdi_row("tdi_initialvalue"), "###,##0"))
+                        export_writer.WriteLine()
+                        export_writer.Write("Increase by: " & Format(tdi_row("tdi_incinvest"), "###,##0"))
+                        export_writer.WriteLine()
+                        export_writer.Write("Reduce by: " & Format(tdi_row("tdi_redinvest"), "###,##0"))
+                        export_writer.WriteLine()
+                        export_writer.Write("Required value: " & Format(outvalue, "###,##0"))
+                        export_writer.WriteLine()
+                        export_writer.WriteLine()
                     End If
                 Next
-                ftile.WriteLine()
+                export_writer.WriteLine()
             End If
 
             If Chk_Ed_Ovh.Checked Then
-                ftile.Write("OVERHEAD DECISIONS")
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.Write("OVERHEAD DECISIONS")
+                export_writer.WriteLine()
+                export_writer.WriteLine()
                 For Each tdoh_row In ps.Tables("teams_decisions_overheads").Rows
-                    ftile.Write(tdoh_row("tdoh_desc") & " Department")
-                    ftile.WriteLine()
-                    ftile.Write("Company staff: " & tdoh_row("tdoh_reqcompnumstaff"))
-                    ftile.WriteLine()
-                    ftile.Write("Agency staff: " & tdoh_row("tdoh_reqagennumstaff"))
-                    ftile.WriteLine()
-                    ftile.WriteLine()
+                    export_writer.Write(tdoh_row("tdoh_desc") & " Department")
+                    export_writer.WriteLine()
+                    export_writer.Write("Company staff: " & tdoh_row("tdoh_reqcompnumstaff"))
+                    export_writer.WriteLine()
+                    export_writer.Write("Agency staff: " & tdoh_row("tdoh_reqagennumstaff"))
+                    export_writer.WriteLine()
+                    export_writer.WriteLine()
                 Next
                 For Each tds_row In ps.Tables("teams_decisions_sectors").Rows
-                    ftile.Write("Marketing sector requirement: " & tds_row("tds_desc"))
-                    ftile.WriteLine()
+                    export_writer.Write("Marketing sector requirement: " & tds_row("tds_desc"))
+                    export_writer.WriteLine()
                     ' Whole percent, e.g. 35 becomes "35 %".
-                    ftile.Write("Effort directed: " & Format(tds_row("tds_reqmaohsplit"), "##0") & " %")
-                    ftile.WriteLine()
-                    ftile.Write("Country preference: " & tds_row("tds_reqcountrypreference"))
-                    ftile.WriteLine()
-                    ftile.Write("Job size preference: " & tds_row("tds_reqjobsizepreference"))
-                    ftile.WriteLine()
-                    ftile.WriteLine()
+                    export_writer.Write("Effort directed: " & Format(tds_row("tds_reqmaohsplit"), "##0") & " %")
+                    export_writer.WriteLine()
+                    export_writer.Write("Country preference: " & tds_row("tds_reqcountrypreference"))
+                    export_writer.WriteLine()
+                    export_writer.Write("Job size preference: " & tds_row("tds_reqjobsizepreference"))
+                    export_writer.WriteLine()
+                    export_writer.WriteLine()
                 Next
-                ftile.WriteLine()
+                export_writer.WriteLine()
             End If
 
             If Chk_Ed_Pro.Checked Then
 
                 ' bid section started
 
-                ftile.Write("PROCUREMENT DECISIONS")
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.Write("PROCUREMENT DECISIONS")
+                export_writer.WriteLine()
+                export_writer.WriteLine()
                 teams_decisions_procurement_bid = True
 
                 ' if there are no tdp records then no action is required
 
                 If ps.Tables("teams_decisions_procurement").Rows.Count = 0 Then
                     teams_decisions_procurement_bid = False
-                    ftile.Write("No procurement decisions required")
+                    export_writer.Write("No procurement decisions required")
                 Else
 
                     ' the loop will process each job in turn if more than 1 job is on offer...
 
                     For Each tdp_row In ps.Tables("teams_decisions_procurement").Rows
 
-                        ftile.Write("Job: " & tdp_row("joo_jobnum"))
-                        ftile.WriteLine()
+                        export_writer.Write("Job: " & tdp_row("joo_jobnum"))
+                        export_writer.WriteLine()
 
                         ' no bid submitted on this job:details provided
 
                         If Not tdp_row("tdp_submitted") Then
-                            ftile.Write("Bid: No")
-                            ftile.WriteLine()
+                            export_writer.Write("Bid: No")
+                            export_writer.WriteLine()
 
                             ' bid is submitted on this job: get the data
 
                         Else
-                            ftile.Write("Bid: Yes")
-                            ftile.WriteLine()
+                            export_writer.Write("Bid: Yes")
+                            export_writer.WriteLine()
 
                             ' if DB job then we need to output the required design consultant before the oncost - so place outside
                             ' of the risks loop
 
                             If tdp_row("joo_type") = "DB" Then
-                                ftile.Write("Design consultant allocated: " & tdp_row("tdp_reqcodname"))
-                                ftile.WriteLine()
+                                export_writer.Write("Design consultant allocated: " & tdp_row("tdp_reqcodname"))
+                                export_writer.WriteLine()
                             End If
 
-                            ftile.Write(" Oncost: " & Format(tdp_row("tdp_oncost"), "###,##0"))
-                            ftile.WriteLine()
-                            ftile.Write("  Oncost breakdown")
-                            ftile.WriteLine()
-                            ftile.Write("   Project manager costs: " & Format(tdp_row("tdp_oncostprjman"), "###,##0"))
-                            ftile.WriteLine()
-                            ftile.Write("   Risk contingency: ")
-                            ftile.WriteLine()
+                            export_writer.Write(" Oncost: " & Format(tdp_row("tdp_oncost"), "###,##0"))
+                            export_writer.WriteLine()
+                            export_writer.Write("  Oncost breakdown")
+                            export_writer.WriteLine()
+                            export_writer.Write("   Project manager costs: " & Format(tdp_row("tdp_oncostprjman"), "###,##0"))
+                            export_writer.WriteLine()
+                            export_writer.Write("   Risk contingency: ")
+                            export_writer.WriteLine()
 
                             ' Job numbers are numeric, so they go into the Select filter without
                             ' quotes. Risks are listed in joor_num order.
@@ -323,18 +323,18 @@ Public Class EiFrmTemTools
                                         "joor_num = " & arisk("joor_num")
                                 risks_apply = ps.Tables("teams_decisions_risks").Select(instring, "joor_num")
                                 risk_row = risks_apply(0)
-                                ftile.Write("    For " & "'" & Format(risk_row("joor_desc"), "") & "'" & ": " & Format(arisk("tdr_contingency"), "###,##0"))
-                                ftile.WriteLine()
+                                export_writer.Write("    For " & "'" & Format(risk_row("joor_desc"), "") & "'" & ": " & Format(arisk("tdr_contingency"), "###,##0"))
+                                export_writer.WriteLine()
                             Next
 
                             ' One decimal place, e.g. 12.5 becomes "12.5 %".
-                            ftile.Write(" Markup: " & Format(tdp_row("tdp_markup"), "###,##0.0") & " %")
-                            ftile.WriteLine()
-                            ftile.Write(" Bid submitted: " & Format(tdp_row("tdp_bid"), "###,##0"))
-                            ftile.WriteLine()
+                            export_writer.Write(" Markup: " & Format(tdp_row("tdp_markup"), "###,##0.0") & " %")
+                            export_writer.WriteLine()
+                            export_writer.Write(" Bid submitted: " & Format(tdp_row("tdp_bid"), "###,##0"))
+                            export_writer.WriteLine()
 
                         End If
-                        ftile.WriteLine()
+                        export_writer.WriteLine()
 
                         ' end of loop through tdp rows
 
@@ -342,87 +342,87 @@ Public Class EiFrmTemTools
 
                 End If
 
-                ftile.WriteLine()
+                export_writer.WriteLine()
 
             End If
 
             If Chk_Ed_Jobpm.Checked Then
 
-                ftile.Write("JOB PROGRESSION DECISIONS (PROJECT MANAGERS)")
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.Write("JOB PROGRESSION DECISIONS (PROJECT MANAGERS)")
+                export_writer.WriteLine()
+                export_writer.WriteLine()
 
                 ' idle project manager pool entries, then ongoing jobs
 
-                ftile.Write("Idle Project Manager Pool Requirements")
-                ftile.WriteLine()
+                export_writer.Write("Idle Project Manager Pool Requirements")
+                export_writer.WriteLine()
                 For Each tdip_row In ps.Tables("teams_decisions_idle_project_manager_pool").Rows
-                    ftile.Write("Project manager: " & tdip_row("tdip_prdname"))
-                    ftile.WriteLine()
+                    export_writer.Write("Project manager: " & tdip_row("tdip_prdname"))
+                    export_writer.WriteLine()
                 Next
-                ftile.WriteLine()
-                ftile.Write("Job Requirements")
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.WriteLine()
+                export_writer.Write("Job Requirements")
+                export_writer.WriteLine()
+                export_writer.WriteLine()
 
                 ' ongoing records sorted by joo_jobnum
 
                 For Each tdo_row In ps.Tables("teams_decisions_ongoing_jobs").Rows
-                    ftile.Write("Job: " & tdo_row("joo_jobnum"))
-                    ftile.WriteLine()
-                    ftile.Write("Project manager: " & tdo_row("tdo_reqprdname"))
-                    ftile.WriteLine()
-                    ftile.Write("Bonus: " & tdo_row("tdo_prjmanbonus") & " %")
-                    ftile.WriteLine()
-                    ftile.WriteLine()
+                    export_writer.Write("Job: " & tdo_row("joo_jobnum"))
+                    export_writer.WriteLine()
+                    export_writer.Write("Project manager: " & tdo_row("tdo_reqprdname"))
+                    export_writer.WriteLine()
+                    export_writer.Write("Bonus: " & tdo_row("tdo_prjmanbonus") & " %")
+                    export_writer.WriteLine()
+                    export_writer.WriteLine()
                 Next
-                ftile.WriteLine()
+                export_writer.WriteLine()
 
             End If
 
             If Chk_Ed_Joblab.Checked Then
 
-                ftile.Write("JOB PROGRESSION DECISIONS (LABOUR)")
-                ftile.WriteLine()
-                ftile.WriteLine()
+                export_writer.Write("JOB PROGRESSION DECISIONS (LABOUR)")
+                export_writer.WriteLine()
+                export_writer.WriteLine()
                 ' general
-                ftile.Write("Idle Labour Pool")
-                ftile.WriteLine()
+                export_writer.Write("Idle Labour Pool")
+                export_writer.WriteLine()
                 ' Taken from the same general row used by the financial section.
-                ftile.Write("Number of men to layoff at the start of the period: " & tdg_row("tdg_ilpayoff"))
-                ftile.WriteLine()
-                ftile.WriteLine()
-                ftile.Write("Job Requirements")
-                ftile.WriteLine()
+                export_writer.Write("Number of men to layoff at the start of the period: " & tdg_row("tdg_ilpayoff"))
+                export_writer.WriteLine()
+                export_writer.WriteLine()
+                export_writer.Write("Job Requirements")
+                export_writer.WriteLine()
 
                 For Each tdo_row In ps.Tables("teams_decisions_ongoing_jobs").Rows
 
-                    ftile.Write("Job: " & tdo_row("joo_jobnum"))
-                    ftile.WriteLine()
-                    ftile.Write(" [OWN] labour transfers from the ILP: " & tdo_row("tdo_ownlabti"))
-                    ftile.WriteLine()
-                    ftile.Write(" [OWN] New recruits: " & tdo_row("tdo_ownlabnew"))
-                    ftile.WriteLine()
-                    ftile.Write(" [OWN] labour transfers to the ILP: " & tdo_row("tdo_ownlabto"))
-                    ftile.WriteLine()
-                    ftile.Write(" [OWN] labour paid off: " & tdo_row("tdo_ownlabpay"))
-                    ftile.WriteLine()
-                    ftile.Write(" [SUB] Subcontract labour taken on: " & tdo_row("tdo_sublabadd"))
-                    ftile.WriteLine()
-                    ftile.Write(" [SUB] Subcontract labour paid off: " & tdo_row("tdo_sublabrel"))
-                    ftile.WriteLine()
-                    ftile.WriteLine()
+                    export_writer.Write("Job: " & tdo_row("joo_jobnum"))
+                    export_writer.WriteLine()
+                    export_writer.Write(" [OWN] labour transfers from the ILP: " & tdo_row("tdo_ownlabti"))
+                    export_writer.WriteLine()
+                    export_writer.Write(" [OWN] New recruits: " & tdo_row("tdo_ownlabnew"))
+                    export_writer.WriteLine()
+                    export_writer.Write(" [OWN] labour transfers to the ILP: " & tdo_row("tdo_ownlabto"))
+                    export_writer.WriteLine()
+                    export_writer.Write(" [OWN] labour paid off: " & tdo_row("tdo_ownlabpay"))
+                    export_writer.WriteLine()
+                    export_writer.Write(" [SUB] Subcontract labour taken on: " & tdo_row("tdo_sublabadd"))
+                    export_writer.WriteLine()
+                    export_writer.Write(" [SUB] Subcontract labour paid off: " & tdo_row("tdo_sublabrel"))
+                    export_writer.WriteLine()
+                    export_writer.WriteLine()
 
                 Next
 
-                ftile.WriteLine()
+                export_writer.WriteLine()
             End If
             ' The file is closed before the message, so it is complete when the user opens it.
             Finally
-                ftile.Close()
+                export_writer.Close()
             End Try
             instring = "The selected decisions have been exported to :-" & EiModSubsPm.g_crlf_single &
-                               ftilestring &
+                               export_path &
                                EiModSubsPm.g_crlf_twice &
                                "VERY IMPORTANT" &
                                EiModSubsPm.g_crlf_single &
@@ -473,9 +473,9 @@ Public Class EiFrmTemTools
         Dim joop_dr As OleDbDataAdapter
         Dim risk_dr As OleDbDataAdapter
         Dim cb_dr As OleDbDataAdapter
-        Dim ftile As StreamWriter
+        Dim export_writer As StreamWriter
         Dim selected_string As String
-        Dim ftilestring As String
+        Dim export_path As String
         Dim find1 As String
         Dim clienthistory_row As DataRow
         Dim clients_row As DataRow
@@ -543,11 +543,11 @@ Public Class EiFrmTemTools
             End Try
             ' Same prefix as lbl_ei_path with a .csv extension. Any existing file of that name is
             ' replaced.
-            ftilestring = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_" & txt_ei_filename.Text & ".csv"
-            If File.Exists(ftilestring) Then
-                File.Delete(ftilestring)
+            export_path = EiModSubsPm.g_database_folder & "\" & EiModSubsPm.g_compid & "_" & txt_ei_filename.Text & ".csv"
+            If File.Exists(export_path) Then
+                File.Delete(export_path)
             End If
-            ftile = New StreamWriter(ftilestring)
+            export_writer = New StreamWriter(export_path)
             Try
             selected_string = Cmb_Ei.Text
             Select Case selected_string
@@ -565,8 +565,8 @@ Public Class EiFrmTemTools
                                 "Penalty % for late completion," &
                                 "Bonus % for early completion," &
                                 "Current Client Relationship"
-                    ftile.Write(instring)
-                    ftile.WriteLine()
+                    export_writer.Write(instring)
+                    export_writer.WriteLine()
                     ' ad_summary is used as a boolean filter expression, so only client history
                     ' rows where it is true are exported. Results are sorted by cli_name.
                     instring = "ad_summary"
@@ -592,8 +592,8 @@ Public Class EiFrmTemTools
                                Chr(34) & cod_profile_str & Chr(34) & "," &
                                Chr(34) & cli_procrelimportant & Chr(34) & "," & Chr(34) & clients_row("cli_procrelper") & Chr(34) & "," &
                                Chr(34) & clients_row("cli_procreldesc") & Chr(34) & "," & "" & clients_row("cli_jobret") & "," & "" & clients_row("cli_jobpen") & "," & "" & clients_row("cli_jobbonus") & "," & Chr(34) & clienthistory_row("cli_reldesc") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                     Next
 
                 Case "Rival company details"
@@ -613,15 +613,15 @@ Public Class EiFrmTemTools
                     instring = "Rival Name," &
                                "Base Country," &
                                 "Profile,"
-                    ftile.Write(instring)
-                    ftile.WriteLine()
+                    export_writer.Write(instring)
+                    export_writer.WriteLine()
                     For Each company_details_row In ps.Tables("company_details").Rows
                         cod_profile_str = Replace(company_details_row("cd_profile"), Chr(34), "'")
                         instring = Chr(34) & company_details_row("cd_name") & Chr(34) & "," &
                                     Chr(34) & company_details_row("cou_id") & Chr(34) & "," &
                                     Chr(34) & cod_profile_str & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                     Next
 
                 Case "Rival company bidding history"
@@ -664,8 +664,8 @@ Public Class EiFrmTemTools
                                 "Client," &
                                 "Bid Mark Up," &
                                 "Bid Submitted,"
-                    ftile.Write(instring)
-                    ftile.WriteLine()
+                    export_writer.Write(instring)
+                    export_writer.WriteLine()
                     For Each cobids_row In ps.Tables("jobs_on_offer_company_bids").Rows
                         instring = Chr(34) & cobids_row("cd_name") & Chr(34) & "," &
                                    Chr(34) & cobids_row("cou_id") & Chr(34) & "," & "" & cobids_row("joob_per") & "," &
@@ -673,8 +673,8 @@ Public Class EiFrmTemTools
                                    Chr(34) & cobids_row("joo_sizedesc") & Chr(34) & "," &
                                    Chr(34) & cobids_row("joo_sectdesc") & Chr(34) & "," &
                                    Chr(34) & cobids_row("cli_name") & Chr(34) & "," & "" & cobids_row("joob_markup") & "," & "" & cobids_row("joob_bid") & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                     Next
 
                 Case "Project manager details"
@@ -684,8 +684,8 @@ Public Class EiFrmTemTools
                                "Qualifications," &
                                "Salary," &
                                "Profile"
-                    ftile.Write(instring)
-                    ftile.WriteLine()
+                    export_writer.Write(instring)
+                    export_writer.WriteLine()
                     ' No managers are placed on a screen here, so the list is empty (g_list holds
                     ' what the last decision screen left in it, e.g. bare investment numbers).
                     Determine_Project_Manager_Availability(temp_data1, EiModSubsPm.g_tem_num, EiModSubsPm.TeamCpc, New List(Of String))
@@ -702,23 +702,23 @@ Public Class EiFrmTemTools
                                     Chr(34) & projects_row("prd_qualifications") & Chr(34) & "," &
                                     Chr(34) & projects_row("prd_salary") & Chr(34) & "," &
                                     Chr(34) & cod_profile_str & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                     Next
 
                 Case "Consultant details"
                     instring = "Name," &
                               "Base Country," &
                               "Profile"
-                    ftile.Write(instring)
-                    ftile.WriteLine()
+                    export_writer.Write(instring)
+                    export_writer.WriteLine()
                     For Each constants_row In ps.Tables("consultants_details").Rows
                         cod_profile_str = Replace(constants_row("cod_profile"), Chr(34), "'")
                         instring = Chr(34) & constants_row("cod_name") & Chr(34) & "," &
                                     Chr(34) & constants_row("cou_id") & Chr(34) & "," &
                                     Chr(34) & cod_profile_str & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                     Next
                 Case "Job details (procurement stage)"
                     For Each teams_decisions_procurement_row In ps.Tables("teams_decisions_procurement").Rows
@@ -734,102 +734,102 @@ Public Class EiFrmTemTools
                         ' column 4 down the block.
                         instring = Chr(34) & "Job" & Chr(34) & "," &
                                teams_decisions_procurement_row("joo_jobnum") & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Country" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("cou_name") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Location" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_loc") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Type" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_type") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         ' BIM Model is written as Yes or No from the joo_bimmodelused flag.
                         bim = "No"
                         If teams_decisions_procurement_row("joo_bimmodelused") Then bim = "Yes"
                         instring = ",,," & Chr(34) & "BIM Model" & Chr(34) & "," & Chr(34) & bim & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Approximate value" & Chr(34) & "," & Chr(34) & Format(teams_decisions_procurement_row("joo_approxval"), "###,##0") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Size" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_sizedesc") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Duration" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_dur") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Desc" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_desc") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Sector" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_sectdesc") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         instring = ",,," & Chr(34) & "Client" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("cli_name") & Chr(34) & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
+                        export_writer.WriteLine()
                         instring = ",,," & "ESTIMATED COSTS / PLANNED LABOUR SCHEDULE" & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
+                        export_writer.WriteLine()
                         ' Only DB jobs get the estimated design cost line, shown as a percentage
                         ' of build cost.
                         If teams_decisions_procurement_row("joo_type") = "DB" Then
                             instring = ",,," & Chr(34) & "Estimated design cost (% of build cost)" & Chr(34) & "," & "" & teams_decisions_procurement_row("joo_estdesfee") & " %" & ","
-                            ftile.Write(instring)
-                            ftile.WriteLine()
-                            ftile.WriteLine()
+                            export_writer.Write(instring)
+                            export_writer.WriteLine()
+                            export_writer.WriteLine()
                         End If
                         instring = ",,," & "Job period" & "," & "Estimated Build Cost" & ","
                         instring = instring & "Estimated Site Cost, " & "Planned Labour" & ","
                         instring = instring & "Cumulative % Complete" & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         For Each jobs_on_offer_period_details_row In jobs_on_offer_period_details_selected
                             instring = ",,," & jobs_on_offer_period_details_row("joop_per") & "," & "" &
                                        jobs_on_offer_period_details_row("joop_estbldcost") & "," & "" &
                                        jobs_on_offer_period_details_row("joop_estsitecost") & "," & "" &
                                        jobs_on_offer_period_details_row("joop_estlabman") & "," & "" &
                                        jobs_on_offer_period_details_row("joop_planpercomp") & ","
-                            ftile.Write(instring)
-                            ftile.WriteLine()
+                            export_writer.Write(instring)
+                            export_writer.WriteLine()
                         Next
                         ' Four empty fields, not three, so that each total sits under its own
                         ' column. The job period heading is in column 4, so the build cost total
                         ' falls under Estimated Build Cost in column 5, then site cost, then
                         ' planned labour. The cumulative % column is left empty.
                         instring = ",,,," & "" & teams_decisions_procurement_row("joo_estbldcost") & "," & "" & teams_decisions_procurement_row("joo_estsitecost") & "," & "" & teams_decisions_procurement_row("joo_estlabman") & "," & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
+                        export_writer.WriteLine()
                         instring = ",,," & "RISK REGISTER" & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
+                        export_writer.WriteLine()
                         instring = ",,," & "Risk Description" & "," & "Likelihood Occurs" & "," & "Impact cost" & ", " &
                                    "Reduction In Cost If BIM Used" & "," & "Expected labour reduction (%)" & ","
-                        ftile.Write(instring)
-                        ftile.WriteLine()
+                        export_writer.Write(instring)
+                        export_writer.WriteLine()
                         For Each jobs_on_offer_risks_row In jobs_on_offer_risks_selected
                             bim = "No"
                             If jobs_on_offer_risks_row("joor_bimredcost") Then bim = "Yes"
                             instring = ",,," & Chr(34) & jobs_on_offer_risks_row("joor_desc") & Chr(34) & "," & Chr(34) & jobs_on_offer_risks_row("joor_likelihooddesc") & Chr(34) & "," & "" & jobs_on_offer_risks_row("joor_impactcost") & "," & "" & bim & "," & "" & jobs_on_offer_risks_row("joor_jobdelay") & ","
-                            ftile.Write(instring)
-                            ftile.WriteLine()
+                            export_writer.Write(instring)
+                            export_writer.WriteLine()
                         Next
-                        ftile.WriteLine()
-                        ftile.WriteLine()
+                        export_writer.WriteLine()
+                        export_writer.WriteLine()
                     Next
 
             End Select
             ' Closed before the message so the CSV is complete when it is reported.
             Finally
-                ftile.Close()
+                export_writer.Close()
             End Try
             instring = "The selected information has been exported to :-" & EiModSubsPm.g_crlf_single &
-                                ftilestring &
+                                export_path &
                                 EiModSubsPm.g_crlf_twice
             MsgBox(instring, vbInformation, "Exporting Information")
             Me.Close()

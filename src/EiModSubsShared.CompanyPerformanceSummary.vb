@@ -136,7 +136,7 @@ Partial Module EiModSubsShared
         Dim factor As Single
         Dim row_data(25) As Single
         Dim risk_data(11) As Single
-        Dim percent_mke As Single
+        Dim calc_value As Single
         Dim sum_combined_cost As Single
         Dim total_combined_cost As Single
         Dim ohno As Integer
@@ -398,15 +398,15 @@ Partial Module EiModSubsShared
                 If g_histcompvalue <> 0 Then
                     ' For example, a company value of 1200 against a historic value of 1000 gives
                     ' 20%.
-                    percent_mke = factor / g_histcompvalue * 100
-                    row_tso.Item("ad_inccompvalue") = Math.Round(percent_mke, 0)
+                    calc_value = factor / g_histcompvalue * 100
+                    row_tso.Item("ad_inccompvalue") = Math.Round(calc_value, 0)
                 End If
                 ' ...PER YR
                 row_tso.Item("ad_avgchgcompval") = Math.Round((factor / total_no_periods), 0)
                 ' ...SHARE PRICE CHANGE AS A % OF HISTORIC SHARE PRICE
                 If g_histshrprc <> 0 Then
-                    percent_mke = (ts_arr.Item("tsf_shrprc") - g_histshrprc) / g_histshrprc * 100
-                    row_tso.Item("ad_incshrprc") = Math.Round(percent_mke, 0)
+                    calc_value = (ts_arr.Item("tsf_shrprc") - g_histshrprc) / g_histshrprc * 100
+                    row_tso.Item("ad_incshrprc") = Math.Round(calc_value, 0)
                 End If
             End If
 
@@ -478,35 +478,35 @@ Partial Module EiModSubsShared
             ' STAFF CAPACITY BASE
             If p7 = 1 Then
                 ' *FXn Y5 for the history timeframe, must take up to one yr prior as no figures recorded for this period
-                percent_mke = row_data(1) / (total_no_records - 1)
+                calc_value = row_data(1) / (total_no_records - 1)
             Else
-                percent_mke = row_data(1) / total_no_records
+                calc_value = row_data(1) / total_no_records
             End If
-            row_tso.Item("ad_capbseutilised") = Math.Round(percent_mke, 0)
-            percent_mke = row_data(2) / total_no_records
-            row_tso.Item("ad_avgcapbse") = Math.Round(percent_mke, 0)
+            row_tso.Item("ad_capbseutilised") = Math.Round(calc_value, 0)
+            calc_value = row_data(2) / total_no_records
+            row_tso.Item("ad_avgcapbse") = Math.Round(calc_value, 0)
 
         End If
 
         If total_no_records <> 0 Then
 
             ' INVESTMENT
-            percent_mke = row_data(3) / total_no_records
-            row_tso.Item("ad_avgamtinvested") = Math.Round(percent_mke, 0)
+            calc_value = row_data(3) / total_no_records
+            row_tso.Item("ad_avgamtinvested") = Math.Round(calc_value, 0)
 
         End If
 
         ' Return on investment is expressed against the summed invested amount.
         If row_data(3) <> 0 Then
             ' RETURN ON INVESTMENT
-            percent_mke = row_data(4) / row_data(3) * 100
-            row_tso.Item("ad_avgretoninvest") = Math.Round(percent_mke, 1)
+            calc_value = row_data(4) / row_data(3) * 100
+            row_tso.Item("ad_avgretoninvest") = Math.Round(calc_value, 1)
         End If
 
         If sum_combined_cost <> 0 Then
             ' RETURN ON INVESTMENT AS A PROPORTION OF TOTAL JOB COSTS
-            percent_mke = row_data(4) / sum_combined_cost * 100
-            row_tso.Item("ad_invretjobcst") = Math.Round(percent_mke, 2)
+            calc_value = row_data(4) / sum_combined_cost * 100
+            row_tso.Item("ad_invretjobcst") = Math.Round(calc_value, 2)
         End If
 
         ' ADMIN OVERHEADS
@@ -515,13 +515,13 @@ Partial Module EiModSubsShared
         ' LIQUID ASSETS
         If row_data(7) <> 0 Then
             ' % OF DIVIDENDS PAID THAT ARE WASTEFULLY SPENT
-            percent_mke = row_data(8) / row_data(7) * 100
-            row_tso.Item("ad_divwasted") = Math.Round(percent_mke, 0)
+            calc_value = row_data(8) / row_data(7) * 100
+            row_tso.Item("ad_divwasted") = Math.Round(calc_value, 0)
         End If
         If sum_combined_cost <> 0 Then
             ' % OF JOB COSTS PAID IN DIVIDENDS
-            percent_mke = row_data(7) / sum_combined_cost * 100
-            row_tso.Item("ad_divjobcosts") = Math.Round(percent_mke, 1)
+            calc_value = row_data(7) / sum_combined_cost * 100
+            row_tso.Item("ad_divjobcosts") = Math.Round(calc_value, 1)
         End If
 
         ' PRODUCTION
@@ -532,49 +532,49 @@ Partial Module EiModSubsShared
                 Case 1
 
                     ' *FXn Y5 for the history timeframe, take total job profit / 2 for average
-                    percent_mke = Math.Round(row_data(18) / 2, 0)
+                    calc_value = Math.Round(row_data(18) / 2, 0)
 
                 Case 2
 
-                    percent_mke = Math.Round(row_data(18) / total_no_records, 0)
+                    calc_value = Math.Round(row_data(18) / total_no_records, 0)
 
             End Select
 
             ' AVG PERIOD
-            row_tso.Item("ad_avgamtjobprofit") = percent_mke
+            row_tso.Item("ad_avgamtjobprofit") = calc_value
 
         End If
 
         If sum_combined_cost <> 0 Then
 
             ' AS A PERCENTAGE OF JOB COSTS
-            percent_mke = Math.Round(row_data(18) / sum_combined_cost * 100, 1)
-            row_tso.Item("ad_jobprofit") = percent_mke
+            calc_value = Math.Round(row_data(18) / sum_combined_cost * 100, 1)
+            row_tso.Item("ad_jobprofit") = calc_value
 
         End If
 
         If total_no_records <> 0 Then
 
             ' AVG PERIOD
-            percent_mke = Math.Round(row_data(10) / total_no_records, 0)
-            row_tso.Item("ad_avgamtgp") = percent_mke
-            percent_mke = Math.Round(row_data(11) / total_no_records, 0)
-            row_tso.Item("ad_avgovhcost") = percent_mke
-            percent_mke = Math.Round(row_data(12) / total_no_records, 0)
-            row_tso.Item("ad_avgamtop") = percent_mke
-            percent_mke = Math.Round(row_data(7) / total_no_records, 0)
-            row_tso.Item("ad_avgamtdivpaid") = percent_mke
+            calc_value = Math.Round(row_data(10) / total_no_records, 0)
+            row_tso.Item("ad_avgamtgp") = calc_value
+            calc_value = Math.Round(row_data(11) / total_no_records, 0)
+            row_tso.Item("ad_avgovhcost") = calc_value
+            calc_value = Math.Round(row_data(12) / total_no_records, 0)
+            row_tso.Item("ad_avgamtop") = calc_value
+            calc_value = Math.Round(row_data(7) / total_no_records, 0)
+            row_tso.Item("ad_avgamtdivpaid") = calc_value
 
         End If
 
         If row_data(11) <> 0 Then
             ' % TOTAL OVERHEAD COSTS
-            percent_mke = row_data(13) / row_data(11) * 100
-            row_tso.Item("ad_ilpcosttotovh") = Math.Round(percent_mke, 0)
-            percent_mke = row_data(14) / row_data(11) * 100
-            row_tso.Item("ad_ipmpcosttotovh") = Math.Round(percent_mke, 0)
-            percent_mke = row_data(15) / row_data(11) * 100
-            row_tso.Item("ad_bidcosttotovh") = Math.Round(percent_mke, 0)
+            calc_value = row_data(13) / row_data(11) * 100
+            row_tso.Item("ad_ilpcosttotovh") = Math.Round(calc_value, 0)
+            calc_value = row_data(14) / row_data(11) * 100
+            row_tso.Item("ad_ipmpcosttotovh") = Math.Round(calc_value, 0)
+            calc_value = row_data(15) / row_data(11) * 100
+            row_tso.Item("ad_bidcosttotovh") = Math.Round(calc_value, 0)
         End If
 
         ' The build-cost reduction is expressed as a share of cost before the reduction. A job
@@ -582,14 +582,14 @@ Partial Module EiModSubsShared
         factor = sum_combined_cost + row_data(16)
         If factor <> 0 Then
             ' REDUCTION IN BUILD COST FROM INVESTMENT
-            percent_mke = row_data(16) / factor * 100
-            row_tso.Item("ad_invredinjobcstbld") = Math.Round(percent_mke, 2)
+            calc_value = row_data(16) / factor * 100
+            row_tso.Item("ad_invredinjobcstbld") = Math.Round(calc_value, 2)
         End If
         factor = sum_combined_cost + row_data(17)
         If factor <> 0 Then
             ' REDUCTION IN RISK COST FROM INVESTMENT
-            percent_mke = row_data(17) / factor * 100
-            row_tso.Item("ad_invredinjobcstrsk") = Math.Round(percent_mke, 2)
+            calc_value = row_data(17) / factor * 100
+            row_tso.Item("ad_invredinjobcstrsk") = Math.Round(calc_value, 2)
         End If
 
         ' FORWARD ORDERS
@@ -651,21 +651,21 @@ Partial Module EiModSubsShared
                     ' total activity value across the frame, so the sum over periods is an
                     ' activity-weighted average. For example, periods with activity 1000 and 3000
                     ' at 100% and 80% of benchmark give 25 + 60 = 85.
-                    percent_mke = (row_ts.Item("tsf_actval") / total_combined_cost) * (actual_numstaff / ideal_numstaff * 100)
-                    ohperc(ohno, 1) += percent_mke
+                    calc_value = (row_ts.Item("tsf_actval") / total_combined_cost) * (actual_numstaff / ideal_numstaff * 100)
+                    ohperc(ohno, 1) += calc_value
                     '
                     ' AFFECT = WHEN THE EFFORT RATIO DIFFERS FROM 1, THE DIFFERENCE BETWEEN ACTUAL AND BENCH MARK STAFF
                     ' ....IS CHARGED AT THE DEPARTMENT'S RATE
                     '
                     Select Case number_expstaff
                         Case Is < 1
-                            percent_mke = Math.Round((actual_numstaff - ideal_numstaff) * (OverheadDepartments(ohno, 2) / 4))
+                            calc_value = Math.Round((actual_numstaff - ideal_numstaff) * (OverheadDepartments(ohno, 2) / 4))
                         Case Is = 1
-                            percent_mke = 0
+                            calc_value = 0
                         Case Is > 1
-                            percent_mke = Math.Round((actual_numstaff - ideal_numstaff) * (OverheadDepartments(ohno, 2) / 4))
+                            calc_value = Math.Round((actual_numstaff - ideal_numstaff) * (OverheadDepartments(ohno, 2) / 4))
                     End Select
-                    ohperc(ohno, 2) += -1 * percent_mke
+                    ohperc(ohno, 2) += -1 * calc_value
 
                     ' INTERNAL EFFECTS
                     strSQL = "toj_per = " & row_ts.Item("tsf_per")
@@ -683,32 +683,32 @@ Partial Module EiModSubsShared
                                 ' Affects on build, site and risk cost are negated so that cost
                                 ' reductions appear as gains. The activity-value affect for
                                 ' department 4 is added with its sign unchanged.
-                                percent_mke = Math.Round(row_toj.Item("toj_expbldcost") * (factor / 100))
-                                percent_mke = -1 * percent_mke
-                                ohperc(ohno, 2) += percent_mke
+                                calc_value = Math.Round(row_toj.Item("toj_expbldcost") * (factor / 100))
+                                calc_value = -1 * calc_value
+                                ohperc(ohno, 2) += calc_value
 
                                 Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "EXPSITECOST", 1, factor)
-                                percent_mke = Math.Round(row_toj.Item("toj_expsitecost") * (factor / 100))
-                                percent_mke = -1 * percent_mke
-                                ohperc(ohno, 2) += percent_mke
+                                calc_value = Math.Round(row_toj.Item("toj_expsitecost") * (factor / 100))
+                                calc_value = -1 * calc_value
+                                ohperc(ohno, 2) += calc_value
 
                             Case 3
 
                                 Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "EXPBLDCOST", 2, factor)
-                                percent_mke = Math.Round(row_toj.Item("toj_expbldcost") * (factor / 100))
-                                percent_mke = -1 * percent_mke
-                                ohperc(ohno, 2) += percent_mke
+                                calc_value = Math.Round(row_toj.Item("toj_expbldcost") * (factor / 100))
+                                calc_value = -1 * calc_value
+                                ohperc(ohno, 2) += calc_value
 
                                 Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "RISKCOST", 1, factor)
-                                percent_mke = Math.Round(row_toj.Item("toj_riskcost") * (factor / 100))
-                                percent_mke = -1 * percent_mke
-                                ohperc(ohno, 2) += percent_mke
+                                calc_value = Math.Round(row_toj.Item("toj_riskcost") * (factor / 100))
+                                calc_value = -1 * calc_value
+                                ohperc(ohno, 2) += calc_value
 
                             Case 4
 
                                 Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "ACTVAL", 1, factor)
-                                percent_mke = Math.Round(row_toj.Item("toj_actval") * (factor / 100))
-                                ohperc(ohno, 2) += percent_mke
+                                calc_value = Math.Round(row_toj.Item("toj_actval") * (factor / 100))
+                                ohperc(ohno, 2) += calc_value
 
                         End Select
 
@@ -775,8 +775,8 @@ Partial Module EiModSubsShared
             row_tso.Item("ad_ohnetstaffingaffect") = ohperc(ohno, 2)
             row_tso.Item("ad_ohtotalcost") = ohperc(ohno, 3)
             If ohperc(ohno, 3) <> 0 Then
-                percent_mke = ohperc(ohno, 4) / ohperc(ohno, 3) * 100
-                row_tso.Item("ad_ohagencost") = Math.Round(percent_mke, 0)
+                calc_value = ohperc(ohno, 4) / ohperc(ohno, 3) * 100
+                row_tso.Item("ad_ohagencost") = Math.Round(calc_value, 0)
             End If
 
         Next
@@ -832,8 +832,8 @@ Partial Module EiModSubsShared
         row_tso.Item("ad_mrkval") = row_data(1)
         row_tso.Item("ad_mrkpreqval") = row_data(2)
         If row_data(1) <> 0 Then
-            percent_mke = row_data(2) / row_data(1) * 100
-            row_tso.Item("ad_mrkpreqshare") = Math.Round(percent_mke, 0)
+            calc_value = row_data(2) / row_data(1) * 100
+            row_tso.Item("ad_mrkpreqshare") = Math.Round(calc_value, 0)
         End If
         If row_data(2) <> 0 Then
             ' SECTION
@@ -843,17 +843,17 @@ Partial Module EiModSubsShared
             row_tso.Item("ad_mrkpreqshareene") = Math.Round(row_data(6) / row_data(2) * 100, 0)
             row_tso.Item("ad_mrkpreqsharews") = Math.Round(row_data(7) / row_data(2) * 100, 0)
             ' COUNTRY
-            percent_mke = row_data(8) / row_data(2) * 100
-            row_tso.Item("ad_mrkpreqshareuk") = Math.Round(percent_mke, 0)
-            percent_mke = row_data(9) / row_data(2) * 100
-            row_tso.Item("ad_mrkpreqshareovr") = Math.Round(percent_mke, 0)
+            calc_value = row_data(8) / row_data(2) * 100
+            row_tso.Item("ad_mrkpreqshareuk") = Math.Round(calc_value, 0)
+            calc_value = row_data(9) / row_data(2) * 100
+            row_tso.Item("ad_mrkpreqshareovr") = Math.Round(calc_value, 0)
             ' SIZE
-            percent_mke = row_data(10) / row_data(2) * 100
-            row_tso.Item("ad_mrkpreqshareljobs") = Math.Round(percent_mke, 0)
-            percent_mke = row_data(11) / row_data(2) * 100
-            row_tso.Item("ad_mrkpreqsharemjobs") = Math.Round(percent_mke, 0)
-            percent_mke = row_data(12) / row_data(2) * 100
-            row_tso.Item("ad_mrkpreqsharesjobs") = Math.Round(percent_mke, 0)
+            calc_value = row_data(10) / row_data(2) * 100
+            row_tso.Item("ad_mrkpreqshareljobs") = Math.Round(calc_value, 0)
+            calc_value = row_data(11) / row_data(2) * 100
+            row_tso.Item("ad_mrkpreqsharemjobs") = Math.Round(calc_value, 0)
+            calc_value = row_data(12) / row_data(2) * 100
+            row_tso.Item("ad_mrkpreqsharesjobs") = Math.Round(calc_value, 0)
         End If
 
 
@@ -952,8 +952,8 @@ Partial Module EiModSubsShared
                         risk_data(1) += row_tdr.Item("tdr_contingency")
 
                         ' MEAN RISK COST BY LIKELIHOOD
-                        percent_mke = (g_riskfact(row_jor.Item("joor_likelihoodid"), 3) + g_riskfact(row_jor.Item("joor_likelihoodid"), 4)) / 2
-                        factor = row_jor.Item("joor_impactcost") * (percent_mke / 100)
+                        calc_value = (g_riskfact(row_jor.Item("joor_likelihoodid"), 3) + g_riskfact(row_jor.Item("joor_likelihoodid"), 4)) / 2
+                        factor = row_jor.Item("joor_impactcost") * (calc_value / 100)
                         risk_data(2) += factor
 
                         ' ONGOING RISK RECORD
@@ -972,25 +972,25 @@ Partial Module EiModSubsShared
                             ' Affectors 101 to 200 are summed as the investment factor on risk
                             ' cost. Affectors 1, 2 and 3 below give the QHSE, PM and BIM factors.
                             For k = 1 To 100
-                                Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 100 + k, percent_mke)
-                                factor += percent_mke
+                                Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 100 + k, calc_value)
+                                factor += calc_value
                             Next
                             risk_cost = factor / 100 * row_tojr.Item("tojr_riskcost")
                             risk_data(8) += risk_cost
 
                             ' RISK COST FACTORS BY QHSE
-                            Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 1, percent_mke)
-                            risk_cost = percent_mke / 100 * row_tojr.Item("tojr_riskcost")
+                            Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 1, calc_value)
+                            risk_cost = calc_value / 100 * row_tojr.Item("tojr_riskcost")
                             risk_data(9) += risk_cost
 
                             ' RISK COST FACTORS BY PM
-                            Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 2, percent_mke)
-                            risk_cost = percent_mke / 100 * row_tojr.Item("tojr_riskcost")
+                            Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 2, calc_value)
+                            risk_cost = calc_value / 100 * row_tojr.Item("tojr_riskcost")
                             risk_data(10) += risk_cost
 
                             ' RISK COST FACTORS BY BIM
-                            Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 3, percent_mke)
-                            risk_cost = percent_mke / 100 * row_tojr.Item("tojr_riskcost")
+                            Extract_Team_Period_Affects(p2, row_tojr("joo_jobnum"), row_tojr("tojr_per"), "RISKCOST", 3, calc_value)
+                            risk_cost = calc_value / 100 * row_tojr.Item("tojr_riskcost")
                             risk_data(11) += risk_cost
                         End If
 
@@ -1005,13 +1005,13 @@ Partial Module EiModSubsShared
                         factor = risk_data(1) / risk_data(2)
                         Select Case factor
                             Case 0
-                                percent_mke = 0
+                                calc_value = 0
                             Case Is >= 2
-                                percent_mke = 2
+                                calc_value = 2
                             Case Else
-                                percent_mke = factor
+                                calc_value = factor
                         End Select
-                        risk_data(2) = percent_mke
+                        risk_data(2) = calc_value
                     End If
 
                     row_data(9) = row_data(9) + risk_data(1)
@@ -1045,15 +1045,15 @@ Partial Module EiModSubsShared
             row_tso.Item("ad_njl") = row_data(3)
             row_tso.Item("ad_njw") = row_data(4)
             ' AVG NO WON PER PERIOD
-            percent_mke = Math.Round(row_data(4) / (endp - startp + 1), 1)
-            row_tso.Item("ad_avgnumjobswon") = percent_mke
+            calc_value = Math.Round(row_data(4) / (endp - startp + 1), 1)
+            row_tso.Item("ad_avgnumjobswon") = calc_value
             ' AVG AMT WON PER PERIOD
-            percent_mke = Math.Round(row_data(7) / (endp - startp + 1), 0)
-            row_tso.Item("ad_avgamtworkwon") = percent_mke
+            calc_value = Math.Round(row_data(7) / (endp - startp + 1), 0)
+            row_tso.Item("ad_avgamtworkwon") = calc_value
             ' AVG % MARGIN ON BID
             If row_data(8) <> 0 Then
-                percent_mke = Math.Round(((row_data(7) - row_data(8)) / row_data(8)) * 100, 1)
-                row_tso.Item("ad_avgmrginworkwon") = percent_mke
+                calc_value = Math.Round(((row_data(7) - row_data(8)) / row_data(8)) * 100, 1)
+                row_tso.Item("ad_avgmrginworkwon") = calc_value
             End If
             If row_data(4) <> 0 Then
                 row_tso.Item("ad_njwbo") = row_data(5)
@@ -1073,9 +1073,9 @@ Partial Module EiModSubsShared
                     row_tso.Item("ad_adjriskcostofcont") = Math.Round(row_data(12) / row_data(9) * 100, 0)
                 End If
                 If row_data(11) <> 0 Then
-                    percent_mke = row_data(12) - row_data(11)
+                    calc_value = row_data(12) - row_data(11)
                     ' This is negative when the adjusted risk cost is below the raw risk cost.
-                    row_tso.Item("ad_riskredduetomitigation") = Math.Round((percent_mke / row_data(11) * 100), 1)
+                    row_tso.Item("ad_riskredduetomitigation") = Math.Round((calc_value / row_data(11) * 100), 1)
                 End If
                 row_tso.Item("ad_riskhighhit") = row_data(13)
                 row_tso.Item("ad_riskmediumhit") = row_data(14)
@@ -1147,12 +1147,12 @@ Partial Module EiModSubsShared
         row_tso = row_arr(0)
         '
         If row_data(1) <> 0 Then
-            percent_mke = Math.Round(row_data(2) / row_data(1), 1)
-            row_tso.Item("ad_avgconexpweight") = percent_mke
+            calc_value = Math.Round(row_data(2) / row_data(1), 1)
+            row_tso.Item("ad_avgconexpweight") = calc_value
         End If
         If row_data(3) <> 0 Then
-            percent_mke = Math.Round(row_data(4) / row_data(3), 1)
-            row_tso.Item("ad_avgconbimweight") = percent_mke
+            calc_value = Math.Round(row_data(4) / row_data(3), 1)
+            row_tso.Item("ad_avgconbimweight") = calc_value
         End If
 
 
@@ -1200,8 +1200,8 @@ Partial Module EiModSubsShared
             For i = 1 To 4
                 ' Project manager affectors 1 to 4 accumulate into slots 3 to 6, which are
                 ' averaged into the per-wc, bonus, dstho and taking-over adjustments.
-                Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "PRJMANBASICWEIGHTING", i, percent_mke)
-                row_data(2 + i) += percent_mke
+                Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "PRJMANBASICWEIGHTING", i, calc_value)
+                row_data(2 + i) += calc_value
             Next
 
             row_data(7) += row_toj.Item("toj_prjmanadjweighting")
@@ -1223,32 +1223,32 @@ Partial Module EiModSubsShared
                 ' bonus cost. For expval 10000, weightings 7 and 6, a best value of 10 and a bonus
                 ' cost of 150, the gain is 400 - 200 - 150 = 50.
                 Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "PRJMANBASICWEIGHTING", 2, factor)
-                percent_mke = row_toj.Item("toj_prjmanadjweighting") - factor
+                calc_value = row_toj.Item("toj_prjmanadjweighting") - factor
                 ' calc affect without project manager affect 2
-                Select Case percent_mke
+                Select Case calc_value
                     ' Weightings at or below 5 scale the worst affect value by (5 - w) / 4, and
                     ' weightings above 5 scale the best value by (w - 5) / 5. With w = 7 and a
                     ' best value of 10, the result is 4%. The module-level g_effmean is
                     ' overwritten here and keeps the last value computed.
                     Case Is <= 5
-                        g_effmean = ((5 - percent_mke) / 4) * g_worstprjmanaffvalue
+                        g_effmean = ((5 - calc_value) / 4) * g_worstprjmanaffvalue
                     Case Else
-                        g_effmean = ((percent_mke - 5) / 5) * g_bestprjmanaffvalue
+                        g_effmean = ((calc_value - 5) / 5) * g_bestprjmanaffvalue
                 End Select
-                percent_mke = Math.Round(g_effmean, 2)
+                calc_value = Math.Round(g_effmean, 2)
                 ' expval at this affect value
-                factor = Math.Round(row_toj.Item("toj_expval") * (percent_mke / 100), 0)
+                factor = Math.Round(row_toj.Item("toj_expval") * (calc_value / 100), 0)
                 '
-                percent_mke = row_toj.Item("toj_prjmanadjweighting")
-                Select Case percent_mke
+                calc_value = row_toj.Item("toj_prjmanadjweighting")
+                Select Case calc_value
                     Case Is <= 5
-                        g_effmean = ((5 - percent_mke) / 4) * g_worstprjmanaffvalue
+                        g_effmean = ((5 - calc_value) / 4) * g_worstprjmanaffvalue
                     Case Else
-                        g_effmean = ((percent_mke - 5) / 5) * g_bestprjmanaffvalue
+                        g_effmean = ((calc_value - 5) / 5) * g_bestprjmanaffvalue
                 End Select
-                percent_mke = Math.Round(g_effmean, 2)
+                calc_value = Math.Round(g_effmean, 2)
                 ' expval at current affect value
-                adj_bonus_cost = Math.Round(row_toj.Item("toj_expval") * (percent_mke / 100), 0)
+                adj_bonus_cost = Math.Round(row_toj.Item("toj_expval") * (calc_value / 100), 0)
                 ' net gain = change in expval less the bonus cost
                 row_data(10) = row_data(10) + adj_bonus_cost - factor - row_toj.Item("toj_prjmanbonuscost")
             End If
@@ -1274,12 +1274,12 @@ Partial Module EiModSubsShared
                 row_data(18) += row_toj.Item("toj_expbldcost")
 
                 ' BY INDIRECT COST REDUCTION
-                Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "EXPBLDCOST", 3, percent_mke)
-                row_data(19) += percent_mke / 100 * row_toj.Item("toj_expbldcost")
+                Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "EXPBLDCOST", 3, calc_value)
+                row_data(19) += calc_value / 100 * row_toj.Item("toj_expbldcost")
 
                 ' BY RISK COST REDUCTION
-                Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "EXPBLDCOST", 4, percent_mke)
-                row_data(19) += percent_mke / 100 * row_toj.Item("toj_expbldcost")
+                Extract_Team_Period_Affects(p2, row_toj("joo_jobnum"), row_toj("toj_per"), "EXPBLDCOST", 4, calc_value)
+                row_data(19) += calc_value / 100 * row_toj.Item("toj_expbldcost")
 
             End If
 
@@ -1315,23 +1315,23 @@ Partial Module EiModSubsShared
         If total_no_records <> 0 Then
 
             ' PROJECT MANAGER BASICS
-            percent_mke = row_data(2) / total_no_records
-            row_tso.Item("ad_avgpmbasicweighting") = Math.Round(percent_mke, 2)
+            calc_value = row_data(2) / total_no_records
+            row_tso.Item("ad_avgpmbasicweighting") = Math.Round(calc_value, 2)
 
-            percent_mke = row_data(3) / total_no_records
-            row_tso.Item("ad_avgpmperwcadj") = Math.Round(percent_mke, 2)
+            calc_value = row_data(3) / total_no_records
+            row_tso.Item("ad_avgpmperwcadj") = Math.Round(calc_value, 2)
 
-            percent_mke = row_data(4) / total_no_records
-            row_tso.Item("ad_avgpmbonadj") = Math.Round(percent_mke, 2)
+            calc_value = row_data(4) / total_no_records
+            row_tso.Item("ad_avgpmbonadj") = Math.Round(calc_value, 2)
 
-            percent_mke = row_data(5) / total_no_records
-            row_tso.Item("ad_avgpmdsthoadj") = Math.Round(percent_mke, 2)
+            calc_value = row_data(5) / total_no_records
+            row_tso.Item("ad_avgpmdsthoadj") = Math.Round(calc_value, 2)
 
-            percent_mke = row_data(6) / total_no_records
-            row_tso.Item("ad_avgpmtakingoveradj") = Math.Round(percent_mke, 2)
+            calc_value = row_data(6) / total_no_records
+            row_tso.Item("ad_avgpmtakingoveradj") = Math.Round(calc_value, 2)
 
-            percent_mke = row_data(7) / total_no_records
-            row_tso.Item("ad_avgpmadjweighting") = Math.Round(percent_mke, 2)
+            calc_value = row_data(7) / total_no_records
+            row_tso.Item("ad_avgpmadjweighting") = Math.Round(calc_value, 2)
 
         End If
 
@@ -1342,8 +1342,8 @@ Partial Module EiModSubsShared
         ' LABOUR USED
         row_tso.Item("ad_actlab") = row_data(11)
         If row_data(11) <> 0 Then
-            percent_mke = row_data(12) / row_data(11) * 100
-            row_tso.Item("ad_labusedwassub") = Math.Round(percent_mke, 0)
+            calc_value = row_data(12) / row_data(11) * 100
+            row_tso.Item("ad_labusedwassub") = Math.Round(calc_value, 0)
             ' Own labour is 100 minus the rounded subcontract percentage, so the two always sum to
             ' 100.
             row_tso.Item("ad_labusedwasown") = 100 - row_tso.Item("ad_labusedwassub")
@@ -1354,45 +1354,45 @@ Partial Module EiModSubsShared
         ' Each labour component is expressed as a share of total cost excluding that component. A
         ' total cost of 1050 with a 50 premium gives 50 / 1000 = 5%.
         If factor <> 0 Then
-            percent_mke = (row_data(13) / factor) * 100
-            row_tso.Item("ad_incjobcostsubprem") = Math.Round(percent_mke, 2)
+            calc_value = (row_data(13) / factor) * 100
+            row_tso.Item("ad_incjobcostsubprem") = Math.Round(calc_value, 2)
         End If
         factor = row_data(1) - row_data(14)
         If factor <> 0 Then
-            percent_mke = (row_data(14) / factor) * 100
-            row_tso.Item("ad_incjobcostnewrecruit") = Math.Round(percent_mke, 2)
+            calc_value = (row_data(14) / factor) * 100
+            row_tso.Item("ad_incjobcostnewrecruit") = Math.Round(calc_value, 2)
         End If
         factor = row_data(1) - row_data(15)
         If factor <> 0 Then
-            percent_mke = (row_data(15) / factor) * 100
-            row_tso.Item("ad_incjobcostownlabpayoff") = Math.Round(percent_mke, 2)
+            calc_value = (row_data(15) / factor) * 100
+            row_tso.Item("ad_incjobcostownlabpayoff") = Math.Round(calc_value, 2)
         End If
 
         ' RELATE EFF LAB INTO COST TERMS
         factor = row_data(11) - row_data(16)
         ' Inefficient labour is the share of labour used that was not efficient.
         If row_data(11) <> 0 Then
-            percent_mke = (factor / row_data(11)) * 100
-            row_tso.Item("ad_inefflab") = Math.Round(percent_mke, 1)
+            calc_value = (factor / row_data(11)) * 100
+            row_tso.Item("ad_inefflab") = Math.Round(calc_value, 1)
         End If
         factor = row_data(1) - row_data(17)
         If factor <> 0 Then
-            percent_mke = (row_data(17) / factor) * 100
-            row_tso.Item("ad_incjobcostinefflab") = Math.Round(percent_mke, 2)
+            calc_value = (row_data(17) / factor) * 100
+            row_tso.Item("ad_incjobcostinefflab") = Math.Round(calc_value, 2)
         End If
 
         ' BUILD COST REDUCTION
         ' ....by indirect cost reduction and risk cost reduction
         If row_data(18) <> 0 Then
-            percent_mke = row_data(19) / row_data(18) * 100
-            row_tso.Item("ad_conredinbldcst") = Math.Round(percent_mke, 2)
+            calc_value = row_data(19) / row_data(18) * 100
+            row_tso.Item("ad_conredinbldcst") = Math.Round(calc_value, 2)
         End If
 
         ' EXTERNAL AFFECTS MODIFICATION TO JOB COST
         factor = sum_combined_cost - row_data(20)
         If factor <> 0 Then
-            percent_mke = row_data(20) / factor * 100
-            row_tso.Item("ad_chgjobcstwe") = Math.Round(percent_mke, 2)
+            calc_value = row_data(20) / factor * 100
+            row_tso.Item("ad_chgjobcstwe") = Math.Round(calc_value, 2)
         End If
 
 
@@ -1453,8 +1453,8 @@ Partial Module EiModSubsShared
         row_tso.Item("ad_njflate") = row_data(3)
         '
         If row_data(5) <> 0 Then
-            percent_mke = row_data(4) / row_data(5)
-            row_tso.Item("ad_avgcompratio") = Math.Round(percent_mke, 2)
+            calc_value = row_data(4) / row_data(5)
+            row_tso.Item("ad_avgcompratio") = Math.Round(calc_value, 2)
         End If
 
         ' *************************************************************************************************************

@@ -31,7 +31,7 @@ Partial Module EiModSubsShared
         'p4 (string) - This is the output word which has been graded. An additional
         'descriptor may also be added depending on p1 and p2.
 
-        Dim vi_lion As String
+        Dim grade_word As String
 
         ' Rounding to two decimals happens before any band test, so a value such as 0.004 becomes
         ' 0 and grades as "none" or "has no affect on" rather than as a small change.
@@ -46,50 +46,50 @@ Partial Module EiModSubsShared
                         ' equality. A fractional or out-of-range score assigns no word to p4.
                         Select Case p3
                             Case 1
-                                vi_lion = "unbelievably unhappy"
+                                grade_word = "unbelievably unhappy"
                             Case 2
-                                vi_lion = "extremely unhappy"
+                                grade_word = "extremely unhappy"
                             Case 3
-                                vi_lion = "very unhappy"
+                                grade_word = "very unhappy"
                             Case 4
-                                vi_lion = "unhappy"
+                                grade_word = "unhappy"
                             Case 5
-                                vi_lion = "content"
+                                grade_word = "content"
                             Case 6
-                                vi_lion = "more than content"
+                                grade_word = "more than content"
                             Case 7
-                                vi_lion = "very pleased"
+                                grade_word = "very pleased"
                             Case 8
-                                vi_lion = "extremely pleased"
+                                grade_word = "extremely pleased"
                             Case 9
-                                vi_lion = "over the moon"
+                                grade_word = "over the moon"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                     Case 2
                         ' The scale is symmetric about 5: the word gives only the distance from 5,
                         ' not its direction. For example, 3 and 7 both give "noticeably", and 5
                         ' gives an empty string.
                         Select Case p3
                             Case 1
-                                vi_lion = "dramatically"
+                                grade_word = "dramatically"
                             Case 2
-                                vi_lion = "significantly"
+                                grade_word = "significantly"
                             Case 3
-                                vi_lion = "noticeably"
+                                grade_word = "noticeably"
                             Case 4
-                                vi_lion = "slightly"
+                                grade_word = "slightly"
                             Case 5
-                                vi_lion = ""
+                                grade_word = ""
                             Case 6
-                                vi_lion = "slightly"
+                                grade_word = "slightly"
                             Case 7
-                                vi_lion = "noticeably"
+                                grade_word = "noticeably"
                             Case 8
-                                vi_lion = "significantly"
+                                grade_word = "significantly"
                             Case 9
-                                vi_lion = "dramatically"
+                                grade_word = "dramatically"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                 End Select
             Case "CLI"
                 Select Case p2
@@ -104,56 +104,56 @@ Partial Module EiModSubsShared
                             ' -20 gives "very poor", 0 gives "satisfactory", and anything from 60
                             ' up gives "perfect".
                             Case Is < -20
-                                vi_lion = "extremely poor"
+                                grade_word = "extremely poor"
                             Case Is < -10
-                                vi_lion = "very poor"
+                                grade_word = "very poor"
                             Case Is < 0
-                                vi_lion = "poor"
+                                grade_word = "poor"
                             Case Is < 10
-                                vi_lion = "satisfactory"
+                                grade_word = "satisfactory"
                             Case Is < 20
-                                vi_lion = "fairly good"
+                                grade_word = "fairly good"
                             Case Is < 30
-                                vi_lion = "good"
+                                grade_word = "good"
                             Case Is < 40
-                                vi_lion = "very good"
+                                grade_word = "very good"
                             Case Is < 50
-                                vi_lion = "extremely good"
+                                grade_word = "extremely good"
                             Case Is < 60
-                                vi_lion = "excellent"
+                                grade_word = "excellent"
                             Case Else
-                                vi_lion = "perfect"
+                                grade_word = "perfect"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                     Case 2
                         ' The magnitude word comes from the absolute value, with inclusive upper
                         ' bounds. The direction suffix is added separately below, so -2.5 gives
                         ' "reasonable deterioration".
                         Select Case Math.Abs(p3)
                             Case Is <= 0
-                                vi_lion = "none"
+                                grade_word = "none"
                             Case Is <= 0.5
-                                vi_lion = "marginal"
+                                grade_word = "marginal"
                             Case Is <= 1
-                                vi_lion = "small"
+                                grade_word = "small"
                             Case Is <= 3
-                                vi_lion = "reasonable"
+                                grade_word = "reasonable"
                             Case Is <= 6
-                                vi_lion = "noticeable"
+                                grade_word = "noticeable"
                             Case Is <= 10
-                                vi_lion = "considerable"
+                                grade_word = "considerable"
                             Case Else
-                                vi_lion = "dramatic"
+                                grade_word = "dramatic"
                         End Select
                         Select Case p3
                             Case Is < 0
-                                vi_lion = vi_lion & " deterioration"
+                                grade_word = grade_word & " deterioration"
                             ' A zero change keeps the bare word "none" with no direction suffix.
                             Case Is = 0
                             Case Else
-                                vi_lion = vi_lion & " improvement"
+                                grade_word = grade_word & " improvement"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                 End Select
             Case "CON"
                 Select Case p2
@@ -163,24 +163,24 @@ Partial Module EiModSubsShared
                         ' stays "has no affect on" with no verb added.
                         Select Case Math.Abs(p3)
                             Case Is <= 0
-                                vi_lion = "has no affect on"
+                                grade_word = "has no affect on"
                             Case Is <= 0.2F
-                                vi_lion = "slightly"
+                                grade_word = "slightly"
                             Case Is <= 0.4F
-                                vi_lion = "noticeably"
+                                grade_word = "noticeably"
                             Case Is <= 0.6F
-                                vi_lion = "significantly"
+                                grade_word = "significantly"
                             Case Else
-                                vi_lion = "dramatically"
+                                grade_word = "dramatically"
                         End Select
                         Select Case p3
                             Case Is < 0
-                                vi_lion = vi_lion & " reduces"
+                                grade_word = grade_word & " reduces"
                             Case Is = 0
                             Case Else
-                                vi_lion = vi_lion & " increases"
+                                grade_word = grade_word & " increases"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                 End Select
             Case "PRJ"
                 Select Case p2 'V2.6b end
@@ -190,44 +190,44 @@ Partial Module EiModSubsShared
                             ' poor". Every value at or below 2, including negatives, gives
                             ' "dreadful", and every value above 8 gives "excellent".
                             Case Is <= 2
-                                vi_lion = "dreadful"
+                                grade_word = "dreadful"
                             Case Is <= 3
-                                vi_lion = "very poor"
+                                grade_word = "very poor"
                             Case Is <= 4
-                                vi_lion = "poor"
+                                grade_word = "poor"
                             Case Is <= 5
-                                vi_lion = "average"
+                                grade_word = "average"
                             Case Is <= 6
-                                vi_lion = "above avg"
+                                grade_word = "above avg"
                             Case Is <= 7
-                                vi_lion = "good"
+                                grade_word = "good"
                             Case Is <= 8
-                                vi_lion = "very good"
+                                grade_word = "very good"
                             Case Else
-                                vi_lion = "excellent"
+                                grade_word = "excellent"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                     Case 2
                         ' This option reports magnitude only. Unlike CLI option 2, no improvement
                         ' or deterioration suffix is added, so -0.5 and 0.5 both give
                         ' "reasonable".
                         Select Case Math.Abs(p3)
                             Case Is <= 0
-                                vi_lion = "none"
+                                grade_word = "none"
                             Case Is <= 0.2F
-                                vi_lion = "marginal"
+                                grade_word = "marginal"
                             Case Is <= 0.4F
-                                vi_lion = "small"
+                                grade_word = "small"
                             Case Is <= 0.6F
-                                vi_lion = "reasonable"
+                                grade_word = "reasonable"
                             Case Is <= 0.8F
-                                vi_lion = "noticeable"
+                                grade_word = "noticeable"
                             Case Is <= 0.9
-                                vi_lion = "considerable"
+                                grade_word = "considerable"
                             Case Else
-                                vi_lion = "dramatic"
+                                grade_word = "dramatic"
                         End Select
-                        p4 = vi_lion
+                        p4 = grade_word
                 End Select
         End Select
 
@@ -281,80 +281,80 @@ Partial Module EiModSubsShared
         Dim dr_new As DataRow
         ' ExecuteNonQuery needs Connection to be open already when this is called.
         Dim cmd As New OleDb.OleDbCommand("", Connection)
-        Dim vi_lion As String
+        Dim sql_text As String
         Dim vi_cols As Integer
         Dim vi_i As Integer
         Dim vi_rowsidle() As DataRow
 
         If p3 = True Then
-            vi_lion = "update teams_decisions_general set" & _
+            sql_text = "update teams_decisions_general set" & _
             " tdg_divpaid = 0," & _
             "     tdg_inccapbse = 0," & _
             "     tdg_redcapbse = 0" & _
              " where tem_num = " & p1 & _
              " and tdg_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
             ' Investment rows with a zero initial value for this period are removed outright. The
             ' update that follows resets only the rows that remain.
-            vi_lion = "delete from teams_decisions_investments" & _
+            sql_text = "delete from teams_decisions_investments" & _
                 " where tem_num = " & p1 & _
                 " and tdi_per = " & p2 & _
                 " and tdi_initialvalue = 0"
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
-            vi_lion = "update teams_decisions_investments set" & _
+            sql_text = "update teams_decisions_investments set" & _
                 " tdi_incinvest = 0," & _
                 "     tdi_redinvest = 0," & _
                 "     tdi_reqvalue = tdi_initialvalue" & _
                  " where tem_num = " & p1 & _
                  " and tdi_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
         End If
 
         If p4 = True Then
             ' Requested company staff numbers are set back to the current numbers, and agency
             ' staff requests go to zero.
-            vi_lion = "update teams_decisions_overheads set" & _
+            sql_text = "update teams_decisions_overheads set" & _
                 " tdoh_reqcompnumstaff = tdoh_curcompnumstaff," & _
                 "     tdoh_reqagennumstaff = 0" & _
                  " where tem_num = " & p1 & _
                  " and tdoh_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
             ' Each required sector setting is copied back from its current counterpart, so the
             ' team's pending sector choices match the present state.
-            vi_lion = "update teams_decisions_sectors set" & _
+            sql_text = "update teams_decisions_sectors set" & _
                 " tds_reqmaohsplit = tds_curmaohsplit" & _
                 " where tem_num = " & p1 & _
                 " and tds_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
-            vi_lion = "update teams_decisions_sectors set" & _
+            sql_text = "update teams_decisions_sectors set" & _
                 " tds_reqcountrypreference = tds_curcountrypreference" & _
                 " where tem_num = " & p1 & _
                 " and tds_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
-            vi_lion = "update teams_decisions_sectors set" & _
+            sql_text = "update teams_decisions_sectors set" & _
                 " tds_reqjobsizepreference = tds_curjobsizepreference" & _
                 " where tem_num = " & p1 & _
                 " and tds_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
         End If
 
         If p5 = True Then
-            vi_lion = "update teams_decisions_risks" & _
+            sql_text = "update teams_decisions_risks" & _
                 " set tdr_contingency = 0" & _
                 " where tem_num = " & p1 & _
                 " and tdr_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
             ' The procurement decision is cleared to unsubmitted with all cost, markup and bid
             ' values zeroed.
-            vi_lion = "update teams_decisions_procurement" & _
+            sql_text = "update teams_decisions_procurement" & _
                 " set tdp_submitted = false," & _
                 "     cod_num = 0," & _
                 "     tdp_reqcodname = ''," & _
@@ -365,27 +365,27 @@ Partial Module EiModSubsShared
                 "     tdp_bid = 0" & _
                 " where tem_num = " & p1 & _
                 " and tdp_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
         End If
 
         If p6 = True Then
             ' Non-start pool rows for the period must be deleted before the start rows are copied
             ' below. Otherwise, each reset would add another copy alongside any existing one.
-            vi_lion = "delete from teams_decisions_idle_project_manager_pool" & _
+            sql_text = "delete from teams_decisions_idle_project_manager_pool" & _
                 " where tem_num = " & p1 & _
                 " and tdip_per = " & p2 & _
                 " and (not tdip_start)"
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
             'create adaptor object using the database connection
-            vi_lion = "select * from teams_decisions_idle_project_manager_pool" & _
+            sql_text = "select * from teams_decisions_idle_project_manager_pool" & _
                 " where tem_num = " & p1
-            da_temp = New OleDb.OleDbDataAdapter(vi_lion, Connection)
+            da_temp = New OleDb.OleDbDataAdapter(sql_text, Connection)
             da_temp.Fill(ds_temp, "teams_decisions_idle_project_manager_pool")
-            vi_lion = "tdip_per = " & p2 & _
+            sql_text = "tdip_per = " & p2 & _
                 " and tdip_start"
-            vi_rowsidle = ds_temp.Tables("teams_decisions_idle_project_manager_pool").Select(vi_lion)
+            vi_rowsidle = ds_temp.Tables("teams_decisions_idle_project_manager_pool").Select(sql_text)
             For Each dr_current In vi_rowsidle
                 ' The new row comes from the same table as the source, so copying columns by index
                 ' lines them up one-to-one.
@@ -407,7 +407,7 @@ Partial Module EiModSubsShared
             da_temp.Update(ds_temp, "teams_decisions_idle_project_manager_pool")
 
             'reset project manager decisions
-            vi_lion = "update teams_decisions_ongoing_jobs set" & _
+            sql_text = "update teams_decisions_ongoing_jobs set" & _
                 " tdo_reqprdnum = tdo_curprdnum," & _
                 "     tdo_reqprdname = tdo_curprdname," & _
                 "     tdo_reqprdcountry = tdo_curprdcountry," & _
@@ -415,19 +415,19 @@ Partial Module EiModSubsShared
                 "  tdo_prjmanbonus = 0" & _
                  " where tem_num = " & p1 & _
                  " and tdo_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
         End If
         If P7 = True Then
-            vi_lion = "update teams_decisions_general set" & _
+            sql_text = "update teams_decisions_general set" & _
                " tdg_ilpayoff = 0" & _
                 " where tem_num = " & p1 & _
                 " and tdg_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
             ' Labour allocations are set back to the period-start figures. Own-labour movements
             ' and subcontract additions and releases are zeroed.
-            vi_lion = "update teams_decisions_ongoing_jobs set" & _
+            sql_text = "update teams_decisions_ongoing_jobs set" & _
                " tdo_prjmanbonus = 0,  " & _
                "   tdo_ownlabti = 0," & _
                "     tdo_ownlabnew = 0," & _
@@ -440,7 +440,7 @@ Partial Module EiModSubsShared
                "     tdo_totlaballoc = tdo_totlabstart" & _
                 " where tem_num = " & p1 & _
                 " and tdo_per = " & p2
-            cmd.CommandText = vi_lion
+            cmd.CommandText = sql_text
             cmd.ExecuteNonQuery()
         End If
 

@@ -63,7 +63,7 @@ Partial Module EiModSubsShared
 
         Dim drs1() As DataRow
 
-        Dim sqy As String
+        Dim sql As String
 
         ' An earlier "selcon" is dropped so each call starts from an empty table with the columns
         ' below.
@@ -108,21 +108,21 @@ Partial Module EiModSubsShared
 
         Try
 
-            sqy = "select cod.*," & _
+            sql = "select cod.*," & _
                   "        cou.cou_name," & _
                   "        cou.img_id" & _
                   " from consultants_details as cod, countrys as cou" & _
                   " where cou.cou_id = cod.cou_id" & _
                   " order by cod.cod_num"
 
-            da1 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da1 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da1.Fill(ds1, "consultants_details")
 
-            sqy = "select * from teams_jobs_identified" & _
+            sql = "select * from teams_jobs_identified" & _
                   " where tem_num = " & CStr(p2)
 
-            da2 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da2 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da2.Fill(ds1, "teams_jobs_identified")
 
@@ -156,16 +156,16 @@ Partial Module EiModSubsShared
             ' "significant".
             Select Case dr1.Item("cod_bimrating")
                 Case 0
-                    sqy = "None"
+                    sql = "None"
                 Case 1
-                    sqy = "slight"
+                    sql = "slight"
                 Case 2
-                    sqy = "noticeable"
+                    sql = "noticeable"
                 Case Else
-                    sqy = "significant"
+                    sql = "significant"
             End Select
 
-            drq1.Item("cod_bimexperience") = sqy
+            drq1.Item("cod_bimexperience") = sql
 
             drq1.Item("cod_profile") = dr1.Item("cod_profile")
 
@@ -177,13 +177,13 @@ Partial Module EiModSubsShared
 
             For n = 1 To NeaValue
 
-                sqy = EaValues(n)
+                sql = EaValues(n)
 
-                Dim sep As Integer = InStr(sqy, "-")
+                Dim sep As Integer = InStr(sql, "-")
 
-                ts = Val(Microsoft.VisualBasic.Left(sqy, sep - 1))
+                ts = Val(Microsoft.VisualBasic.Left(sql, sep - 1))
 
-                te = Val(Microsoft.VisualBasic.Mid(sqy, sep + 1))
+                te = Val(Microsoft.VisualBasic.Mid(sql, sep + 1))
 
                 ' Both ends are inclusive. With "3-5", periods 3, 4 and 5 are unavailable. The
                 ' first matching range is enough.
@@ -226,7 +226,7 @@ Partial Module EiModSubsShared
         Dim dt As DataTable
         Dim dc As DataColumn
 
-        Dim sqy As String
+        Dim sql As String
 
         If p1.Tables("selinv") IsNot Nothing Then
 
@@ -257,10 +257,10 @@ Partial Module EiModSubsShared
         Try
 
             ' Investments whose inv_usefrom is later than p3 are left out of the list.
-            sqy = "select * from investments" & _
+            sql = "select * from investments" & _
                   " where inv_usefrom <= " & CStr(p3)
 
-            da = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da.Fill(ds, "investments")
 
@@ -362,7 +362,7 @@ Partial Module EiModSubsShared
 
         Dim drs1(), drs2(), drs3(), drs4() As DataRow
 
-        Dim sqy, reference, dem As String
+        Dim sql, reference, dem As String
 
         If p1.Tables("selprj") IsNot Nothing Then
 
@@ -416,7 +416,7 @@ Partial Module EiModSubsShared
         Try
 
             ' Only managers with prd_joindate at or before p3 are listed.
-            sqy = "select prd.*," & _
+            sql = "select prd.*," & _
                   "        cou.cou_name," & _
                   "        cou.img_id" & _
                   " from project_managers_details as prd, countrys as cou" & _
@@ -424,34 +424,34 @@ Partial Module EiModSubsShared
                   " and cou.cou_id = prd.cou_id" & _
                   " order by prd.prd_num"
 
-            da1 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da1 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da1.Fill(ds1, "project_managers_details")
 
             ' Only idle-pool decisions for this team and period with tdip_start set are loaded.
-            sqy = "select * from teams_decisions_idle_project_manager_pool" & _
+            sql = "select * from teams_decisions_idle_project_manager_pool" & _
                   " where tem_num = " & CStr(p2) & _
                   " and tdip_per = " & CStr(p3) & _
                   " and tdip_start"
 
-            da2 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da2 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da2.Fill(ds1, "teams_decisions_idle_project_manager_pool")
 
-            sqy = "Select * from teams_decisions_ongoing_jobs" & _
+            sql = "Select * from teams_decisions_ongoing_jobs" & _
                   " where tem_num = " & CStr(p2) & _
                   " and tdo_per = " & CStr(p3)
 
-            da3 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da3 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da3.Fill(ds1, "teams_decisions_ongoing_jobs")
 
             ' Every period of this team is loaded, so the grudge checks can find earlier
             ' resignations and pay-offs.
-            sqy = "Select * from teams_ongoing_jobs" & _
+            sql = "Select * from teams_ongoing_jobs" & _
                   " where tem_num = " & CStr(p2)
 
-            da4 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da4 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da4.Fill(ds1, "teams_ongoing_jobs")
 
@@ -539,13 +539,13 @@ Partial Module EiModSubsShared
                     Else
 
                         ' Looks for a clone of this manager that team p2 already employs.
-                        sqy = "prd_employer = " & CStr(p2) & _
+                        sql = "prd_employer = " & CStr(p2) & _
                               " and " & _
                               "prd_dupfrom = " & dr1.Item("prd_num") & _
                               " and " & _
                               "prd_duplicate"
 
-                        drs1 = ds1.Tables("project_managers_details").Select(sqy)
+                        drs1 = ds1.Tables("project_managers_details").Select(sql)
 
                         If drs1.Count = 0 Then
 
@@ -579,13 +579,13 @@ Partial Module EiModSubsShared
 
                 Else
 
-                    sqy = "prd_employer = " & CStr(p2) & _
+                    sql = "prd_employer = " & CStr(p2) & _
                           " and " & _
                           "prd_dupfrom = " & dr1.Item("prd_num") & _
                           " and " & _
                           "prd_duplicate"
 
-                    drs1 = ds1.Tables("project_managers_details").Select(sqy)
+                    drs1 = ds1.Tables("project_managers_details").Select(sql)
 
                     If drs1.Count <> 0 Then
 
@@ -602,11 +602,11 @@ Partial Module EiModSubsShared
             End If
 
 
-            sqy = "prd_num = " & dr1.Item("prd_num") & " and " & _
+            sql = "prd_num = " & dr1.Item("prd_num") & " and " & _
                   "toj_prjmanresflag <> 0"
 
             ' Only the most recent resignation record (highest toj_per) counts.
-            drs1 = ds1.Tables("teams_ongoing_jobs").Select(sqy, "toj_per desc")
+            drs1 = ds1.Tables("teams_ongoing_jobs").Select(sql, "toj_per desc")
 
             If drs1.Count <> 0 Then
 
@@ -642,11 +642,11 @@ Partial Module EiModSubsShared
 
             End If
 
-            sqy = "toj_prjmanpaidoff = " & dr1.Item("prd_num")
+            sql = "toj_prjmanpaidoff = " & dr1.Item("prd_num")
 
             ' The latest pay-off of this manager decides, with the same inclusive grudge window as
             ' resignations.
-            drs1 = ds1.Tables("teams_ongoing_jobs").Select(sqy, "toj_per desc")
+            drs1 = ds1.Tables("teams_ongoing_jobs").Select(sql, "toj_per desc")
 
             If drs1.Count <> 0 Then
 
@@ -668,9 +668,9 @@ Partial Module EiModSubsShared
             ' status. The unavailability ranges are applied only to the others.
             ok = False
 
-            sqy = "prd_num = " & dr1.Item("prd_num")
+            sql = "prd_num = " & dr1.Item("prd_num")
 
-            drs1 = ds1.Tables("teams_decisions_idle_project_manager_pool").Select(sqy)
+            drs1 = ds1.Tables("teams_decisions_idle_project_manager_pool").Select(sql)
 
             If drs1.Count <> 0 Then
 
@@ -678,9 +678,9 @@ Partial Module EiModSubsShared
 
             Else
 
-                sqy = "tdo_curprdnum = " & dr1.Item("prd_num")
+                sql = "tdo_curprdnum = " & dr1.Item("prd_num")
 
-                drs2 = ds1.Tables("teams_decisions_ongoing_jobs").Select(sqy)
+                drs2 = ds1.Tables("teams_decisions_ongoing_jobs").Select(sql)
 
                 If drs2.Count <> 0 Then
 
@@ -704,13 +704,13 @@ Partial Module EiModSubsShared
 
                 For n = 1 To NeaValue
 
-                    sqy = EaValues(n)
+                    sql = EaValues(n)
 
-                    Dim sep As Integer = InStr(sqy, "-")
+                    Dim sep As Integer = InStr(sql, "-")
 
-                    ts = Val(Microsoft.VisualBasic.Left(sqy, sep - 1))
+                    ts = Val(Microsoft.VisualBasic.Left(sql, sep - 1))
 
-                    te = Val(Microsoft.VisualBasic.Mid(sqy, sep + 1))
+                    te = Val(Microsoft.VisualBasic.Mid(sql, sep + 1))
 
                     If p3 >= ts And p3 <= te Then
 
@@ -759,24 +759,24 @@ Partial Module EiModSubsShared
 
         Dim drs1(), drs2() As DataRow
 
-        Dim sqy As String
+        Dim sql As String
 
         Try
 
-            sqy = "select * from company_details"
+            sql = "select * from company_details"
 
-            da1 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da1 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da1.Fill(ds, "company_details")
 
             ' GROUP BY returns each bidding company once, however many bids it made.
-            sqy = "select cd.cd_num" & _
+            sql = "select cd.cd_num" & _
                   " from jobs_on_offer_company_bids as joob, company_details as cd" & _
                   " where joob.joob_per <= " & CStr(p2) & _
                   " and cd.cd_num = joob.cd_num" & _
                   " group by cd.cd_num"
 
-            da2 = New OleDb.OleDbDataAdapter(sqy, Connection)
+            da2 = New OleDb.OleDbDataAdapter(sql, Connection)
 
             da2.Fill(ds, "relevant_companies")
 
@@ -801,9 +801,9 @@ Partial Module EiModSubsShared
 
         For Each dr1 In drs1
 
-            sqy = "cd_num = " & dr1.Item("cd_num")
+            sql = "cd_num = " & dr1.Item("cd_num")
 
-            drs2 = ds.Tables("company_details").Select(sqy)
+            drs2 = ds.Tables("company_details").Select(sql)
 
             ' The join in the bids query means every listed cd_num exists in company_details, so
             ' this lookup finds a row.

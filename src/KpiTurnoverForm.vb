@@ -10,7 +10,7 @@ Public Class EiFrmTemKPIDTur
         Rebind_Grids_On_New_List(Me)
         Dim dstsf As New DataSet
         Dim dstsfkpi As New DataSet
-        Dim min_apd As Single
+        Dim benchmark_turnover As Single
         Dim datadapt As OleDb.OleDbDataAdapter
         Dim command_string As String = ""
         Dim dsrow_kpi As DataRow
@@ -18,8 +18,8 @@ Public Class EiFrmTemKPIDTur
         Dim dsrow As DataRow
         Dim sel_tpr() As DataRow
         Dim tpr_multiple As Single
-        Dim avg_turnover_eachyr As Single
-        Dim inited_avgturnyear As Single
+        Dim avg_turnover_per_period As Single
+        Dim avg_turnover_per_year As Single
 
         Dim selected_joplist() As DataRow
         Dim job_range() As Integer = New Integer(3) {}
@@ -133,23 +133,22 @@ Public Class EiFrmTemKPIDTur
             dsrow_kpi("ad_turnoverinperiod") = Format(dsrow_status.Item("tsf_meaval"), "###,##0")
             dsrow_kpi("ad_cumulturnover") = Format(dsrow_status.Item("tsf_cumulturnover"), "###,##0")
 
-            ' Despite its name, this holds the average per period: cumulative turnover divided
-            ' by the period number. For example, 120,000 at period 4 gives 30,000 per period
-            ' and 120,000 per year.
-            avg_turnover_eachyr = Math.Round(dsrow_status.Item("tsf_cumulturnover") / dsrow_status.Item("tsf_per"), 0)
-            dsrow_kpi("ad_avgturnovereachperiod") = Format(avg_turnover_eachyr, "###,##0")
-            inited_avgturnyear = avg_turnover_eachyr * 4
+            ' The average per period is the cumulative turnover divided by the period number. For
+            ' example, 120,000 at period 4 gives 30,000 per period and 120,000 per year.
+            avg_turnover_per_period = Math.Round(dsrow_status.Item("tsf_cumulturnover") / dsrow_status.Item("tsf_per"), 0)
+            dsrow_kpi("ad_avgturnovereachperiod") = Format(avg_turnover_per_period, "###,##0")
+            avg_turnover_per_year = avg_turnover_per_period * 4
 
             If dsrow_status.Item("tsf_per") = 4 Then
                 ' The benchmark is set only from the period 4 row. Later rows rely on it,
                 ' which works because the query orders rows by tsf_per.
-                min_apd = inited_avgturnyear
+                benchmark_turnover = avg_turnover_per_year
             End If
 
             ' The yearly average, benchmark flag and KPI are shown only from period 4 onwards,
             ' and the multiple only from period 5.
             If dsrow_status.Item("tsf_per") >= 4 Then
-                dsrow_kpi("ad_avgturnovereachyear") = Format(inited_avgturnyear, "###,##0")
+                dsrow_kpi("ad_avgturnovereachyear") = Format(avg_turnover_per_year, "###,##0")
             End If
 
             query_string = ""
@@ -158,12 +157,12 @@ Public Class EiFrmTemKPIDTur
                 dsrow_kpi("ad_benchmark") = "YES"
             End If
 
-            If dsrow_status.Item("tsf_per") >= 5 And min_apd <> 0 Then
+            If dsrow_status.Item("tsf_per") >= 5 And benchmark_turnover <> 0 Then
                 ' The multiple is (this year's average minus the benchmark) over the size of
                 ' the benchmark, plus 1. For example, a benchmark of 120,000 and a year
                 ' average of 150,000 give 30,000 / 120,000 + 1 = 1.25. Math.Abs keeps a rise
                 ' above a negative benchmark showing as more than 1: -100 to -50 gives 1.5.
-                tpr_multiple = ((inited_avgturnyear - min_apd) / Math.Abs(min_apd)) + 1
+                tpr_multiple = ((avg_turnover_per_year - benchmark_turnover) / Math.Abs(benchmark_turnover)) + 1
                 dsrow_kpi("ad_multofbenchmark") = Format(tpr_multiple, "##0.0000")
             End If
 

@@ -12,7 +12,7 @@ Public Class EiFrmTemIiTf
         Dim lta_temp As System.Data.OleDb.OleDbDataAdapter
         Dim lds_temp As New DataSet
         Dim ldr_temp As DataRow
-        Dim ldc_Unity As DataColumn
+        Dim ldc_Temp As DataColumn
         Dim lds_Results As New DataSet
         Dim ldr_results As DataRow
 
@@ -33,18 +33,18 @@ Public Class EiFrmTemIiTf
         ltb_Temp = lds_Results.Tables.Add("timeframe")
         ' These column names must match the DataPropertyName of the designer's grid columns,
         ' because AutoGenerateColumns is off and an unmatched name leaves its column blank.
-        ldc_Unity = ltb_Temp.Columns.Add("per_per", GetType(Integer))
-        ldc_Unity.DefaultValue = 0
-        ldc_Unity = ltb_Temp.Columns.Add("per_status", GetType(String))
-        ldc_Unity.DefaultValue = ""
-        ldc_Unity = ltb_Temp.Columns.Add("per_yearqtr", GetType(String))
-        ldc_Unity.DefaultValue = ""
-        ldc_Unity = ltb_Temp.Columns.Add("ad_curper", GetType(String))
-        ldc_Unity.DefaultValue = ""
-        ldc_Unity = ltb_Temp.Columns.Add("ad_whoisincharge", GetType(String))
-        ldc_Unity.DefaultValue = ""
-        ldc_Unity = ltb_Temp.Columns.Add("ad_rivalcompforwork", GetType(String))
-        ldc_Unity.DefaultValue = ""
+        ldc_Temp = ltb_Temp.Columns.Add("per_per", GetType(Integer))
+        ldc_Temp.DefaultValue = 0
+        ldc_Temp = ltb_Temp.Columns.Add("per_status", GetType(String))
+        ldc_Temp.DefaultValue = ""
+        ldc_Temp = ltb_Temp.Columns.Add("per_yearqtr", GetType(String))
+        ldc_Temp.DefaultValue = ""
+        ldc_Temp = ltb_Temp.Columns.Add("ad_curper", GetType(String))
+        ldc_Temp.DefaultValue = ""
+        ldc_Temp = ltb_Temp.Columns.Add("ad_whoisincharge", GetType(String))
+        ldc_Temp.DefaultValue = ""
+        ldc_Temp = ltb_Temp.Columns.Add("ad_rivalcompforwork", GetType(String))
+        ldc_Temp.DefaultValue = ""
 
         For Each ldr_temp In lds_temp.Tables("period").Rows
 

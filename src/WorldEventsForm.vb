@@ -207,7 +207,7 @@ Public Class EiFrmTemAnaWe
         'Set up the binding source
         m_setup_filters = False
         ' The data is bound only after the filters are built. Display_Data is then called once by
-        ' hand, because the flag held back the earlier TextChanged events.
+        ' hand, because the flag held back the earlier SelectedIndexChanged events.
         Bindingsource_twe.DataSource = m_dataset_db
         Bindingsource_twe.DataMember = "teams_world_events"
 
@@ -295,9 +295,9 @@ Public Class EiFrmTemAnaWe
 
     ''' <summary>
     ''' Display_Data is skipped while m_setup_filters is True. Filling the combo lists during load
-    ''' fires TextChanged before the binding source has its data.
+    ''' fires SelectedIndexChanged before the binding source has its data.
     ''' </summary>
-    Private Sub Cmb_Filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Period.SelectedIndexChanged, _
+    Private Sub Cmb_Filter_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Filter_Period.SelectedIndexChanged, _
                                                                                                     Cmb_Filter_Category.SelectedIndexChanged, _
                                                                                                     Cmb_Filter_Job.SelectedIndexChanged, _
                                                                                                     Cmb_Filter_Nature.SelectedIndexChanged
