@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Public Class EiFrmOpeningPm
 
     Private Sub EiFrmOpeningPm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        g_crlf_single = Chr(13) & Chr(10)
+        g_crlf_single = vbCrLf
         ' This is two line breaks, used as a blank line inside message boxes.
         g_crlf_twice = g_crlf_single & vbCrLf
         g_competition_controller_mode = False   'used to distinguish between two different types of output

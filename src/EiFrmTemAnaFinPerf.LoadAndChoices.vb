@@ -276,12 +276,12 @@ Partial Public Class EiFrmTemAnaFinPerf
         ' The selected tab is recognised only by the colour lbl_choice_Click gives it, so these
         ' RGB values must stay the same as the ones set there. When the operational tab is
         ' selected, neither test matches and row 4 keeps "[ALL]".
-        If lbl_choice_shr.BackColor = Color.FromArgb(CInt(107), CInt(99), CInt(61)) Then
+        If lbl_choice_shr.BackColor = Color.FromArgb(107, 99, 61) Then
             g_mode_string(4, 2) = "SHARE_PRICE"
         End If
         ' Only one label can carry the selected colour at a time, so at most one of these two
         ' overrides applies.
-        If lbl_choice_inv.BackColor = Color.FromArgb(CInt(107), CInt(99), CInt(61)) Then
+        If lbl_choice_inv.BackColor = Color.FromArgb(107, 99, 61) Then
             g_mode_string(4, 2) = "INVESTMENTS"
         End If
         EiFrmTemAnaMcr.Close()
@@ -312,18 +312,18 @@ Partial Public Class EiFrmTemAnaFinPerf
         lbl_choice_op.ForeColor = Color.Black
         ' 206,200,170 is the unselected colour. 107,99,61 below marks the selected label, and
         ' Mnu_Management_Consultants_Report_Click checks for it.
-        lbl_choice_op.BackColor = Color.FromArgb(CInt(206), CInt(200), CInt(170))
+        lbl_choice_op.BackColor = Color.FromArgb(206, 200, 170)
         lbl_choice_shr.ForeColor = Color.Black
-        lbl_choice_shr.BackColor = Color.FromArgb(CInt(206), CInt(200), CInt(170))
+        lbl_choice_shr.BackColor = Color.FromArgb(206, 200, 170)
         lbl_choice_inv.ForeColor = Color.Black
-        lbl_choice_inv.BackColor = Color.FromArgb(CInt(206), CInt(200), CInt(170))
+        lbl_choice_inv.BackColor = Color.FromArgb(206, 200, 170)
         'reset all the panels to invisible
         Pan_Op.Visible = False
         Pan_Shr.Visible = False
         Pan_Inv.Visible = False
         'setup the chosen label, back and foreground colors, and visibility
         lb.ForeColor = Color.White
-        lb.BackColor = Color.FromArgb(CInt(107), CInt(99), CInt(61))
+        lb.BackColor = Color.FromArgb(107, 99, 61)
         lb_name = lb.Name
         Select Case lb_name
             Case "lbl_choice_op"

@@ -6,7 +6,7 @@ Public Class EiFrmTemDDAlcildce
         Dim row_toj As DataRow
         Dim s_sql, s As String
         Dim da As OleDbDataAdapter
-        Dim cost_per_hol, projob_left, ineff_lab_left As Single
+        Dim projob_left, ineff_lab_left As Single
         Try
             s_sql = "Select * from teams_ongoing_jobs where tem_num = ? and joo_jobnum = ? and toj_per = ?"
             da = New OleDbDataAdapter(s_sql, Connection)

@@ -703,8 +703,7 @@ Public Class EiFrmTemDecFin
                     'only display message if the number already >0 checkbox.
                     row_key_col = "Are you sure you want to delete investment '" & Dgv_Results.Item("tdi_name", _
                             Bindingsource_Tdi.Position).Value
-                    If MsgBox(row_key_col, CType(CInt(MsgBoxStyle.DefaultButton2) + _
-                            CInt(MsgBoxStyle.YesNo) + CInt(MsgBoxStyle.Question), MsgBoxStyle), _
+                    If MsgBox(row_key_col, MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Question, _
                             "Confirmation") = MsgBoxResult.Yes Then
                         row_key_col = "tdi_per = " & g_dec_per & " and inv_num = " & m_inv_num
                         row_array = m_dataset_db.Tables("teams_decisions_investments").Select(row_key_col)

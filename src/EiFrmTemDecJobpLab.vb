@@ -454,7 +454,7 @@ Public Class EiFrmTemDecJobpLab
         If Val(txttdg_ilpayoff.Text) > Val(lbltdg_noidllab.Text) Then
             msgstring = "You cannot lay off more men than are in the pool."
             MsgBox(msgstring, MsgBoxStyle.Critical, "Validating Decisions")
-            txttdg_ilpayoff.Text = CInt(0)
+            txttdg_ilpayoff.Text = "0"
         End If
 
         Recalculate_Pool_Details()
@@ -541,7 +541,7 @@ Public Class EiFrmTemDecJobpLab
                         rowtdo("tdo_ownlabto") = 0
                     Case Is > 0
                         ' net more from the idle pool and so reflect this in the figures
-                        rowtdo("tdo_ownlabti") = CInt(tot_trans)
+                        rowtdo("tdo_ownlabti") = tot_trans
                         rowtdo("tdo_ownlabto") = 0
                 End Select
             End If
@@ -567,7 +567,7 @@ Public Class EiFrmTemDecJobpLab
                         rowtdo("tdo_sublabrel") = 0
                     Case Is > 0
                         ' net more taken on and so reflect this in the figures
-                        rowtdo("tdo_sublabadd") = CInt(tot_trans)
+                        rowtdo("tdo_sublabadd") = tot_trans
                         rowtdo("tdo_sublabrel") = 0
                 End Select
             End If

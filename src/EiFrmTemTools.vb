@@ -124,7 +124,7 @@ Public Class EiFrmTemTools
         If txt_ed_filename.Text = "" Then
             instring = "You must enter an export filename"
             MsgBox(instring, vbCritical, "Exporting Decisions")
-        ElseIf InStr(txt_ed_filename.Text, " ", 0) Then
+        ElseIf InStr(txt_ed_filename.Text, " ", CompareMethod.Binary) Then
             instring = "The export filename cannot contain any blanks"
             MsgBox(instring, vbCritical, "Exporting Decisions")
         Else
@@ -497,7 +497,7 @@ Public Class EiFrmTemTools
         If txt_ei_filename.Text = "" Then
             instring = "You must enter an export filename"
             MsgBox(instring, vbCritical, "Exporting Information")
-        ElseIf InStr(txt_ei_filename.Text, " ", 0) Then
+        ElseIf InStr(txt_ei_filename.Text, " ", CompareMethod.Binary) Then
             instring = "The export filename cannot contain any blanks"
             MsgBox(instring, vbCritical, "Exporting Information")
         Else
@@ -585,13 +585,13 @@ Public Class EiFrmTemTools
                         ' is wrapped in double quotes as one CSV field, so an inner double quote
                         ' would end the field early. Text fields are quoted and numeric fields are
                         ' written bare.
-                        cod_profile_str = Replace(clients_row("cli_profile"), Chr(34), "'")
+                        cod_profile_str = Replace(clients_row("cli_profile"), ControlChars.Quote, "'")
                         cli_procrelimportant = "No"
                         If clients_row("cli_procrelimportant") Then cli_procrelimportant = "Yes"
-                        instring = Chr(34) & clienthistory_row("cli_name") & Chr(34) & "," & Chr(34) & clienthistory_row("cou_id_cli") & Chr(34) & "," &
-                               Chr(34) & cod_profile_str & Chr(34) & "," &
-                               Chr(34) & cli_procrelimportant & Chr(34) & "," & Chr(34) & clients_row("cli_procrelper") & Chr(34) & "," &
-                               Chr(34) & clients_row("cli_procreldesc") & Chr(34) & "," & "" & clients_row("cli_jobret") & "," & "" & clients_row("cli_jobpen") & "," & "" & clients_row("cli_jobbonus") & "," & Chr(34) & clienthistory_row("cli_reldesc") & Chr(34) & ","
+                        instring = ControlChars.Quote & clienthistory_row("cli_name") & ControlChars.Quote & "," & ControlChars.Quote & clienthistory_row("cou_id_cli") & ControlChars.Quote & "," &
+                               ControlChars.Quote & cod_profile_str & ControlChars.Quote & "," &
+                               ControlChars.Quote & cli_procrelimportant & ControlChars.Quote & "," & ControlChars.Quote & clients_row("cli_procrelper") & ControlChars.Quote & "," &
+                               ControlChars.Quote & clients_row("cli_procreldesc") & ControlChars.Quote & "," & "" & clients_row("cli_jobret") & "," & "" & clients_row("cli_jobpen") & "," & "" & clients_row("cli_jobbonus") & "," & ControlChars.Quote & clienthistory_row("cli_reldesc") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                     Next
@@ -616,10 +616,10 @@ Public Class EiFrmTemTools
                     export_writer.Write(instring)
                     export_writer.WriteLine()
                     For Each company_details_row In ps.Tables("company_details").Rows
-                        cod_profile_str = Replace(company_details_row("cd_profile"), Chr(34), "'")
-                        instring = Chr(34) & company_details_row("cd_name") & Chr(34) & "," &
-                                    Chr(34) & company_details_row("cou_id") & Chr(34) & "," &
-                                    Chr(34) & cod_profile_str & Chr(34) & ","
+                        cod_profile_str = Replace(company_details_row("cd_profile"), ControlChars.Quote, "'")
+                        instring = ControlChars.Quote & company_details_row("cd_name") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & company_details_row("cou_id") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & cod_profile_str & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                     Next
@@ -667,12 +667,12 @@ Public Class EiFrmTemTools
                     export_writer.Write(instring)
                     export_writer.WriteLine()
                     For Each cobids_row In ps.Tables("jobs_on_offer_company_bids").Rows
-                        instring = Chr(34) & cobids_row("cd_name") & Chr(34) & "," &
-                                   Chr(34) & cobids_row("cou_id") & Chr(34) & "," & "" & cobids_row("joob_per") & "," &
-                                   Chr(34) & cobids_row("cou_name") & Chr(34) & "," & "" & cobids_row("joo_jobnum") & "," &
-                                   Chr(34) & cobids_row("joo_sizedesc") & Chr(34) & "," &
-                                   Chr(34) & cobids_row("joo_sectdesc") & Chr(34) & "," &
-                                   Chr(34) & cobids_row("cli_name") & Chr(34) & "," & "" & cobids_row("joob_markup") & "," & "" & cobids_row("joob_bid") & ","
+                        instring = ControlChars.Quote & cobids_row("cd_name") & ControlChars.Quote & "," &
+                                   ControlChars.Quote & cobids_row("cou_id") & ControlChars.Quote & "," & "" & cobids_row("joob_per") & "," &
+                                   ControlChars.Quote & cobids_row("cou_name") & ControlChars.Quote & "," & "" & cobids_row("joo_jobnum") & "," &
+                                   ControlChars.Quote & cobids_row("joo_sizedesc") & ControlChars.Quote & "," &
+                                   ControlChars.Quote & cobids_row("joo_sectdesc") & ControlChars.Quote & "," &
+                                   ControlChars.Quote & cobids_row("cli_name") & ControlChars.Quote & "," & "" & cobids_row("joob_markup") & "," & "" & cobids_row("joob_bid") & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                     Next
@@ -695,13 +695,13 @@ Public Class EiFrmTemTools
                     instring = "prd_status_id <> '" & "UACLO" & "'"
                     projects_selected = temp_data1.Tables("selprj").Select(instring, "prd_name")
                     For Each projects_row In projects_selected
-                        cod_profile_str = Replace(projects_row("prd_profile"), Chr(34), "'")
-                        instring = Chr(34) & projects_row("prd_name") & Chr(34) & "," &
-                                    Chr(34) & projects_row("cou_id") & Chr(34) & "," &
+                        cod_profile_str = Replace(projects_row("prd_profile"), ControlChars.Quote, "'")
+                        instring = ControlChars.Quote & projects_row("prd_name") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & projects_row("cou_id") & ControlChars.Quote & "," &
                                     projects_row("prd_age") & "," &
-                                    Chr(34) & projects_row("prd_qualifications") & Chr(34) & "," &
-                                    Chr(34) & projects_row("prd_salary") & Chr(34) & "," &
-                                    Chr(34) & cod_profile_str & Chr(34) & ","
+                                    ControlChars.Quote & projects_row("prd_qualifications") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & projects_row("prd_salary") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & cod_profile_str & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                     Next
@@ -713,10 +713,10 @@ Public Class EiFrmTemTools
                     export_writer.Write(instring)
                     export_writer.WriteLine()
                     For Each constants_row In ps.Tables("consultants_details").Rows
-                        cod_profile_str = Replace(constants_row("cod_profile"), Chr(34), "'")
-                        instring = Chr(34) & constants_row("cod_name") & Chr(34) & "," &
-                                    Chr(34) & constants_row("cou_id") & Chr(34) & "," &
-                                    Chr(34) & cod_profile_str & Chr(34) & ","
+                        cod_profile_str = Replace(constants_row("cod_profile"), ControlChars.Quote, "'")
+                        instring = ControlChars.Quote & constants_row("cod_name") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & constants_row("cou_id") & ControlChars.Quote & "," &
+                                    ControlChars.Quote & cod_profile_str & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                     Next
@@ -732,41 +732,41 @@ Public Class EiFrmTemTools
                         ' One block per job. The job number row starts in column 1. Every other
                         ' row begins with three empty fields, so labels and values line up from
                         ' column 4 down the block.
-                        instring = Chr(34) & "Job" & Chr(34) & "," &
+                        instring = ControlChars.Quote & "Job" & ControlChars.Quote & "," &
                                teams_decisions_procurement_row("joo_jobnum") & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Country" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("cou_name") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Country" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("cou_name") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Location" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_loc") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Location" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("joo_loc") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Type" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_type") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Type" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("joo_type") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                         ' BIM Model is written as Yes or No from the joo_bimmodelused flag.
                         bim = "No"
                         If teams_decisions_procurement_row("joo_bimmodelused") Then bim = "Yes"
-                        instring = ",,," & Chr(34) & "BIM Model" & Chr(34) & "," & Chr(34) & bim & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "BIM Model" & ControlChars.Quote & "," & ControlChars.Quote & bim & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Approximate value" & Chr(34) & "," & Chr(34) & Format(teams_decisions_procurement_row("joo_approxval"), "###,##0") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Approximate value" & ControlChars.Quote & "," & ControlChars.Quote & Format(teams_decisions_procurement_row("joo_approxval"), "###,##0") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Size" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_sizedesc") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Size" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("joo_sizedesc") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Duration" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_dur") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Duration" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("joo_dur") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Desc" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_desc") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Desc" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("joo_desc") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Sector" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("joo_sectdesc") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Sector" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("joo_sectdesc") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
-                        instring = ",,," & Chr(34) & "Client" & Chr(34) & "," & Chr(34) & teams_decisions_procurement_row("cli_name") & Chr(34) & ","
+                        instring = ",,," & ControlChars.Quote & "Client" & ControlChars.Quote & "," & ControlChars.Quote & teams_decisions_procurement_row("cli_name") & ControlChars.Quote & ","
                         export_writer.Write(instring)
                         export_writer.WriteLine()
                         export_writer.WriteLine()
@@ -777,7 +777,7 @@ Public Class EiFrmTemTools
                         ' Only DB jobs get the estimated design cost line, shown as a percentage
                         ' of build cost.
                         If teams_decisions_procurement_row("joo_type") = "DB" Then
-                            instring = ",,," & Chr(34) & "Estimated design cost (% of build cost)" & Chr(34) & "," & "" & teams_decisions_procurement_row("joo_estdesfee") & " %" & ","
+                            instring = ",,," & ControlChars.Quote & "Estimated design cost (% of build cost)" & ControlChars.Quote & "," & "" & teams_decisions_procurement_row("joo_estdesfee") & " %" & ","
                             export_writer.Write(instring)
                             export_writer.WriteLine()
                             export_writer.WriteLine()
@@ -815,7 +815,7 @@ Public Class EiFrmTemTools
                         For Each jobs_on_offer_risks_row In jobs_on_offer_risks_selected
                             bim = "No"
                             If jobs_on_offer_risks_row("joor_bimredcost") Then bim = "Yes"
-                            instring = ",,," & Chr(34) & jobs_on_offer_risks_row("joor_desc") & Chr(34) & "," & Chr(34) & jobs_on_offer_risks_row("joor_likelihooddesc") & Chr(34) & "," & "" & jobs_on_offer_risks_row("joor_impactcost") & "," & "" & bim & "," & "" & jobs_on_offer_risks_row("joor_jobdelay") & ","
+                            instring = ",,," & ControlChars.Quote & jobs_on_offer_risks_row("joor_desc") & ControlChars.Quote & "," & ControlChars.Quote & jobs_on_offer_risks_row("joor_likelihooddesc") & ControlChars.Quote & "," & "" & jobs_on_offer_risks_row("joor_impactcost") & "," & "" & bim & "," & "" & jobs_on_offer_risks_row("joor_jobdelay") & ","
                             export_writer.Write(instring)
                             export_writer.WriteLine()
                         Next

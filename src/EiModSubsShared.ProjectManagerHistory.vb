@@ -324,12 +324,12 @@ Partial Module EiModSubsShared
         Case "NEWLINE"
           ' InStr returns 0 when the delimiter is absent, which makes the remaining text the last
           ' element.
-          i_pos = InStr(p2, Chr(13), CompareMethod.Binary)
+          i_pos = InStr(p2, vbCr, CompareMethod.Binary)
           ' NEWLINE cuts at the CR and skips two characters, which assumes CR LF pairs. "a" CR LF
           ' "b" gives "a" and "b".
           i_del = 2
         Case "CHRS10"
-          i_pos = InStr(p2, Chr(10), CompareMethod.Binary)
+          i_pos = InStr(p2, vbLf, CompareMethod.Binary)
           i_del = 1
         Case "COMMA"
           i_pos = InStr(p2, ",", CompareMethod.Binary)

@@ -316,14 +316,10 @@ Partial Module EiModSubsShared
     ''' </summary>
     Public Function Determine_Percentage_Change(ByVal p1 As Single, ByVal p2 As Single) As Single
 
-        Dim diff As Single
-
         ' A zero base cannot be divided by, so only the sign of p2 is returned: -100, 0 or 100.
         If p1 = 0 Then
 
-            diff = p2
-
-            Select Case diff
+            Select Case p2
                 Case Is < 0
                     Return -100
                 Case 0
@@ -378,7 +374,7 @@ Partial Module EiModSubsShared
 
         Dim n As Integer
 
-        Dim ok, reply As Boolean
+        Dim ok As Boolean
 
         dc = dt1.Columns.Add("prd_num", GetType(System.Int32))
         dc.DefaultValue = 0

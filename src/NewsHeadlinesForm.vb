@@ -86,16 +86,16 @@ Public Class EiFrmTemIiNh
         ta_str = Mid(CStr(data_row_temp.Item("per_yearqtr")), InStr(CStr(data_row_temp.Item("per_yearqtr")), "Q") + 1, 1)
         ' The digit after the first "Q" in per_yearqtr picks the months. For example, a value
         ' ending "Q3" shows "Jul - Sep".
-        If (ta_str = CStr(1)) Then
+        If (ta_str = "1") Then
             filter_string = "Jan - Mar"
         Else
-            If (ta_str = CStr(2)) Then
+            If (ta_str = "2") Then
                 filter_string = "Apr - Jun"
             Else
-                If (ta_str = CStr(3)) Then
+                If (ta_str = "3") Then
                     filter_string = "Jul - Sep"
                 Else
-                    If (ta_str = CStr(4)) Then
+                    If (ta_str = "4") Then
                         filter_string = "Oct - Dec"
                     End If
                 End If
@@ -149,10 +149,10 @@ Public Class EiFrmTemIiNh
         '
         ' first set the label back color for the selected label
         '
-        lbl_page_1.BackColor = Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
-        lbl_page_2.BackColor = Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
-        lbl_page_3.BackColor = Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
-        lbl_page_4.BackColor = Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(245, Byte), Integer))
+        lbl_page_1.BackColor = Color.FromArgb(222, 231, 245)
+        lbl_page_2.BackColor = Color.FromArgb(222, 231, 245)
+        lbl_page_3.BackColor = Color.FromArgb(222, 231, 245)
+        lbl_page_4.BackColor = Color.FromArgb(222, 231, 245)
 
         ' The others were reset above to the form background colour, so only the current page
         ' label stands out.
