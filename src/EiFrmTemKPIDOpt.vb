@@ -94,7 +94,7 @@ Public Class EiFrmTemKPIDOpt
             lr_newrow("ad_cumulopturnoverratio") = Format(ll_cumulopturnoverratio, "0.0000")         'the operating profit as a fraction of the turnover.
 
             If lr_row("tsf_per") = 4 Then lr_newrow("ad_benchmark") = "YES"                             'The benchmark position at the end of period 4
-            If lr_row("tsf_per") >= 5 And ll_benchmarklevel <> 0 Then                                                              'the multiple of the benchmark KPI.
+            If lr_row("tsf_per") >= 5 And ll_benchmarklevel <> 0 Then                                   'the multiple of the benchmark KPI.
                 ' Multiple = (ratio - benchmark) / |benchmark| + 1, so the benchmark itself scores
                 ' 1. With a benchmark of 0.0500 and a ratio of 0.0600, (0.01 / 0.05) + 1 = 1.2000.
                 ' Abs keeps a rise as a rise when the benchmark is negative: -0.05 to -0.02 gives
