@@ -539,11 +539,11 @@ Partial Module EiModSubsShared
                     Case 1
                         Select Case p2
                             Case Is < 0
-                                p1 = "E"
+                                p1 = "L"
                             Case Is = 0
                                 p1 = "O"
                             Case Is > 0
-                                p1 = "L"
+                                p1 = "E"
                         End Select
                     ' Mode 2 turns the one-letter code into readable wording in place. Any other
                     ' text in p1 is left as it is.

@@ -73,4 +73,16 @@ Public Class SharedModuleTests
         Assert.Equal({"Acme", "Civic"}, rows.Select(Function(r) r("cli_name").ToString()).Where(Function(n) n <> "").Distinct().OrderBy(Function(n) n).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Completion_status_converted_to_a_number_converts_back_to_its_letter()
+        For Each letter In {"E", "O", "L"}
+            Dim number As Integer
+            Dim text As String = letter
+            Text_To_Int_Conversion(text, number, 0, "COMPLETION_STATUS")
+            text = ""
+            Text_To_Int_Conversion(text, number, 1, "COMPLETION_STATUS")
+            Assert.Equal(letter, text)
+        Next
+    End Sub
+
 End Class
